@@ -1,0 +1,5 @@
+Namespace talvovio
+Public Class Class_scanner
+
+End Class
+End Namespace

@@ -1,0 +1,124 @@
+Imports System.Data.SqlClient
+Namespace talvovio
+Public Class Class_vouchers
+
+
+    Public Shared VoucherType_expense_payment As Integer = 61
+
+    Public Shared VoucherType_Cash_payment As Integer = 50
+    Public Shared VoucherType_Cash_Receive As Integer = 51
+
+
+    Public Shared VoucherType_invoice As Integer = 2
+    Public Shared VoucherType_purchase As Integer = 1
+
+
+    Public Shared Type_details_account_cash As Integer = 1
+    Public Shared Type_details_account_customer As Integer = 2
+    Public Shared Type_details_account_vendor As Integer = 3
+    Public Shared Type_details_account_inventory As Integer = 4
+
+    Public Shared Function insertvouchersHeader(ByVal _id As Integer, ByVal _voucherid As Integer, ByVal _RefID As String, ByVal _isTemp As Boolean, ByVal _date As Date, ByVal _EntryDate As Date, ByVal _operatorID As Integer, ByVal _comments As String, ByVal _VoucherType As Integer, ByVal _StoreID As Integer, ByVal _currencyID As Integer, ByVal _CurrencyRate As Decimal) As Boolean
+
+        _operatorID = Class_users.Talvovio_userid
+        Dim mycmd As New SqlClient.SqlCommand
+        Dim conn As New SqlClient.SqlConnection
+        conn.ConnectionString = Class_center.ActiveDBConnection
+        conn.Close()
+Reopen:
+        If conn.State = ConnectionState.Closed Then
+            Try
+                conn.Open()
+            Catch ex As Exception
+                GoTo reopen
+            End Try
+        End If
+        mycmd.Connection = conn
+        mycmd.CommandType = CommandType.Text
+        mycmd.CommandText = "delete from voucher_hdr where ( voucherid  =  " & _voucherid.ToString & ")"
+        Dim affectedrows As Boolean = mycmd.ExecuteNonQuery()
+        mycmd.CommandText = "delete from voucher_dtls where ( voucherid  =  " & _voucherid.ToString & ")"
+        affectedrows = mycmd.ExecuteNonQuery()
+
+
+
+        mycmd.CommandText = "insert into voucher_hdr ( [id], [voucherid], [RefID], [isTemp], [date], [EntryDate] , [operatorID], [comments] ,[VoucherType] , [StoreID] ,  [currencyID], [CurrencyRate]) values (" & _id.ToString & ", " & _voucherid.ToString & ", @RefID, 0,'" & _date.ToShortDateString & "', '" & _EntryDate.ToShortDateString & "', " & _operatorID.ToString & ", @comments, " & _VoucherType.ToString & ", " & _StoreID.ToString & ", " & _currencyID.ToString & ", " & _CurrencyRate.ToString & ")"
+        mycmd.Parameters.AddWithValue("@RefID", _RefID.ToString)
+        mycmd.Parameters.AddWithValue("@comments", _comments.ToString)
+
+        affectedrows = mycmd.ExecuteNonQuery()
+        conn.Close()
+        Return affectedrows
+
+
+    End Function
+
+
+    Public Shared Function insertvouchersdetails(ByVal _ID As Integer, ByVal _sortno As Integer, ByVal _accountID As Integer, ByVal _accountName As String, ByVal _description As String, ByVal _debit As Decimal, ByVal _credit As Decimal, ByVal _StoreID As Integer, ByVal _CurrencyID As Integer, ByVal _CurrencyRate As Decimal, ByVal _CurrencyName As String, ByVal _voucherid As Integer, ByVal _date As Date, ByVal _op_accountID As Integer, ByVal _op_accountName As String, ByVal _vouchertype As Integer, ByVal _org_debit As Decimal, ByVal _org_credit As Decimal) As Boolean
+
+        Dim mycmd As New SqlClient.SqlCommand
+        Dim conn As New SqlClient.SqlConnection
+        conn.ConnectionString = Class_center.ActiveDBConnection
+        conn.Close()
+Reopen:
+        If conn.State = ConnectionState.Closed Then
+            Try
+                conn.Open()
+            Catch ex As Exception
+                GoTo reopen
+            End Try
+        End If
+        mycmd.Connection = conn
+        mycmd.CommandType = CommandType.Text
+        mycmd.CommandText = "insert into voucher_dtls ([ID],[sortno],[accountID],[accountName],[description],[debit],[credit],[StoreID],[CurrencyID],[CurrencyRate],[CurrencyName],[voucherid], [vdate],[op_accountID],[op_accountName], [vouchertype], [OrgCurency_debit], [OrgCurency_credit])VALUES(" & _ID.ToString & " ," & _sortno.ToString & ", " & _accountID.ToString & ", @accountName, @description, " & _debit.ToString & ", " & _credit.ToString & ", " & _StoreID.ToString & ", " & _CurrencyID.ToString & ", " & _CurrencyRate.ToString & ", @CurrencyName," & _voucherid.ToString & ", '" & _date.ToShortDateString & "', " & _op_accountID.ToString & ",@op_accountName , " & _vouchertype.ToString & ", " & _org_debit.ToString & ", " & _org_credit.ToString & ")"
+        mycmd.Parameters.AddWithValue("@accountName", _accountName.ToString)
+        mycmd.Parameters.AddWithValue("@description", If(_description, ""))
+        mycmd.Parameters.AddWithValue("@CurrencyName", If(_CurrencyName, ""))
+        mycmd.Parameters.AddWithValue("@op_accountName", If(_op_accountName, ""))
+        Dim affectedrows As Boolean = mycmd.ExecuteNonQuery()
+        conn.Close()
+        Return affectedrows
+
+
+    End Function
+
+    Public Shared Function TypeofVoucher(ByVal _vouchertype As Integer) As String
+        Select Case _vouchertype
+            Case 1 : Return "Purchase Voucher"
+            Case 2 : Return "Sales Voucher"
+            Case 61 : Return "Expense Voucher"
+            Case 50 : Return "Cash payment"
+            Case 51 : Return "Cash Receive"
+
+
+            Case Else : Return ""
+        End Select
+    End Function
+
+
+    Public Shared Function Delete_vouchers(ByVal _voucherid As Integer) As Boolean
+        Dim mycmd As New SqlClient.SqlCommand
+        Dim conn As New SqlClient.SqlConnection
+        conn.ConnectionString = Class_center.ActiveDBConnection
+        conn.Close()
+Reopen:
+        If conn.State = ConnectionState.Closed Then
+            Try
+                conn.Open()
+            Catch ex As Exception
+                GoTo reopen
+            End Try
+        End If
+        mycmd.Connection = conn
+        mycmd.CommandType = CommandType.Text
+        mycmd.CommandText = "delete from voucher_hdr where ( voucherid  =  " & _voucherid.ToString & ")"
+        Dim affectedrows As Boolean = mycmd.ExecuteNonQuery()
+        mycmd.CommandText = "delete from voucher_dtls where ( voucherid  =  " & _voucherid.ToString & ")"
+        affectedrows = mycmd.ExecuteNonQuery()
+        conn.Close()
+        Return affectedrows
+
+    End Function
+
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace talvovio
+Partial Class DataSet_accounts
+End Class
+End Namespace

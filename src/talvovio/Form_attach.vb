@@ -1,0 +1,41 @@
+Namespace talvovio
+Public Class Form_attach
+
+    Private Sub Form_attach_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Swaps Persian yeh for Arabic yeh in the title each time the form loads.
+        Label2.Text = "بازیابی فایل اطلاعات حسابداری آسمان".Replace("ی", "ي")
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
+        TextBox1.Text = OpenFileDialog1.FileName
+        ' Replace is case-sensitive and changes every ".mdf" in the path, so "C:\d\acc.mdf" gives
+        ' "C:\d\acc_log.ldf".
+        Dim log As String = TextBox1.Text.Replace(".mdf", "_log.ldf")
+        Dim dbname As String = IO.Path.GetFileName(OpenFileDialog1.FileName).Replace(".mdf", "")
+
+        If Class_center.attachDB("دفتر بازیابی", dbname, TextBox1.Text, log) = True Then
+            MsgBox("بازیابی انجام شد")
+        End If
+    End Sub
+
+    Private Sub Form_attach_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        If Class_center.CheckDBBooksExists() = False Then
+            Try
+                Class_center.showpayam(2, "ایجاد لیست دفاتر... لطفا صبر کنید", 1)
+                If Class_center.createBaseDB() = True Then
+                    If Class_center.AddTablesToBase() = True Then
+                        ' The progress message closes only after both setup steps return True.
+                        Application.OpenForms.Item("form_Payam").Close()
+                    End If
+
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+
+        End If
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,59 @@
+Namespace talvovio
+Public Class Form_print_pakat
+
+    Public Sub Form_print_pakat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The connection string can only be changed while the connection is closed.
+        Gold_testsTableAdapter.Connection.Close()
+        Gold_testsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection
+        Gold_testsTableAdapter.Connection.Open()
+
+        ' TextBox1 must hold the test number before Load runs; non-numeric text makes CInt throw.
+        Me.Gold_testsTableAdapter.FillByTestNo(Me.DataSet_Gold.Gold_tests, CInt(TextBox1.Text))
+
+
+        ReportViewer1.ResetPageSettings()
+        Dim myPageSetup As New System.Drawing.Printing.PageSettings
+        Dim myPrinterSetup As New System.Drawing.Printing.PrinterSettings
+
+
+        myPrinterSetup.PrinterName = CStr(myPrinterSetup.IsDefaultPrinter)
+        myPageSetup.Landscape = False
+
+        Dim rH As Integer = 21
+        Dim rW As Integer = 15
+        ' PaperSize takes hundredths of an inch, so 21 cm gives 2100 / 2.53 = 830 and 15 cm gives
+        ' 593.
+        myPageSetup.PaperSize = New System.Drawing.Printing.PaperSize("A5", CInt(rH * 100 / 2.53), CInt(rW * 100 / 2.53))
+        myPageSetup.Margins.Left = 0
+        myPageSetup.Margins.Right = 0
+        myPageSetup.Margins.Top = 0
+        myPageSetup.Margins.Bottom = 0
+        ReportViewer1.SetPageSettings(myPageSetup)
+        ReportViewer1.PrinterSettings = myPrinterSetup
+        ReportViewer1.RefreshReport()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim p As New System.Drawing.Printing.PrinterSettings
+        p.Copies = 2
+        ReportViewer1.PrintDialog()
+    End Sub
+
+    Private Sub Form_print_pakat_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+        Button1_Click(sender, e)
+    End Sub
+
+    Private Sub ReportViewer1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportViewer1.Load
+
+    End Sub
+
+    ''' <summary>
+    ''' This fires after every render, so each refresh opens the print dialog again.
+    ''' </summary>
+    Private Sub ReportViewer1_RenderingComplete(ByVal sender As System.Object, ByVal e As Microsoft.Reporting.WinForms.RenderingCompleteEventArgs) Handles ReportViewer1.RenderingComplete
+        Dim p As New System.Drawing.Printing.PrinterSettings
+        p.Copies = 2
+        ReportViewer1.PrintDialog()
+    End Sub
+End Class
+End Namespace
