@@ -47,6 +47,16 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
+        Friend ReadOnly Property _002() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("002", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
         Friend ReadOnly Property _665922203() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("665922203", resourceCulture)
