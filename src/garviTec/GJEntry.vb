@@ -41,7 +41,7 @@ Public Class GJEntry
         Dim x As New shamsi
         ' The hidden TextBox1 holds the solar-calendar form of the picker date. Load writes the
         ' long format, and later changes write the short one.
-        TextBox1.Text = x.Item(shamsi.DateFormat.LongDate, DateTimePicker1.Value)
+        TextBox1.Text = x(shamsi.DateFormat.LongDate, DateTimePicker1.Value)
 
         If rtol Then
             rtoleft()
@@ -180,7 +180,7 @@ Public Class GJEntry
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         Dim x As New shamsi
-        TextBox1.Text = x.Item(shamsi.DateFormat.ShortDate, DateTimePicker1.Value)
+        TextBox1.Text = x(shamsi.DateFormat.ShortDate, DateTimePicker1.Value)
     End Sub
 
     Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
