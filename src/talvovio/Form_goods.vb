@@ -401,6 +401,9 @@ Public Class Form_goods
     End Sub
 
     Private m_PanStartPoint As New Point
+    Private Sub PictureBox_main_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        m_PanStartPoint = New Point(e.X, e.Y)
+    End Sub
     ''' <summary>
     ''' Pans by dragging. AutoScrollPosition reads back negative but is set with positive offsets,
     ''' so subtracting the read value adds the current offset. Example: scrolled 100 right (reads

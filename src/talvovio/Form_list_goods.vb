@@ -132,6 +132,10 @@ Partial Public Class Form_list_goods
         PictureBox_main.Focus()
     End Sub
 
+    Private Sub PictureBox_main_MouseDown(sender As Object, e As MouseEventArgs)
+        m_PanStartPoint = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub PictureBox_main_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox_main.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' The AutoScrollPosition getter returns negative offsets while the setter takes
