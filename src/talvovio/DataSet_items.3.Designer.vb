@@ -245,7 +245,7 @@ Partial Public Class DataSet_items
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class assembliesRow
+    Partial Public Class assembliesRow
         Inherits Global.System.Data.DataRow
         
         Private tableassemblies As assembliesDataTable

@@ -44,7 +44,7 @@ Partial Public Class DataSet_items
     '''Row event argument class
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Class unitsRowChangeEvent
+    Partial Public Class unitsRowChangeEvent
         Inherits Global.System.EventArgs
         
         Private eventRow As unitsRow
@@ -80,7 +80,7 @@ Partial Public Class DataSet_items
     '''Row event argument class
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Class itemsRowChangeEvent
+    Partial Public Class itemsRowChangeEvent
         Inherits Global.System.EventArgs
         
         Private eventRow As itemsRow
