@@ -206,9 +206,9 @@ Namespace Microsoft.Reporting.WinForms
             Dim table As New TableLayoutPanel With {.Dock = DockStyle.Fill, .ColumnCount = 1}
             table.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100))
             Dim paramLines As List(Of String) = LocalReport.ParameterLines()
-            Dim paramBox As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Vertical, .Dock = DockStyle.Fill,
+            Dim paramBox As New TextBox With {.Multiline = True, .ReadOnly = True, .TabStop = False, .ScrollBars = ScrollBars.Vertical, .Dock = DockStyle.Fill,
                 .Text = String.Join(vbCrLf, paramLines)}
-            table.RowStyles.Add(New RowStyle(SizeType.Absolute, Math.Min(paramLines.Count, 8) * Font.Height + 10))
+            table.RowStyles.Add(New RowStyle(SizeType.Absolute, Math.Min(paramLines.Count, 8) * (Font.Height + 4) + 12))
             table.Controls.Add(paramBox)
             For Each ds As ReportDataSource In LocalReport.DataSources
                 table.RowStyles.Add(New RowStyle(SizeType.AutoSize))
