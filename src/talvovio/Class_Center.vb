@@ -4251,6 +4251,62 @@ Public Class Class_center
         Return AddOneTable
     End Function
     ''' <summary>
+    ''' Brings the active book up to the tables and columns of TabelSql, for a book made by an
+    ''' older version: a missing table is created with its script, and a column missing from an
+    ''' existing table is added as nullable (ALTER TABLE can add NOT NULL only to an empty
+    ''' table). What the book already has is left as it is, so an up-to-date book is not changed.
+    ''' Returns True when something was added.
+    ''' </summary>
+    Public Shared Function Update_tables() As Boolean
+        Dim cmd As New SqlClient.SqlCommand
+        Dim conn As New SqlClient.SqlConnection
+        conn.ConnectionString = ActiveDBConnection()
+        conn.Close()
+        While (conn.State = ConnectionState.Closed)
+            Try
+                conn.Open()
+            Catch ex As Exception
+
+            End Try
+        End While
+
+        cmd.Connection = conn
+        cmd.CommandType = CommandType.Text
+        Update_tables = False
+        Dim tableCount As Integer
+        For tableCount = 1 To 45
+            Dim script As String = Class_initial_accounts.TabelSql(tableCount)
+            If script.Trim().Length = 0 Then
+                Exit For
+            End If
+            Dim tablename As String = System.Text.RegularExpressions.Regex.Match(script, "CREATE TABLE \[(\w+)\]", System.Text.RegularExpressions.RegexOptions.IgnoreCase).Groups(1).Value
+            Dim columns As New List(Of String)
+            cmd.CommandText = "select * from [" & tablename & "] where 1 = 0;"
+            Try
+                Dim myreader As SqlClient.SqlDataReader = cmd.ExecuteReader
+                For i As Integer = 0 To myreader.FieldCount - 1
+                    columns.Add(myreader.GetName(i).ToLower())
+                Next
+                myreader.Close()
+            Catch ex As Exception
+                ' The table is not in the book: its script creates it whole.
+                cmd.CommandText = script
+                cmd.ExecuteNonQuery()
+                Update_tables = True
+                Continue For
+            End Try
+            ' Each column piece reads [name] [type](size) NULL or Not NULL.
+            For Each col As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(script.Substring(script.IndexOf("(")), "\[(\w+)\]\s*(\[\w+\](\([^)]*\))?)\s*(Not )?NULL", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                If Not columns.Contains(col.Groups(1).Value.ToLower()) Then
+                    cmd.CommandText = "ALTER TABLE [" & tablename & "] ADD [" & col.Groups(1).Value & "] " & col.Groups(2).Value & " NULL"
+                    cmd.ExecuteNonQuery()
+                    Update_tables = True
+                End If
+            Next
+        Next
+        conn.Close()
+    End Function
+    ''' <summary>
     ''' True when the Basedibi catalog accepts a connection, with one retry before returning False.
     ''' Only the login is tested, not the books table.
     ''' </summary>

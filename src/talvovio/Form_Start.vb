@@ -16,7 +16,7 @@ Public Class Form_Start
         neww = Application.StartupPath & "\SqlLocalDB2016.msi"
         scrp = Application.StartupPath & "\as.iti"
         ss = Application.StartupPath & "\as.bat"
-        Dim myconfigfile = Application.UserAppDataPath + "\settings.xml"
+        Dim myconfigfile = Application.LocalUserAppDataPath + "\settings.xml"
 
         If System.IO.File.Exists(neww) And Not System.IO.File.Exists(myconfigfile) Then
             If System.IO.File.Exists(scrp) Then
