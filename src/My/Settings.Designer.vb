@@ -63,6 +63,26 @@ Namespace My
                 Return CType(Me("iti_bk_2ConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|\Data\Data_tables.sdf")>  _
+        Public ReadOnly Property Data_tablesConnectionString1() As String
+            Get
+                Return CType(Me("Data_tablesConnectionString1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|\base.iti")>  _
+        Public ReadOnly Property baseConnectionString2() As String
+            Get
+                Return CType(Me("baseConnectionString2"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
