@@ -47,7 +47,7 @@ Public Class Form_selectBook
 
     Private Sub RefreshMain()
         If Application.OpenForms.Item("MDIParent1") IsNot Nothing Then
-            CObj(Application.OpenForms.Item("MDIParent1")).reCheckSelectedBook()
+            MDIParent1.reCheckSelectedBook()
         End If
     End Sub
 
