@@ -43,20 +43,12 @@ Namespace System.Data.SqlServerCe
             Return path
         End Function
 
-        Public Shadows Function BeginTransaction() As SqlCeTransaction
-            Return CType(MyBase.BeginTransaction(), SqlCeTransaction)
-        End Function
-
         Protected Overrides Function NewTransaction(ByVal inner As SqliteTransaction) As StubTransaction
             Return New SqlCeTransaction(Me, inner)
         End Function
 
-        Public Shadows Function CreateCommand() As SqlCeCommand
-            Return New SqlCeCommand() With {.Connection = Me}
-        End Function
-
         Protected Overrides Function CreateDbCommand() As DbCommand
-            Return CreateCommand()
+            Return New SqlCeCommand() With {.Connection = Me}
         End Function
     End Class
 
@@ -66,10 +58,6 @@ Namespace System.Data.SqlServerCe
         Private ReadOnly _parameters As New SqlCeParameterCollection()
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal commandText As String)
-            Me.CommandText = commandText
         End Sub
 
         Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection)
@@ -111,10 +99,6 @@ Namespace System.Data.SqlServerCe
             Return CType(ExecuteDbDataReader(CommandBehavior.Default), SqlCeDataReader)
         End Function
 
-        Public Shadows Function ExecuteReader(ByVal behavior As CommandBehavior) As SqlCeDataReader
-            Return CType(ExecuteDbDataReader(behavior), SqlCeDataReader)
-        End Function
-
         Protected Overrides Function NewReader(ByVal inner As SqliteDataReader, ByVal command As SqliteCommand, ByVal behavior As CommandBehavior) As StubDataReader
             Return New SqlCeDataReader(inner, command, behavior, Connection)
         End Function
@@ -138,15 +122,6 @@ Namespace System.Data.SqlServerCe
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal parameterName As String, ByVal value As Object)
-            MyBase.New(parameterName, value)
-        End Sub
-
-        Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType)
-            Me.ParameterName = parameterName
-            Me.SqlDbType = dbType
-        End Sub
-
         Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal value As Object)
             MyBase.New(parameterName, dbType, size, direction, isNullable, precision, scale, sourceColumn, sourceVersion, value)
         End Sub
@@ -162,26 +137,12 @@ Namespace System.Data.SqlServerCe
         Friend Sub New(ByVal connection As SqlCeConnection, ByVal inner As SqliteTransaction)
             MyBase.New(connection, inner)
         End Sub
-
-        Public Shadows ReadOnly Property Connection As SqlCeConnection
-            Get
-                Return CType(DbConnection, SqlCeConnection)
-            End Get
-        End Property
     End Class
 
     Public NotInheritable Class SqlCeDataAdapter
         Inherits DbDataAdapter
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal selectCommand As SqlCeCommand)
-            Me.SelectCommand = selectCommand
-        End Sub
-
-        Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As SqlCeConnection)
-            Me.SelectCommand = New SqlCeCommand(selectCommandText, selectConnection)
         End Sub
 
         Public Shadows Property SelectCommand As SqlCeCommand
@@ -223,12 +184,8 @@ Namespace System.Data.SqlServerCe
 
     ''' <summary>SqlCeEngine(connectionString).CreateDatabase: a new, empty database file.</summary>
     Public NotInheritable Class SqlCeEngine
-        Implements IDisposable
 
         Public Property LocalConnectionString As String
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal connectionString As String)
             LocalConnectionString = connectionString
@@ -240,9 +197,6 @@ Namespace System.Data.SqlServerCe
                 Throw New InvalidOperationException("The database file already exists. [ File name = " & path & " ]")
             End If
             SqlDialect.CreateFile(path)
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 

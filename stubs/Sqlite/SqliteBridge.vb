@@ -14,7 +14,16 @@ Namespace SqlStub
     ''' </summary>
     Public Module SqlDialect
 
-        Private ReadOnly TextType As New Regex("\b(n?varchar|n?char|n?text)\b(\s*\(\s*\d+\s*\))?", RegexOptions.IgnoreCase)
+        Private ReadOnly ColumnDef As New Regex("(?<=(?:[(,]|\badd\b)\s*)(?<name>\[[^\]]+\]|\w+)\s+\[?(?<type>[a-z]\w*)\]?(?<len>\s*\(\s*(?:\d+\s*(?:,\s*\d+\s*)?|max\s*)\))?", RegexOptions.IgnoreCase)
+
+        Private Function ColumnDefinition(ByVal m As Match) As String
+            Dim type As String = m.Groups("type").Value
+            Dim len As String = m.Groups("len").Value
+            If len.ToLowerInvariant().Contains("max") Then len = ""
+            Dim s As String = m.Groups("name").Value & " " & type & len
+            If Regex.IsMatch(type, "^(n?varchar|n?char|n?text)$", RegexOptions.IgnoreCase) Then s &= " COLLATE NOCASE"
+            Return s
+        End Function
 
         ''' <summary>True for CREATE/ALTER/DROP batches, which SQL Server reports as -1 rows.</summary>
         Public Function IsDdl(ByVal sql As String) As Boolean
@@ -31,12 +40,8 @@ Namespace SqlStub
             If IsDdl(s) Then
                 ' Control characters inside a CREATE TABLE text are read as spaces.
                 s = Regex.Replace(s, "[\x00-\x1F]", " ")
-                s = Regex.Replace(s, "\(\s*max\s*\)", "", RegexOptions.IgnoreCase)
-                s = Regex.Replace(s, "\[(\w+)\]\s*\(", "$1(")
-                If Regex.IsMatch(s, "^\s*(create\s+table|alter\s+table)\b", RegexOptions.IgnoreCase) Then
-                    ' SQL Server's default collations compare text case-insensitively.
-                    s = TextType.Replace(s, "$0 COLLATE NOCASE")
-                End If
+                ' Column definitions: [type](n) -> type(n), (max) dropped, text columns compare case-insensitively.
+                s = ColumnDef.Replace(s, AddressOf ColumnDefinition)
             End If
             Return s
         End Function
@@ -357,11 +362,6 @@ Namespace SqlStub
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal parameterName As String, ByVal value As Object)
-            _name = If(parameterName, "")
-            _value = value
-        End Sub
-
         Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal value As Object)
             _name = If(parameterName, "")
             Me.SqlDbType = dbType
@@ -490,19 +490,6 @@ Namespace SqlStub
         Public Overloads Function Add(ByVal value As P) As P
             _items.Add(value)
             Return value
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal dbType As SqlDbType) As P
-            Dim p As New P()
-            p.ParameterName = parameterName
-            p.SqlDbType = dbType
-            Return Add(p)
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal dbType As SqlDbType, ByVal size As Integer) As P
-            Dim p As P = Add(parameterName, dbType)
-            p.Size = size
-            Return p
         End Function
 
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As P
