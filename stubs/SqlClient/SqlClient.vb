@@ -231,6 +231,10 @@ Namespace System.Data.SqlClient
         Public Sub New()
         End Sub
 
+        Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As SqlConnection)
+            Me.SelectCommand = New SqlCommand() With {.CommandText = selectCommandText, .Connection = selectConnection}
+        End Sub
+
         Public Shadows Property SelectCommand As SqlCommand
             Get
                 Return CType(MyBase.SelectCommand, SqlCommand)
