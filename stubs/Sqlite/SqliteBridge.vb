@@ -260,7 +260,7 @@ Namespace SqlStub
             b.DataSource = path
             b.FailIfMissing = True
             b.DefaultTimeout = 10
-            Native = New SqliteConnection(b.ToString())
+            Native = New SqliteConnection(b.ToString() & ";Journal Mode=WAL") ' Mono.Data.Sqlite sets journal_mode=Delete on Open otherwise, which fails while another connection has the file
             Native.Open()
             Using cmd As SqliteCommand = Native.CreateCommand()
                 cmd.CommandText = "PRAGMA journal_mode=WAL"
