@@ -25,6 +25,8 @@ Public Class Welcome
     ''' the title from its company row, every other row is cleared, and companydatafile follows.
     ''' </summary>
     Friend Sub opencompany(ByVal datafile As String)
+        ' company_title reads companydatafile whatever file it is given.
+        Class_center.companydatafile = datafile
         Dim listed As Boolean = False
         For Each row As DataRow In Me.BaseDataSet1.companies.Rows
             If row("datafile").ToString = datafile Then listed = True
@@ -39,7 +41,6 @@ Public Class Welcome
         cmd.ExecuteNonQuery()
         Me.CompaniesTableAdapter.Connection.Close()
         cmd.Dispose()
-        Class_center.companydatafile = datafile
         myvars.existdatafile = True
     End Sub
 
