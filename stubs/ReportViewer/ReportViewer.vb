@@ -57,6 +57,31 @@ Namespace Microsoft.Reporting.WinForms
         End Sub
     End Class
 
+    Public Class ReportParameterInfo
+        Public ReadOnly Property Name As String
+        Public ReadOnly Property Values As IList(Of String)
+
+        Friend Sub New(name As String, value As String)
+            Me.Name = name
+            Me.Values = New List(Of String) From {value}
+        End Sub
+    End Class
+
+    Public Class ReportParameterInfoCollection
+        Inherits ReadOnlyCollection(Of ReportParameterInfo)
+
+        Friend Sub New(list As IList(Of ReportParameterInfo))
+            MyBase.New(list)
+        End Sub
+
+        ''' <summary>The parameter of that name (case-insensitive), or Nothing.</summary>
+        Default Public Overloads ReadOnly Property Item(name As String) As ReportParameterInfo
+            Get
+                Return Me.FirstOrDefault(Function(p) String.Equals(p.Name, name, StringComparison.OrdinalIgnoreCase))
+            End Get
+        End Property
+    End Class
+
     Public Class LocalReport
         Public Property ReportEmbeddedResource As String
         Public Property ReportPath As String
@@ -69,6 +94,11 @@ Namespace Microsoft.Reporting.WinForms
             Parameters.RemoveAll(Function(p) String.Equals(p.Name, parameter.Name, StringComparison.OrdinalIgnoreCase))
             Parameters.Add(parameter)
         End Sub
+
+        ''' <summary>The parameters set so far, each with the one value it was given.</summary>
+        Public Function GetParameters() As ReportParameterInfoCollection
+            Return New ReportParameterInfoCollection(Parameters.Select(Function(p) New ReportParameterInfo(p.Name, p.Value)).ToList())
+        End Function
 
         ''' <summary>The one output this stand-in renders: page images.</summary>
         Public Function ListRenderingExtensions() As RenderingExtension()
