@@ -80,6 +80,16 @@ Namespace Tests
             Dim c As New garviTec.DataSet_Company
             co.Fill(c.company)
             Assert.Equal("Test Co", c.company(0).NAME1)
+            ' The statement report's running balance and details, over its own adapter's rows (no RPDETAILS stored).
+            garviTec.Class_center.sql_cmd_datafile("update acctrans set RPDETAILS = NULL")
+            Using r As New garviTec.acc_statement_report()
+                PointAt(r.acctransTableAdapter.Connection, f)
+                r.acctransTableAdapter.Fill(r.DataSet_acctrans_report_001.acctrans)
+                Assert.Equal(4, r.DataSet_acctrans_report_001.acctrans.Count)
+                r.calculatebalance()
+                Assert.Equal(New Decimal() {100D, 0D, -40D, -35D}, r.DataSet_acctrans_report_001.acctrans.Select(Function(x) x.balance).ToArray())
+                Assert.Equal("Journal Entry:7 d", r.DataSet_acctrans_report_001.acctrans(0).RPDETAILS)
+            End Using
         End Sub
 
         <Fact>
