@@ -215,6 +215,8 @@ Namespace SqlStub
         Private _connectionString As String = ""
         Private _state As ConnectionState = ConnectionState.Closed
         Friend Native As SqliteConnection
+        ' Readers still open on this connection: closing the connection closes them, as on the server.
+        Friend Readers As New List(Of StubDataReader)
 
         Public Overrides Property ConnectionString As String
             Get
@@ -271,6 +273,10 @@ Namespace SqlStub
         End Sub
 
         Public Overrides Sub Close()
+            For Each r As StubDataReader In Readers.ToArray()
+                If Not r.IsClosed Then r.Close()
+            Next
+            Readers.Clear()
             If Native IsNot Nothing Then
                 Native.Dispose()
                 Native = Nothing
@@ -679,6 +685,7 @@ Namespace SqlStub
             _command = command
             _behavior = behavior
             _connection = connection
+            If connection IsNot Nothing Then connection.Readers.Add(Me)
         End Sub
 
         Public Overrides ReadOnly Property Depth As Integer
