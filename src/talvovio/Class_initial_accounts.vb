@@ -305,7 +305,7 @@ Public Class Class_initial_accounts
                     " [manager] [nvarchar](50) NULL, " +
                     " [langtitude] [nvarchar](50) NULL, " +
                     " [latitude] [nvarchar](50) NULL, " +
-                    " [oglemaplink] [nvarchar](max) NULL, " +
+                    " [googlemaplink] [nvarchar](max) NULL, " +
                     " [tel] [nvarchar](50) NULL, " +
                     " [tel2] [nvarchar](50) NULL, " +
                     " [fax] [nvarchar](50) NULL, " +
@@ -519,7 +519,7 @@ Public Class Class_initial_accounts
                     " [image] [image] NULL)"
             Case 15
                 ' weight keeps six decimals and up to twelve integer digits.
-                sql = "CREATE TABLE [ld_invoices]( " +
+                sql = "CREATE TABLE [Gold_invoices]( " +
                     " [id] [int] NULL, " +
                     " [voucherID] [int] NULL, " +
                     " [customerID] [int] NULL, " +
@@ -531,7 +531,7 @@ Public Class Class_initial_accounts
                     " [refining] [bit] NULL, " +
                     " [weight] [numeric](18, 6) NULL, " +
                     " [MetalType] [int] NULL, " +
-                    " [ldPricePerGr750] [numeric](18, 2) NULL, " +
+                    " [GoldPricePerGr750] [numeric](18, 2) NULL, " +
                     " [wage] [numeric](18, 2) NULL, " +
                     " [tax] [numeric](18, 2) NULL, " +
                     " [extra] [numeric](18, 2) NULL, " +
@@ -546,14 +546,14 @@ Public Class Class_initial_accounts
             Case 16
                 ' active is a plain bit, and nothing here limits how many profiles can be active
                 ' at once.
-                sql = "CREATE TABLE [ld_Labratory_Profile]( " +
+                sql = "CREATE TABLE [Gold_Labratory_Profile]( " +
                     " [id] [int] NULL, " +
                     " [active] [bit] NULL, " +
                     " [labratoryName] [nvarchar](50) NULL, " +
                     " [manager] [nvarchar](50) NULL, " +
                     " [footer] [nvarchar](250) NULL, " +
-                    " [lo] [image] NULL, " +
-                    " [ldTestPrice] [numeric](18, 2) NULL, " +
+                    " [logo] [image] NULL, " +
+                    " [GoldTestPrice] [numeric](18, 2) NULL, " +
                     " [SilverTestPrice] [numeric](18, 2) NULL, " +
                     " [PlatiniumTestPrice] [numeric](18, 2) NULL, " +
                     " [JewelryTestPrice] [numeric](18, 2) NULL, " +
@@ -569,7 +569,7 @@ Public Class Class_initial_accounts
                     " [Address] [nvarchar](50) NULL, " +
                     " [City] [nvarchar](50) NULL, " +
                     " [Country] [nvarchar](50) NULL, " +
-                    " [ldUnionNo] [nvarchar](50) NULL, " +
+                    " [GoldUnionNo] [nvarchar](50) NULL, " +
                     " [CertificateImage] [image] NULL, " +
                     " [imageID] [int] NULL)"
             Case 17
@@ -577,7 +577,7 @@ Public Class Class_initial_accounts
                 ' 99.999. TestSample1 to TestSample6 numeric(8,6) hold at most 99.999999.
                 ' RayAvarage and RayResult numeric(5,2) hold at most 999.99. A larger value raises
                 ' an arithmetic overflow error instead of being clipped.
-                sql = "CREATE TABLE [ld_tests]( " +
+                sql = "CREATE TABLE [Gold_tests]( " +
                     " [id] [int] NULL, " +
                     " [testno] [int] NULL, " +
                     " [clientID] [int] NULL, " +
@@ -621,7 +621,7 @@ Public Class Class_initial_accounts
                     " [ComplainScan] [image] NULL, " +
                     " [currencyID] [int] NULL, " +
                     " [CurrencyRate] [numeric](18, 2) NULL, " +
-                    " [ldPricePerGram750] [numeric](18, 2) NULL)"
+                    " [GoldPricePerGram750] [numeric](18, 2) NULL)"
             Case 18
                 ' id, sortno and image are all required, so every insert must supply image bytes.
                 ' A zero-length byte array is not NULL and is accepted.
@@ -742,9 +742,9 @@ Public Class Class_initial_accounts
                     " [WageAmount] [numeric](10, 2) NULL, " +
                     " [PrintTextHeader] [nvarchar](max) NULL, " +
                     " [PrintTextFooter] [nvarchar](max) NULL, " +
-                    " [CashAmountt] [numeric](18, 2) NULL, " +
-                    " [CheckAmountt] [numeric](18, 2) NULL, " +
-                    " [ATMAmountt] [numeric](18, 2) NULL, " +
+                    " [CashAmountGot] [numeric](18, 2) NULL, " +
+                    " [CheckAmountGot] [numeric](18, 2) NULL, " +
+                    " [ATMAmountGot] [numeric](18, 2) NULL, " +
                     " [ImageAlbum] [int] NULL, " +
                     " [CashRegisterID] [int] NULL)"
             Case 22
@@ -798,6 +798,7 @@ Public Class Class_initial_accounts
                     " [QtyOfSales] [numeric](25, 3) NULL, " +
                     " [QtyOfPurchase] [numeric](25, 3) NULL, " +
                     " [storeId] [int] NULL, " +
+                    " [imei] [nvarchar](50) NULL, " +
                     " [id] [bigint] NULL)"
             Case 23
                 sql = "CREATE TABLE [letters]( " +
@@ -917,7 +918,7 @@ Public Class Class_initial_accounts
                     " [VisaPhoto] [image] NULL, " +
                     " [passportPhoto] [image] NULL, " +
                     " [LabourCardPhoto] [image] NULL, " +
-                    " [LastSalaryAmountt] [numeric](18, 2) NULL, " +
+                    " [LastSalaryAmountGot] [numeric](18, 2) NULL, " +
                     " [LastSalaryAmountDate] [date] NULL, " +
                     " [LabourNo] [nvarchar](50) NULL, " +
                     " [department] [nvarchar](50) NULL, " +
@@ -976,7 +977,7 @@ Public Class Class_initial_accounts
                     " [country] [nvarchar](50) NULL, " +
                     " [langtitude] [nvarchar](50) NULL, " +
                     " [Latitude] [nvarchar](50) NULL, " +
-                    " [ogleMapLink] [nvarchar](550) NULL, " +
+                    " [googleMapLink] [nvarchar](550) NULL, " +
                     " [Manager] [nvarchar](50) NULL, " +
                     " [tel] [nvarchar](50) NULL, " +
                     " [fax] [nvarchar](50) NULL, " +
