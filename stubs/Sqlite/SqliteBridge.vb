@@ -262,12 +262,10 @@ Namespace SqlStub
             b.DataSource = path
             b.FailIfMissing = True
             b.DefaultTimeout = 10
-            Native = New SqliteConnection(b.ToString() & ";Journal Mode=WAL") ' Mono.Data.Sqlite sets journal_mode=Delete on Open otherwise, which fails while another connection has the file
+            ' Write-ahead log: a reader left open by the program does not block other connections'
+            ' writes (as SQL Server's row locks do not), and no open switches the journal back.
+            Native = New SqliteConnection(b.ToString() & ";Journal Mode=WAL")
             Native.Open()
-            Using cmd As SqliteCommand = Native.CreateCommand()
-                cmd.CommandText = "PRAGMA journal_mode=WAL"
-                cmd.ExecuteNonQuery()
-            End Using
             _state = ConnectionState.Open
             OnStateChange(New StateChangeEventArgs(ConnectionState.Closed, ConnectionState.Open))
         End Sub
