@@ -129,6 +129,32 @@ Namespace Tests
             End Try
         End Sub
 
+        <Fact>
+        Public Sub Gold_laboratory_profile_is_saved_and_read_back()
+            NewBook()
+            Dim f As New Form_gold_labratory_profile()
+            f.LoadProfile()
+            Assert.True(Class_center.ProfileExistinGold())
+            f.TextBox_labName.Text = "Assay Lab"
+            f.TextBox_manager.Text = "M. Karimi"
+            f.TextBox_phone.Text = "0700"
+            f.TextBox_address.Text = "Gold street"
+            f.TextBox_city.Text = "Mazar"
+            f.TextBox_text1.Text = "Packet text"
+            f.TextBox_footer.Text = "Thank you"
+            Assert.True(f.SaveProfile())
+
+            Dim g As New Form_gold_labratory_profile()
+            g.LoadProfile()
+            Assert.Equal("Assay Lab", g.TextBox_labName.Text)
+            Assert.Equal("M. Karimi", g.TextBox_manager.Text)
+            Assert.Equal("0700", g.TextBox_phone.Text)
+            Assert.Equal("Gold street", g.TextBox_address.Text)
+            Assert.Equal("Mazar", g.TextBox_city.Text)
+            Assert.Equal("Packet text", g.TextBox_text1.Text)
+            Assert.Equal("Thank you", g.TextBox_footer.Text)
+        End Sub
+
     End Class
 
 End Namespace
