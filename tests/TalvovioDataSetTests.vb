@@ -109,6 +109,12 @@ Namespace Tests
             Assert.Equal(day, d.vdate)
             Assert.Equal("Customers", d.Op_accountName)
             Assert.Equal(1, dtls.FillByAccountID(jr.voucher_dtls, 10100))
+
+            ' The journal view (Form_journal) lists the same line from the active book.
+            Using journal As New Form_journal()
+                journal.Show()
+                Assert.Equal(25.63D, journal.DataSet_journal.voucher_dtls(0).debit)
+            End Using
         End Sub
 
         <Fact>
