@@ -5,10 +5,22 @@ Namespace Tests
 
     ''' <summary>garviTec's data code (startup, Class_center, initialrecords, a TableAdapter) over the SqlServerCe stand-in.</summary>
     Public Class SqlServerCeTests
+        Implements IDisposable
+
+        Private ReadOnly made As New List(Of String)
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            For Each f As String In made
+                For Each suffix As String In {"", "-wal", "-shm"}
+                    IO.File.Delete(f & suffix)
+                Next
+            Next
+        End Sub
 
         ''' <summary>A company file as Create_company makes it: a new database file, Create_tables 1 to 100, the default chart.</summary>
-        Private Shared Function NewCompany() As String
+        Private Function NewCompany() As String
             Dim f As String = IO.Path.Combine(IO.Path.GetTempPath(), "sqlce-" & Guid.NewGuid().ToString("N") & ".iti_data")
+            made.Add(f)
             IO.File.WriteAllBytes(f, New Byte() {}) ' what SqlCeEngine.CreateDatabase leaves: an empty database file
             For i = 1 To 100
                 Class_center.Create_tables(f, i)
