@@ -8,7 +8,7 @@ Namespace Tests
         Private Shared template As String
 
         ' A fresh copy of a company file: every table, the default chart of accounts and a company row.
-        Private Shared Function NewCompany() As String
+        Friend Shared Function NewCompany() As String
             If template Is Nothing Then
                 Dim t As String = IO.Path.Combine(IO.Path.GetTempPath(), "garvids-" & Guid.NewGuid().ToString("N") & ".iti_data")
                 IO.File.WriteAllBytes(t, New Byte() {}) ' what SqlCeEngine.CreateDatabase leaves: an empty database file

@@ -298,8 +298,8 @@ Public Class Accounts
         ' again below for any selection that takes the FullPath branch.
         DataGridView_main.Columns(0).Visible = False
         DataGridView_main.Columns(10).Visible = False
-        DataGridView_main.Columns("column_accCode").Width = 150
-        DataGridView_main.Columns("column_accname").Width = 350
+        DataGridView_main.Columns("Column_accCode").Width = 150
+        DataGridView_main.Columns("Column_accname").Width = 350
 
 
         CheckBox_manual.Checked = False
@@ -323,8 +323,8 @@ Public Class Accounts
             TypeTXT = TreeView_accounts.SelectedNode.FullPath.Substring(0, TreeView_accounts.SelectedNode.FullPath.IndexOf("\"))
             DataGridView_main.Columns(0).Visible = True
             DataGridView_main.Columns(10).Visible = True
-            DataGridView_main.Columns("column_accCode").Width = 75
-            DataGridView_main.Columns("column_accname").Width = 300
+            DataGridView_main.Columns("Column_accCode").Width = 75
+            DataGridView_main.Columns("Column_accname").Width = 300
 
         End If
 
@@ -573,7 +573,7 @@ Public Class Accounts
             Dim DV_Account As New DataView
             If ComboBox_AccountType.SelectedIndex = -1 Then ComboBox_AccountType.SelectedIndex = 0
             BindingSource_account_in_one_group.Filter = "level = 1 and upid = " & ComboBox_AccountType.SelectedValue.ToString
-            BindingSource_account_in_one_group.Sort = "code"
+            BindingSource_account_in_one_group.Sort = "CODE"
             BindingSource_account_in_one_group.MoveLast()
             ' A BindingSource over a DataTable lists a DataView that honours its Filter and Sort,
             ' so the last index holds the highest code.
@@ -619,7 +619,7 @@ Public Class Accounts
 
 
             BindingSource_account_in_one_group.Filter = ""
-            BindingSource_account_in_one_group.Sort = "internal"
+            BindingSource_account_in_one_group.Sort = "INTERNAL"
             BindingSource_account_in_one_group.MoveLast()
             DV_Account = BindingSource_account_in_one_group.List
 
@@ -648,7 +648,7 @@ Public Class Accounts
 
 
             BindingSource_account_in_one_group.Filter = "level = 2 and upid = " & ComboBox_groups.SelectedValue.ToString
-            BindingSource_account_in_one_group.Sort = "code"
+            BindingSource_account_in_one_group.Sort = "CODE"
             BindingSource_account_in_one_group.MoveLast()
             DV_Account = BindingSource_account_in_one_group.List
 

@@ -148,6 +148,9 @@ Public Class GJEntry
     End Sub
 
     Private Sub DataGridView1_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' Clearing the voucher makes Mono's grid leave its current cell before it drops its rows;
+        ' with no row left there is no last row to read (throwing here would keep the old rows).
+        If AcctransBindingSource.Count = 0 Then Exit Sub
         ' This always works on the last row, whichever row was left.
         If e.ColumnIndex = 1 AndAlso DataGridView1(1, AcctransBindingSource.Count - 1).Value.ToString.Length > 0 Then
             DataGridView1(2, AcctransBindingSource.Count - 1).Value = sql_internal2name(CDec(DataGridView1(1, AcctransBindingSource.Count - 1).Value))
@@ -514,6 +517,17 @@ Public Class GJEntry
 
     Private Sub DataGridView1_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
+    End Sub
+
+    ''' <summary>
+    ''' When a new row is committed, the DataView raises ItemAdded for it a second time. .NET's grid
+    ''' ignores the repeat; Mono's appends a grid row with no data row behind it (always the last),
+    ''' which the loops over DataGridView1.Rows then meet. That extra grid row is dropped here.
+    ''' </summary>
+    Private Sub AcctransBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles AcctransBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso DataGridView1.Rows.Count > AcctransBindingSource.Count Then
+            DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
+        End If
     End Sub
 End Class
 End Namespace
