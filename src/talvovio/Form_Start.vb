@@ -83,6 +83,9 @@ Public Class Form_Start
                         Form_login.ShowDialog()
                         If Form_login.CheckBox1.Checked Then
                             MDIParent1.ShowDialog()
+                            ' Mono ignores Close on a form disabled by a modal dialog, so MDIParent1's Form_Start.Close()
+                            ' is lost; the start form closes itself once the main window has closed.
+                            Me.Close()
                         Else
                             Me.Close()
                             Application.Exit()
@@ -91,6 +94,7 @@ Public Class Form_Start
                     Else
                         MDIParent1.BringToFront()
                         MDIParent1.ShowDialog()
+                        Me.Close()
                     End If
 
                 Else
@@ -111,6 +115,7 @@ Public Class Form_Start
                             Me.Hide()
                             MDIParent1.BringToFront()
                             MDIParent1.ShowDialog()
+                            Me.Close()
                         End If
 
                     End If
