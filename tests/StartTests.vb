@@ -83,12 +83,13 @@ Namespace Tests
             FirstStart()
             Assert.False(Class_center.Update_tables())
 
-            ' A book from an older version: no units table, users without admin.
-            Exec("DROP TABLE units")
+            ' A book from an older version: no Gold_tests table (the older script cut it to ld_tests),
+            ' users without admin.
+            Exec("DROP TABLE Gold_tests")
             Exec("ALTER TABLE users DROP COLUMN admin")
             Assert.True(Class_center.Update_tables())
             Assert.False(Class_center.Update_tables())
-            Assert.False(Class_center.AddOneTable(35))
+            Assert.Equal(1, Class_center.LastTestNoforTestInvoice())
             Class_users.AddUser(3, "pw", "Clerk", "", 1, True)
             Assert.True(Class_users.checkAdminofUser(3))
         End Sub
