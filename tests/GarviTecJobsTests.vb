@@ -41,6 +41,28 @@ Namespace Tests
             Assert.Equal(-250D, garviTec.Class_center.account_balance(84))
         End Sub
 
+        ' One line on a cash voucher form (cash_in, cash_out, expenseForm), then a blank last row, which posting drops.
+        Private Shared Sub PostLine(ByVal f As Form, ByVal grid As DataGridView, ByVal addRow As Action, ByVal post As Button, ByVal account As Integer, ByVal amount As Decimal)
+            Using f
+                f.Show()
+                addRow()
+                grid(1, 0).Value = account : grid(2, 0).Value = garviTec.Class_center.sql_internal2name(account) : grid(4, 0).Value = amount
+                addRow()
+                Answering(Sub() post.PerformClick())
+                Assert.Equal(0, grid.Rows.Count)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Cash_receipt_payment_and_expense_post_both_sides_to_acctrans()
+            GarviTecDataSetTests.NewCompany()
+            Dim ci As New garviTec.cash_in() : PostLine(ci, ci.DataGridView1, AddressOf ci.newrowadd, ci.Button_save, 63, 70D)
+            Dim co As New garviTec.cash_out() : PostLine(co, co.DataGridView1, AddressOf co.newrowadd, co.Button_save, 78, 25D)
+            Dim ex As New garviTec.expenseForm() : PostLine(ex, ex.DataGridView1, AddressOf ex.newrowadd, ex.Button_save, 84, 8D)
+            ' Each line is posted against the cash account the form shows first (Cash on Hand, 60).
+            Assert.Equal({-70D, 25D, 8D, 37D}, {63, 78, 84, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
+        End Sub
+
     End Class
 
 End Namespace

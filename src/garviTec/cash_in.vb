@@ -83,6 +83,9 @@ Public Class cash_in
     Private Sub DataGridView1_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
 
         TextBox_total.Text = 0
+        ' As in GJEntry: clearing the voucher makes Mono's grid leave its current cell before it
+        ' drops its rows; with no row left there is no last row to read.
+        If AcctransBindingSource.Count = 0 Then Exit Sub
         If e.ColumnIndex = 1 Then
             If DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value.ToString.Length > 0 Then
                 DataGridView1.Item(2, AcctransBindingSource.Count - 1).Value = sql_internal2name(DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value)
@@ -327,6 +330,10 @@ Public Class cash_in
         AccountsTableAdapter.Connection.ConnectionString = mystr
         AccountsTableAdapter.Connection.Open()
         Me.AccountsTableAdapter.Fill(Me.DataSet_onlyCashaccounts1.accounts)
+        ' Mono's combo box shows the first cash account but leaves it unselected when its list is
+        ' filled after binding (.NET's follows the list position), so the posting would read no
+        ' SelectedValue; it is set to the list position here.
+        ComboBox1.SelectedIndex = BindingSource_onlycashAccounts.Position
 
         Me.AcctransTableAdapter.FillByUnPosted(Me.DataSet_acctrans.acctrans)
         TextBox_internalno.Text = (sql_lastdigit_datafile("acctrans", "number") + 1)
@@ -342,6 +349,14 @@ Public Class cash_in
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
+    End Sub
+
+    ' As in GJEntry: Mono's grid adds a row with no data row behind it (always the last) when the
+    ' DataView repeats ItemAdded for a committed new row; .NET's grid ignores the repeat.
+    Private Sub AcctransBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles AcctransBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso DataGridView1.Rows.Count > AcctransBindingSource.Count Then
+            DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
+        End If
     End Sub
 
 

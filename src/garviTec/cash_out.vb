@@ -95,6 +95,9 @@ Public Class cash_out
     End Sub
 
     Private Sub DataGridView1_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' As in GJEntry: clearing the voucher makes Mono's grid leave its current cell before it
+        ' drops its rows; with no row left there is no last row to read.
+        If AcctransBindingSource.Count = 0 Then Exit Sub
         If e.ColumnIndex = 1 Then
             ' Looks up the name for the last row, not for the row being left.
             If DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value.ToString.Length > 0 Then
@@ -322,6 +325,9 @@ Public Class cash_out
             AccountsTableAdapter.Connection.Open()
         End If
         AccountsTableAdapter.Fill(Me.DataSet_onlyCashaccounts1.accounts)
+        ' As in cash_in: Mono's combo box leaves the first cash account unselected when its list is
+        ' filled after binding (.NET's follows the list position).
+        ComboBox1.SelectedIndex = BindingSource_onlycashAccounts.Position
         ' Reloads any unposted rows so a temporarily saved voucher reappears.
         AcctransTableAdapter.FillByUnPosted(DataSet_acctrans.acctrans)
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
@@ -342,6 +348,14 @@ Public Class cash_out
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
+    End Sub
+
+    ' As in GJEntry: Mono's grid adds a row with no data row behind it (always the last) when the
+    ' DataView repeats ItemAdded for a committed new row; .NET's grid ignores the repeat.
+    Private Sub AcctransBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles AcctransBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso DataGridView1.Rows.Count > AcctransBindingSource.Count Then
+            DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
+        End If
     End Sub
 
 End Class

@@ -92,6 +92,9 @@ Public Class expenseForm
     Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
         ' Zeroed first because calculatebalances and totalamount both add onto the current text.
         TextBox_total.Text = 0
+        ' As in GJEntry: clearing the voucher makes Mono's grid leave its current cell before it
+        ' drops its rows; with no row left there is no last row to read.
+        If AcctransBindingSource.Count = 0 Then Exit Sub
         If e.ColumnIndex = 1 Then
             ' Always fills the name of the last row, whichever row was left.
             If DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value.ToString.Length > 0 Then : DataGridView1.Item(2, AcctransBindingSource.Count - 1).Value = sql_internal2name(DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value)
@@ -267,6 +270,9 @@ Public Class expenseForm
         AccountsTableAdapter.Connection.ConnectionString = cst
         AccountsTableAdapter.Connection.Open()
         AccountsTableAdapter.Fill(Me.DataSet_onlyCashaccounts1.accounts)
+        ' As in cash_in: Mono's combo box leaves the first cash account unselected when its list is
+        ' filled after binding (.NET's follows the list position).
+        ComboBox1.SelectedIndex = BindingSource_onlycashAccounts.Position
 
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
         Dim u As New shamsi : TextBox1.Text = u(shamsi.DateFormat.LongDate, DateTimePicker1.Value)
@@ -333,6 +339,14 @@ Public Class expenseForm
         ' next list request.
         AcctransTableAdapter1.Connection.Close()
         GroupBox1.Visible = False : GroupBox1.Refresh()
+    End Sub
+
+    ' As in GJEntry: Mono's grid adds a row with no data row behind it (always the last) when the
+    ' DataView repeats ItemAdded for a committed new row; .NET's grid ignores the repeat.
+    Private Sub AcctransBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles AcctransBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso DataGridView1.Rows.Count > AcctransBindingSource.Count Then
+            DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
+        End If
     End Sub
 
 End Class
