@@ -8,7 +8,7 @@ Namespace Tests
     Public Class TalvovioFormsTests
 
         ' A new company the way Form_Start / Form_CreateBook make it: base catalog, books table, book, tables.
-        Private Shared Sub NewBook()
+        Friend Shared Sub NewBook()
             Dim root As String = TestSupport.NewSqlRoot()
             ' The .mdf files go under Application.UserAppDataPath: keep them in the test's folder.
             Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(root, "config"))

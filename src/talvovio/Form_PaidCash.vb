@@ -1,5 +1,28 @@
 Namespace talvovio
 Public Class Form_PaidCash
+    ''' <summary>
+    ''' Mono's BindingSource drops a DataMember set before a DataSource that is another BindingSource
+    ''' (the designer's order), leaving the grid on that BindingSource's read-only list: set it again
+    ''' before the grid binds.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        VoucherdtlsBindingSource1.DataMember = "voucher_dtls"
+    End Sub
+
+    ''' <summary>
+    ''' When an added row is committed, the DataView raises ItemAdded for it a second time: .NET's grid
+    ''' ignores the repeat, Mono's appends a grid row with no data row behind it (always the last),
+    ''' which is dropped here. Mono's grid also leaves the first row added to an empty grid without a
+    ''' current cell (.NET's follows the binding position onto it), which Bt_AddRow_Click reads.
+    ''' </summary>
+    Private Sub VoucherdtlsBindingSource1_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles VoucherdtlsBindingSource1.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            If DataGridView1.Rows.Count > VoucherdtlsBindingSource1.Count Then DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
+            If DataGridView1.CurrentRow Is Nothing Then DataGridView1.CurrentCell = DataGridView1(0, e.NewIndex)
+        End If
+    End Sub
+
     Private Sub Form_paidCharges_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'mybase load
         'currency symbol
@@ -87,6 +110,9 @@ Public Class Form_PaidCash
     End Sub
 
     Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' Clearing the voucher makes Mono's grid leave its current cell after the rows behind it are
+        ' gone (their cells read Nothing): there is no row to look at then.
+        If VoucherdtlsBindingSource1.Count = 0 Then Exit Sub
 
         ' Leaving Payee # with ID 0 or a blank name opens the vendor picker. CheckBox_selected is
         ' cleared first so a tick left from an earlier pick is not read as a new choice. On cancel
@@ -200,7 +226,9 @@ Public Class Form_PaidCash
     Private Sub BT_post_Click(sender As Object, e As EventArgs) Handles BT_post.Click
         ' Detail lines are written only when the header insert returns True, so a failed header
         ' leaves no orphan details.
-        If insertvouchersHeader(tx_voucher_system_id.Text, tx_voucher_system_id.Text, tx_voucherID.Text, False, DateTimePicker1.Value, Now, 1, tx_comments.Text, 61, 1, 1, 125478) Then
+        ' The header takes the cash-payment type (50) its lines and the payment list use (it had the
+        ' expense type 61, so a saved payment never showed in the list).
+        If insertvouchersHeader(tx_voucher_system_id.Text, tx_voucher_system_id.Text, tx_voucherID.Text, False, DateTimePicker1.Value, Now, 1, tx_comments.Text, VoucherType_Cash_payment, 1, 1, 125478) Then
 
             'insert segregated amounts
             Dim Ac_ID As Integer

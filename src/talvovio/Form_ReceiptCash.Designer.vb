@@ -403,7 +403,7 @@ Partial Class Form_ReceiptCash
         Me.GroupBox_book.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.GroupBox_book.Controls.Add(Me.Button2)
         Me.GroupBox_book.Controls.Add(Me.DataGridView_list)
-        Me.GroupBox_book.Location = New System.Drawing.Point(322, 285)
+        Me.GroupBox_book.Location = New System.Drawing.Point(10, 285)
         Me.GroupBox_book.Name = "GroupBox_book"
         Me.GroupBox_book.Size = New System.Drawing.Size(867, 514)
         Me.GroupBox_book.TabIndex = 29

@@ -57,11 +57,15 @@ Public Class Form_buyer_list
             tx_customerCode.Text = DataGridView1.Rows(AccountsBindingSource.Position).Cells(_column_Id.Name).Value
             tx_customerName.Text = DataGridView1.Rows(AccountsBindingSource.Position).Cells(_column_Accname.Name).Value
             CheckBox_selected.Checked = True
+            ' Ending the dialog through DialogResult: Mono leaves the calling (modal) form disabled
+            ' when a modal form only hides itself.
+            DialogResult = DialogResult.OK
             Me.Hide()
         End If
         ' Escape clears CheckBox_selected but leaves earlier code and name values in place.
         If e.KeyCode = Keys.Escape Then
             CheckBox_selected.Checked = False
+            DialogResult = DialogResult.Cancel
             Me.Hide()
         End If
     End Sub

@@ -1,5 +1,28 @@
 Namespace talvovio
 Public Class Form_paidCharges
+    ''' <summary>
+    ''' Mono's BindingSource drops a DataMember set before a DataSource that is another BindingSource
+    ''' (the designer's order), leaving the grid on that BindingSource's read-only list: set it again
+    ''' before the grid binds.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        VoucherdtlsBindingSource1.DataMember = "voucher_dtls"
+    End Sub
+
+    ''' <summary>
+    ''' When an added row is committed, the DataView raises ItemAdded for it a second time: .NET's grid
+    ''' ignores the repeat, Mono's appends a grid row with no data row behind it (always the last),
+    ''' which is dropped here. Mono's grid also leaves the first row added to an empty grid without a
+    ''' current cell (.NET's follows the binding position onto it), which Bt_AddRow_Click reads.
+    ''' </summary>
+    Private Sub VoucherdtlsBindingSource1_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles VoucherdtlsBindingSource1.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            If DataGridView1.Rows.Count > VoucherdtlsBindingSource1.Count Then DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
+            If DataGridView1.CurrentRow Is Nothing Then DataGridView1.CurrentCell = DataGridView1(0, e.NewIndex)
+        End If
+    End Sub
+
 
     ''' <summary>
     ''' If no currency matches the base symbol, pos stays 0 and the first item is selected. An empty
@@ -92,6 +115,9 @@ Public Class Form_paidCharges
     ''' an earlier pick is not reused when the dialog is closed without choosing.
     ''' </summary>
     Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
+        ' Clearing the voucher makes Mono's grid leave its current cell after the rows behind it are
+        ' gone (their cells read Nothing): there is no row to look at then.
+        If VoucherdtlsBindingSource1.Count = 0 Then Exit Sub
         If e.ColumnIndex = _Column_AccountID.Index And (DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountID.Index).Value = 0 _
                     Or DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountName.Index).Value.ToString.Trim.Length = 0) Then
             Form_list_expenses.CheckBox_selected.Checked = False
