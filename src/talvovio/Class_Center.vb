@@ -2868,7 +2868,9 @@ Public Class Class_center
         cmd.Connection = conn
         cmd.CommandType = CommandType.Text
         Dim ImcConverter As ImageConverter = New ImageConverter()
-        Dim imageInByteArray As Byte() = ImcConverter.ConvertTo(Pimage, GetType(Byte()))
+        ' No picture (a service, or a removed photo) is stored as NULL: Mono's ImageConverter turns
+        ' Nothing into the text "(none)", which is no Byte().
+        Dim imageInByteArray As Object = If(Pimage Is Nothing, DBNull.Value, ImcConverter.ConvertTo(Pimage, GetType(Byte())))
 
         cmd.Parameters.Add(New SqlClient.SqlParameter("@id", SqlDbType.Int, 0, ParameterDirection.Input, 0, 0, "id", DataRowVersion.Current, False, p_id, "", "", ""))
         cmd.Parameters.Add(New SqlClient.SqlParameter("@imageid", SqlDbType.Int, 0, ParameterDirection.Input, 0, 0, "imageid", DataRowVersion.Current, False, imagedID, "", "", ""))
@@ -2920,7 +2922,9 @@ Public Class Class_center
         cmd.Connection = conn
         cmd.CommandType = CommandType.Text
         Dim ImcConverter As ImageConverter = New ImageConverter()
-        Dim imageInByteArray As Byte() = ImcConverter.ConvertTo(Pimage, GetType(Byte()))
+        ' No picture (a service, or a removed photo) is stored as NULL: Mono's ImageConverter turns
+        ' Nothing into the text "(none)", which is no Byte().
+        Dim imageInByteArray As Object = If(Pimage Is Nothing, DBNull.Value, ImcConverter.ConvertTo(Pimage, GetType(Byte())))
 
         cmd.Parameters.Add(New SqlClient.SqlParameter("@id", SqlDbType.Int, 0, ParameterDirection.Input, 0, 0, "id", DataRowVersion.Current, False, p_id, "", "", ""))
         cmd.Parameters.Add(New SqlClient.SqlParameter("@name", SqlDbType.NVarChar, 0, ParameterDirection.Input, 0, 0, "name", DataRowVersion.Current, False, p_name, "", "", ""))

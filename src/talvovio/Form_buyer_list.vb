@@ -5,6 +5,15 @@ Namespace talvovio
 ''' right-hand group box edits or creates the client record behind an account.
 ''' </summary>
 Public Class Form_buyer_list
+    ''' <summary>
+    ''' While hidden, Mono's DataGridView has not added its new row yet but still takes its last row
+    ''' for the new row, so the one client row in DataGridView_clients reads as empty. The hidden grid
+    ''' takes no input: it gets no new row.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        DataGridView_clients.AllowUserToAddRows = False
+    End Sub
 
     Private Sub Form_buyer_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 

@@ -311,6 +311,8 @@ Public Class Form_goods
             ' AddNew moves Position to the new row. With no sorting and no add-row, that index is
             ' also the new row's index in the grid.
             SerialsBindingSource.AddNew()
+            ' Mono's BindingSource.AddNew leaves Position where it was: move it to the new (last) row.
+            SerialsBindingSource.MoveLast()
             DataGridView_serials.Rows(SerialsBindingSource.Position).Cells(Seirla_Id_Column.Name).Value = TX_itemID.Text
             DataGridView_serials.Rows(SerialsBindingSource.Position).Cells(Serial_Serialno_Column.Name).Value = Tx_serialNo.Text.Trim
             DataGridView_serials.Rows(SerialsBindingSource.Position).Cells(Serial_Exist_Column.Name).Value = True
@@ -520,6 +522,17 @@ Public Class Form_goods
     Private Sub PictureBox_main_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox_main.MouseDoubleClick
         ' The zoom-in handler ignores sender, so passing e in its place is harmless.
         Call Button_ZoomIn_main_Click(e, e)
+    End Sub
+
+    ''' <summary>
+    ''' When a new row is committed, the DataView raises ItemAdded for it a second time. .NET's grid
+    ''' ignores the repeat; Mono's appends a grid row with no data row behind it (always the last),
+    ''' which the loops over the grid rows then meet. That extra grid row is dropped here.
+    ''' </summary>
+    Private Sub SerialsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles SerialsBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso DataGridView_serials.Rows.Count > SerialsBindingSource.Count Then
+            DataGridView_serials.Rows.RemoveAt(DataGridView_serials.Rows.Count - 1)
+        End If
     End Sub
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

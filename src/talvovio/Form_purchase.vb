@@ -331,6 +331,8 @@ Public Class Form_purchase
         'This procedure add a new row to the datagridview to prepare for another entry
 
         InvoicedetailsBindingSource.AddNew()
+        ' Mono's BindingSource.AddNew leaves Position where it was: move it to the new (last) row.
+        InvoicedetailsBindingSource.MoveLast()
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Id_Column.Index).Value = 10
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(ItemID_Column.Index).Value = 0
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Sortno_Column.Index).Value = DataGridView1.Rows.Count + 1
@@ -670,6 +672,17 @@ Public Class Form_purchase
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
+    End Sub
+
+    ''' <summary>
+    ''' When a new row is committed, the DataView raises ItemAdded for it a second time. .NET's grid
+    ''' ignores the repeat; Mono's appends a grid row with no data row behind it (always the last),
+    ''' which the loops over DataGridView1.Rows then meet. That extra grid row is dropped here.
+    ''' </summary>
+    Private Sub InvoicedetailsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles InvoicedetailsBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso DataGridView1.Rows.Count > InvoicedetailsBindingSource.Count Then
+            DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
+        End If
     End Sub
 End Class
 End Namespace

@@ -4,6 +4,16 @@ Namespace talvovio
 Public Class Form_report_invoice
     Public _invimage As System.Drawing.Image = Nothing
 
+    ''' <summary>
+    ''' With a new row, Mono's grid opens a pending row in the BindingSource and then shows no row of
+    ''' the invoice filled after it (only its empty new row, which Preview's total loop cannot parse).
+    ''' The grid only shows the invoice's lines: it gets no new row.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        DataGridView1.AllowUserToAddRows = False
+    End Sub
+
     Private Sub Form_report_invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The connection string can only be changed while the connection is closed, so it is
         ' closed first.
@@ -31,8 +41,8 @@ Public Class Form_report_invoice
         Dim prnSettings As New Printing.PrinterSettings
         Dim prnSettings7 As New Printing.PrinterSettings
 
-        prnSettings.PrinterName = prnSettings.IsDefaultPrinter
-        prnSettings7.PrinterName = prnSettings.IsDefaultPrinter
+        ' Both settings name the default printer as made. IsDefaultPrinter is a Boolean, not a
+        ' printer name: assigned as PrinterName ("True"), Mono's setter throws on the unknown printer.
 
         ps7.Landscape = True
         ps.Landscape = False

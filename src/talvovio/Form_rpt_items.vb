@@ -1,5 +1,14 @@
 Namespace talvovio
 Public Class Form_rpt_items
+    ''' <summary>
+    ''' Mono's BindingSource drops a DataMember set before a DataSource that is another BindingSource
+    ''' (the designer's order), leaving the grid on that BindingSource's read-only list: set it again
+    ''' before the grid binds.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        InvoicedetailsBindingSource.DataMember = "invoice_details"
+    End Sub
 
     Private Sub Form_rpt_items_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 

@@ -272,9 +272,10 @@ Public Class Form_sales
         End If
 
         ' A new line is added only when leaving the Price cell of the last row, and only if that
-        ' row has an item and a positive amount.
+        ' row has an item and a positive amount. AndAlso keeps the comparisons off a DBNull amount
+        ' (a new line has none until calculate_total runs).
         If (Not IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(Total_Column.Name).Value) And Not IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value) _
-                    AndAlso e.RowIndex = DataGridView1.Rows.Count - 1 And e.ColumnIndex = Price_Column.Index And DataGridView1.Rows(e.RowIndex).Cells(Total_Column.Name).Value > 0 And DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value > 0) Then
+                    AndAlso e.RowIndex = DataGridView1.Rows.Count - 1 AndAlso e.ColumnIndex = Price_Column.Index AndAlso DataGridView1.Rows(e.RowIndex).Cells(Total_Column.Name).Value > 0 AndAlso DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value > 0) Then
 
             AddRow()
 
@@ -318,6 +319,8 @@ Public Class Form_sales
     Sub AddRow()
 
         InvoicedetailsBindingSource.AddNew()
+        ' Mono's BindingSource.AddNew leaves Position where it was: move it to the new (last) row.
+        InvoicedetailsBindingSource.MoveLast()
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Id_Column.Index).Value = 10
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(ItemID_Column.Index).Value = 0
         DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Sortno_Column.Index).Value = DataGridView1.Rows.Count + 1
@@ -582,6 +585,17 @@ Public Class Form_sales
             AddRow()
         Else
             MsgBox("To add new row, Please complete last row")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' When a new row is committed, the DataView raises ItemAdded for it a second time. .NET's grid
+    ''' ignores the repeat; Mono's appends a grid row with no data row behind it (always the last),
+    ''' which the loops over DataGridView1.Rows then meet. That extra grid row is dropped here.
+    ''' </summary>
+    Private Sub InvoicedetailsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles InvoicedetailsBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso DataGridView1.Rows.Count > InvoicedetailsBindingSource.Count Then
+            DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
         End If
     End Sub
 End Class
