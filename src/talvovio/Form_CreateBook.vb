@@ -47,6 +47,10 @@ Public Class Form_CreateBook
                 ' Checked is set before Close, so it reads True once the form has closed only
                 ' after both steps succeeded.
                 CheckBox_created.Checked = True
+                ' createBook made the new book the active one: an open main window switches to it.
+                If Application.OpenForms.Item("MDIParent1") IsNot Nothing Then
+                    MDIParent1.reCheckSelectedBook()
+                End If
                 Me.Close()
 
             End If

@@ -16,6 +16,10 @@ Public Class Form_attach
         Dim dbname As String = IO.Path.GetFileName(OpenFileDialog1.FileName).Replace(".mdf", "")
 
         If Class_center.attachDB("دفتر بازیابی", dbname, TextBox1.Text, log) = True Then
+            ' AddBooktoBase made the recovered book the active one: an open main window switches to it.
+            If Application.OpenForms.Item("MDIParent1") IsNot Nothing Then
+                MDIParent1.reCheckSelectedBook()
+            End If
             MsgBox("بازیابی انجام شد")
         End If
     End Sub

@@ -46,6 +46,12 @@ Public Class Form_profile
 
     Private Sub Button_save_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_save.Click
         If SaveProfile() Then
+            ' The main window's profile box shows the saved profile at once.
+            If Application.OpenForms.Item("MDIParent1") IsNot Nothing Then
+                MDIParent1.Label_profile_company.Text = ActiveProfile_to_name()
+                MDIParent1.LabelLabel_profile_address.Text = ActiveProfile_to_OfficeAddress() & vbCrLf & ActiveProfile_to_OfficeAddress1()
+                MDIParent1.LabelLabel_profile_tel.Text = ActiveProfile_to_tel() & vbCrLf & ActiveProfile_to_tel2()
+            End If
             MsgBox("Profile has been saved")
             Close()
         Else

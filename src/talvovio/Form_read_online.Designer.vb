@@ -169,7 +169,7 @@ Partial Class Form_read_online
         '
         Me.Bt_save.Image = My.Resources.Resources.SAVE
         Me.Bt_save.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Bt_save.Location = New System.Drawing.Point(288, 253)
+        Me.Bt_save.Location = New System.Drawing.Point(300, 294)
         Me.Bt_save.Name = "Bt_save"
         Me.Bt_save.Size = New System.Drawing.Size(102, 23)
         Me.Bt_save.TabIndex = 10
@@ -181,7 +181,6 @@ Partial Class Form_read_online
         Me.GroupBox1.Controls.Add(Me.Label5)
         Me.GroupBox1.Controls.Add(Me.Label3)
         Me.GroupBox1.Controls.Add(Me.Label4)
-        Me.GroupBox1.Controls.Add(Me.Bt_save)
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.TextBox_extra)
         Me.GroupBox1.Controls.Add(Me.Label1)
@@ -458,6 +457,7 @@ Partial Class Form_read_online
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.Bt_save)
         Me.Controls.Add(Me.DataGridView2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.TextBox1)

@@ -156,7 +156,7 @@ Public Class Form_read_online
         For x As Integer = 0 To DataGridView2.Rows.Count - 1
             If Not IsDBNull(DataGridView2.Rows(x).Cells(_column_Symbol.Index).Value) And Not IsDBNull(DataGridView2.Rows(x).Cells(_column_Rate.Name).Value) Then
                 Class_center.insertCurrencyRates(x, DataGridView2.Rows(x).Cells(_column_Symbol.Index).Value, DataGridView2.Rows(x).Cells(_column_Rate.Name).Value, DataGridView2.Rows(x).Cells(_column_baseRate2.Name).Value, DataGridView2.Rows(x).Cells(_column_Isbase.Name).Value, _
-                                    Now(), DataGridView2.Rows(x).Cells(_column_SymbolName.Name).Value)
+                                    Now(), IIf(IsDBNull(DataGridView2.Rows(x).Cells(_column_SymbolName.Name).Value), "---", DataGridView2.Rows(x).Cells(_column_SymbolName.Name).Value))
             End If
 
         Next

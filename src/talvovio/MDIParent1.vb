@@ -417,6 +417,7 @@ Public Class MDIParent1
 
         ' If the base currency is not in the list, the first entry (index 0) is selected.
         Dim index As Integer = 0
+        ComboBox1.Items.Clear()
         For i As Integer = 0 To mylist.Count - 1 Step 1
             ComboBox1.Items.Add(mylist(i))
             If mylist(i) = basecurrency Then
@@ -439,6 +440,7 @@ Public Class MDIParent1
         Dim e As New System.EventArgs
 
         Button_prepareDataServer_Click(sender_, e)
+        GroupBox1.Visible = False
 
         MenuStrip.Visible = True
         GroupBox_menu1.Visible = True

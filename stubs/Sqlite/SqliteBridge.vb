@@ -42,6 +42,19 @@ Namespace SqlStub
                 s = Regex.Replace(s, "[\x00-\x1F]", " ")
                 ' Column definitions: [type](n) -> type(n), (max) dropped, text columns compare case-insensitively.
                 s = ColumnDef.Replace(s, AddressOf ColumnDefinition)
+                ' A bit column stores any nonzero value as 1 (SQL Server's rule; the programs send -1 for True).
+                Dim table As String = Regex.Match(s, "^\s*(?:create|alter)\s+table\s+\[?(\w+)\]?", RegexOptions.IgnoreCase).Groups(1).Value
+                For Each m As Match In ColumnDef.Matches(s)
+                    Dim col As String = m.Groups("name").Value.Trim("["c, "]"c)
+                    If table <> "" AndAlso m.Groups("type").Value.ToLowerInvariant() = "bit" Then
+                        For Each ev As String In {"INSERT", "UPDATE OF [" & col & "]"}
+                            s &= "; CREATE TRIGGER [bit_" & table & "_" & col & "_" & ev.Substring(0, 1) & "] AFTER " & ev & " ON [" & table & "] WHEN NEW.[" & col & "] NOT IN (0, 1) BEGIN UPDATE [" & table & "] SET [" & col & "] = 1 WHERE rowid = NEW.rowid; END"
+                        Next
+                    End If
+                Next
+                ' ... and a dropped column takes its triggers with it.
+                Dim dropped As Match = Regex.Match(s, "^\s*alter\s+table\s+\[?(\w+)\]?\s+drop\s+column\s+\[?(\w+)\]?", RegexOptions.IgnoreCase)
+                If dropped.Success Then s = "DROP TRIGGER IF EXISTS [bit_" & table & "_" & dropped.Groups(2).Value & "_I]; DROP TRIGGER IF EXISTS [bit_" & table & "_" & dropped.Groups(2).Value & "_U]; " & s
             End If
             Return s
         End Function

@@ -1,0 +1,161 @@
+Imports Xunit
+Imports talvovio
+
+Namespace Tests
+
+    ' The company, user, currency and registration jobs of the main window, through the forms'
+    ' handlers and Class_center, on a book made by Class_center.
+    Public Class TalvovioCompanyTests
+
+        ' A new company the way Form_Start / Form_CreateBook make it: base catalog, books table, book, tables.
+        Private Shared Sub NewBook()
+            Dim root As String = TestSupport.NewSqlRoot()
+            ' The .mdf files go under Application.UserAppDataPath: keep them in the test's folder.
+            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(root, "config"))
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Path.Combine(root, "data"))
+            Class_center.Basedibi = "iti_books"
+            Class_center.mmsrv = "(localdb)\talvoviodata"
+            Class_center.tahesh = ";Integrated Security=True;"
+            Assert.True(Class_center.createBaseDB())
+            Assert.True(Class_center.AddTablesToBase())
+            Assert.True(Class_center.createBook(1, Class_center.LastNameforBooks(), "Company Co", "", "", "", "", "", ""))
+            Assert.True(Class_center.addTables())
+        End Sub
+
+        ' Answers the dialogs a handler opens, as a user would: OK on a message box, the given path
+        ' typed into a file dialog. A WinForms timer ticks inside the dialog's modal loop.
+        Private Shared Function Answer(Optional ByVal path As String = Nothing) As Timer
+            Dim t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.GetType().Name = "MessageBoxForm" Then f.Close()
+                                       If f.GetType().Name = "DialogForm" Then
+                                           AllControls(f).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text <> "").Text = path
+                                           AllControls(f).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            Return t
+        End Function
+
+        Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+            Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c))).ToList()
+        End Function
+
+        <Fact>
+        Public Sub New_company_from_Form_CreateBook_becomes_the_active_book()
+            NewBook()
+            Dim f As New Form_CreateBook()
+            f.Show()
+            Assert.Equal("2", f.Tx_DbCode.Text)
+            Assert.Equal("iti_bk_2", f.Tx_dbname.Text)
+            f.Tx_business.Text = "Second Co"
+            Dim t As Timer = Answer()
+            f.Bt_Create.PerformClick()
+            t.Stop()
+            Assert.True(f.CheckBox_created.Checked)
+            Assert.Equal("iti_bk_2", Class_center.ActiveDataBase())
+            Assert.Equal("Second Co", Class_center.ActiveDataBaseName())
+            Assert.Equal("USD", Class_center.BaseCurrencySymbol())
+        End Sub
+
+        <Fact>
+        Public Sub Recovered_data_file_is_attached_and_becomes_the_active_book()
+            NewBook()
+            Dim file As String = IO.Path.Combine(Application.UserAppDataPath, Class_center.ActiveDataBase() & ".mdf")
+            Class_users.AddUser(4, "pw", "Old Clerk", "", 1, False)
+            ' Another installation with its own company list recovers that file, as Form_attach does.
+            NewBook()
+            Dim t As Timer = Answer()
+            Assert.True(Class_center.attachDB("Recovered", "oldbook", file, file.Replace(".mdf", "_log.ldf")))
+            t.Stop()
+            Assert.Equal("oldbook", Class_center.ActiveDataBase())
+            Assert.Equal("Recovered", Class_center.ActiveDataBaseName())
+            Assert.Equal("Old Clerk", Class_users.checkusers(4, "pw"))
+        End Sub
+
+        <Fact>
+        Public Sub User_is_added_with_the_branch_chosen_on_Form_users()
+            NewBook()
+            Dim branches As New DataSet_usersTableAdapters.branchTableAdapter()
+            branches.Connection.ConnectionString = Class_center.ActiveDBConnection()
+            branches.Insert(3, "Herat", "", False, "Herat", "", "", "", "", "", "", "", "", "", "", Nothing)
+            Dim f As New Form_users()
+            f.Show()
+            Assert.Equal("3", f.ComboBox1.Text)
+            f.TextBox_userID.Text = "8"
+            f.TextBox_UserName.Text = "Clerk Eight"
+            f.TextBox_pass1.Text = "pw8"
+            f.TextBox_pass2.Text = "pw8"
+            Dim t As Timer = Answer()
+            f.Button1.PerformClick()
+            t.Stop()
+            Dim users As New DataSet_usersTableAdapters.usersTableAdapter()
+            users.Connection.ConnectionString = Class_center.ActiveDBConnection()
+            Dim row = users.GetDataByUsers().Single()
+            Assert.Equal(8, row.id)
+            Assert.Equal(3, row.branchID)
+            Assert.False(row.admin)
+            Assert.Equal("Clerk Eight", Class_users.checkusers(8, "pw8"))
+        End Sub
+
+        <Fact>
+        Public Sub Home_currency_is_switched_to_one_base()
+            NewBook()
+            Assert.True(Class_center.SetBaseCurrency("EUR"))
+            Assert.Equal("EUR", Class_center.BaseCurrencySymbol())
+            Dim ds As New DataSet_currency()
+            Dim currency As New DataSet_currencyTableAdapters.currencyTableAdapter()
+            currency.Connection.ConnectionString = Class_center.ActiveDBConnection()
+            currency.Fill(ds.currency)
+            Assert.Equal({"EUR"}, ds.currency.Where(Function(r) r.isbase).Select(Function(r) r.symbol).ToArray())
+        End Sub
+
+        <Fact>
+        Public Sub Currency_added_by_hand_and_edited_rates_are_saved()
+            NewBook()
+            Dim f As New Form_read_online()
+            f.Show()
+            Dim t As Timer = Answer()
+            f.Tx_new_symbol.Text = "GBP"
+            f.Tx_new_name.Text = "Pound"
+            f.Tx_new_rate1.Text = "0.79"
+            f.Button4.PerformClick()
+            Assert.Equal(4, f.DataGridView2.Rows.Count)
+            ' The rate typed into the grid is saved with the rest; the base stays the base.
+            f.DataGridView2.Rows(2).Cells(f._column_Rate.Name).Value = 3.7D
+            f.Bt_save.PerformClick()
+            t.Stop()
+            Assert.Equal(3.7D, Class_center.Currency_Rate("AED"))
+            Assert.Equal(0.79D, Class_center.Currency_Rate("GBP"))
+            Assert.Equal("USD", Class_center.BaseCurrencySymbol())
+            Assert.Equal(4, f.DataSet_currency.currency.Count)
+            Assert.Equal("---", f.DataSet_currency.currency.First(Function(r) r.symbol = "EUR").SymbolName)
+        End Sub
+
+        <Fact>
+        Public Sub Registration_file_is_written_encrypted_and_the_copy_stays_unregistered()
+            Dim path As String = IO.Path.Combine(TestSupport.NewSqlRoot(), "garvitec_register.txt")
+            Dim f As New Form_buy()
+            f.Show()
+            f.tx_name.Text = "Ann Buyer"
+            f.tx_email.Text = "ann@buyer.example"
+            f.tx_emailPaypal.Text = "pay@buyer.example"
+            f.tx_country.Text = "Afghanistan"
+            f.tx_city.Text = "Herat"
+            f.tx_address.Text = "Road 1"
+            Dim t As Timer = Answer(path)
+            f.Button_register_online.PerformClick()
+            t.Stop()
+            Dim text As String = IO.File.ReadAllText(path)
+            Assert.DoesNotContain("Ann", text)
+            Assert.NotEmpty(Convert.FromBase64String(text))
+            Dim main As New MDIParent1()
+            main.check_register()
+            Assert.False(MDIParent1.ispad)
+        End Sub
+
+    End Class
+
+End Namespace
