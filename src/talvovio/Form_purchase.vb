@@ -405,10 +405,11 @@ Public Class Form_purchase
 
                 ' Reached when the typed name matches no account, which the lookup reports as -1.
                 ' The client record and the account are created under the ID in tx_buyerID, which
-                ' Tx_BuyerName_TextChanged set from LastIDforAccounts.
-                Class_clients.Save_CLient(11000, 1, 0, tx_buyerID.Text, Tx_BuyerName.Text, "", "", False, False, 0, "", Tx_Buyer_phone.Text, "", "", "", "", "", Tx_Buyer_address.Text, "", "", "", "", Tx_deliveryAddress.Text, "", Nothing, 0)
+                ' Tx_BuyerName_TextChanged set from LastIDforAccounts. A supplier is a vendor:
+                ' Accounts Payable 20000, as Form_buyer_list files vendors.
+                Class_clients.Save_CLient(20000, 2, 0, tx_buyerID.Text, Tx_BuyerName.Text, "", "", False, False, 0, "", Tx_Buyer_phone.Text, "", "", "", "", "", Tx_Buyer_address.Text, "", "", "", "", Tx_deliveryAddress.Text, "", Nothing, 0)
 
-                Class_center.AddAccounts(tx_buyerID.Text, Tx_BuyerName.Text, 11000, 2, 1, "", Class_vouchers.Type_details_account_customer)
+                Class_center.AddAccounts(tx_buyerID.Text, Tx_BuyerName.Text, 20000, 2, 2, "", Class_vouchers.Type_details_account_vendor)
 
             Else
                 'IF EXIST update the tel and address FIELDS
