@@ -226,6 +226,25 @@ Namespace Tests
             End Try
         End Sub
 
+        <Fact>
+        Public Sub Purchase_list_shows_the_active_books_purchases()
+            NewBook()
+            Items()
+            Post(1, 72002, "Bazaar", {1D, 10D, 100D})
+            Assert.True(Class_center.createBook(2, Class_center.LastNameforBooks(), "Second Co", "", "", "", "", "", ""))
+            Assert.True(Class_center.addTables())
+            Items()
+            Post(1, 72009, "Other", {1D, 1D, 5D}, {2D, 1D, 5D})
+            Dim f As New Form_purchase()
+            f.Show()
+            Try
+                f.BT_list.PerformClick()
+                Assert.Equal(72009, f.DataSet_invoice.Invoice_header.Single().clientID)
+            Finally
+                f.Close()
+            End Try
+        End Sub
+
     End Class
 
 End Namespace

@@ -479,6 +479,8 @@ Public Class Form_purchase
     Private Sub BT_list_Click(sender As Object, e As EventArgs) Handles BT_list.Click
 
         Invoice_headerTableAdapter.ClearBeforeFill = True
+        ' The designer's connection names the first book: list the active book's purchases.
+        Invoice_headerTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Invoice_headerTableAdapter.Fill(DataSet_invoice.Invoice_header)
 
         DataGridView2.Refresh()
