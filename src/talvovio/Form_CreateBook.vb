@@ -6,9 +6,15 @@ Public Class Form_CreateBook
 
     Private Sub Form_CreateBook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CheckBox_created.Checked = False
+        ' The form shown at the first start is shown again for New Company: its Create button starts
+        ' enabled again, as the check box starts cleared.
+        Bt_Create.Enabled = True
 
         ' The designer's 1380–1386 entries are cleared here, so the load-time range of 1950 to
         ' 2030 is the only list the user sees.
+        ' Mono keeps the old selection through Items.Clear when the form loads again, and the next
+        ' SelectedItem then fails, so the selection is dropped first.
+        DomainUpDown1.SelectedIndex = -1
         DomainUpDown1.Items.Clear()
         For i As Integer = 1950 To 2030
             DomainUpDown1.Items.Add(i.ToString)
