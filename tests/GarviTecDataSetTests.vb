@@ -33,7 +33,7 @@ Namespace Tests
             c.Open()
         End Sub
 
-        Private Shared Sub Voucher(ByVal number As Integer, ByVal type As String, ByVal account As Integer, ByVal debit As Decimal, ByVal credit As Decimal, ByVal posted As Boolean)
+        Friend Shared Sub Voucher(ByVal number As Integer, ByVal type As String, ByVal account As Integer, ByVal debit As Decimal, ByVal credit As Decimal, ByVal posted As Boolean)
             garviTec.Class_center.AddRecordAcctrans(number, "R" & number, type, 0, "", #1/15/2024#, 1, account, "acc " & account, "", debit, credit, "d", "", "", False, "c", "", posted)
         End Sub
 

@@ -63,6 +63,91 @@ Namespace Tests
             Assert.Equal({-70D, 25D, 8D, 37D}, {63, 78, 84, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
         End Sub
 
+        <Fact>
+        Public Sub Chart_of_accounts_adds_and_renames_an_account_and_adds_a_group()
+            GarviTecDataSetTests.NewCompany()
+            Using f As New garviTec.Accounts()
+                f.Show()
+                f.newacc("Assets", "Accounts Receivable") ' the Customer button
+                f.TextBox_accountname.Text = "Customer Z"
+                f.Button_add.PerformClick()
+                Dim added As Integer = garviTec.Class_center.sql_lastdigit_datafile("accounts", "internal")
+                Assert.Equal({"Customer Z", "A", "1"}, {garviTec.Class_center.sql_internal2name(added), garviTec.Class_center.sql_internal2TypeField(added), garviTec.Class_levels.upidfinder(added, 2).ToString()})
+                f.TreeView_accounts.SelectedNode = f.TreeView_accounts.Nodes.Find(added.ToString(), True)(0)
+                f.TextBox_accountname.Text = "Customer Y"
+                Answering(Sub() f.Button_update.PerformClick())
+                Assert.Equal("Customer Y", garviTec.Class_center.sql_internal2name(added))
+                f.Button5.PerformClick() ' Edit Groups, on the type shown first (Assets)
+                f.Text_nG_Groupname.Text = "Deposits"
+                f.ButtonAdd.PerformClick()
+                Dim group As Integer = garviTec.Class_center.sql_lastdigit_datafile("accounts", "internal")
+                Assert.Equal({"Deposits", "A"}, {garviTec.Class_center.sql_internal2name(group), garviTec.Class_center.sql_internal2TypeField(group)})
+                Assert.NotNull(f.TreeView_accounts.Nodes.Find(group.ToString(), True).SingleOrDefault())
+            End Using
+        End Sub
+
+        ' Voucher 7: Cash on Hand 100 debit against Rent 100 credit; cash receipt 8 of 40 from Customer #1.
+        Private Shared Sub TwoVouchers()
+            GarviTecDataSetTests.NewCompany()
+            GarviTecDataSetTests.Voucher(7, "GJ", 60, 100D, 0D, True)
+            GarviTecDataSetTests.Voucher(7, "GJ", 84, 0D, 100D, True)
+            GarviTecDataSetTests.Voucher(8, "CI", 60, 40D, 0D, True)
+            GarviTecDataSetTests.Voucher(8, "CI", 63, 0D, 40D, True)
+        End Sub
+
+        <Fact>
+        Public Sub Journals_list_shows_the_vouchers_and_one_voucher_goes_to_the_report()
+            TwoVouchers()
+            Using l As New garviTec.GJ_lists()
+                l.Show()
+                Assert.Equal(New Decimal() {7D, 8D}, l.DataSet_acctrans.acctrans.Select(Function(r) r.NUMBER).ToArray())
+                Assert.Equal(2, l.Report_DataSet_oneGJ.acctrans.Count)
+            End Using
+            Using r As New garviTec.account_one_reports() ' as GJ_lists' Print button fills it
+                r.TextBox1.Text = "8" : r.Label_date.Text = #1/15/2024#.ToShortDateString() : r.Label_comments.Text = "..."
+                r.Show()
+                Assert.Equal({40D, 40D}, {r.Report_DataSet_oneGJ.acctrans.Sum(Function(x) x.debit), r.Report_DataSet_oneGJ.acctrans.Sum(Function(x) x.credita)})
+                Assert.Equal("8", r.ReportViewer1.LocalReport.GetParameters()("JNumber").Values(0))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Trial_balance_totals_are_equal()
+            TwoVouchers()
+            Using f As New garviTec.trial_balance()
+                f.Show()
+                Assert.Equal({"140", "-140"}, {f.TextBox_totalDebit.Text, f.TextBox_totalCredit.Text})
+                f.Button1.PerformClick() ' Refresh report clears the old rows first
+                Assert.Equal({"140", "-140"}, {f.TextBox_totalDebit.Text, f.TextBox_totalCredit.Text})
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Balances_sheet_stores_each_balance_and_lists_the_accounts_that_have_one()
+            TwoVouchers()
+            Using f As New garviTec.Trial_Balance_Report()
+                f.Show()
+                Dim t = Date.Now.AddSeconds(10)
+                While f.Timer1.Enabled AndAlso Date.Now < t
+                    Application.DoEvents()
+                End While
+                Assert.Equal({"60 140", "63 -40", "84 -100"}, f.DataSet_accounts_report.accounts.Select(Function(a) a.INTERNAL & " " & a.balance.ToString("0")).OrderBy(Function(x) x).ToArray())
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Account_statement_report_gives_the_account_balance()
+            TwoVouchers()
+            Using f As New garviTec.acc_statement_report()
+                f.Show()
+                f.Text_N_accountcode.Text = "60"
+                f.openaccount()
+                Assert.Equal("Cash on Hand", f.Text_N_accountname.Text)
+                Assert.Equal({100D, 140D}, f.DataSet_acctrans_report_001.acctrans.Select(Function(r) r.balance).ToArray())
+                Assert.Equal("140", f.ReportViewer1.LocalReport.GetParameters()("Balance").Values(0))
+            End Using
+        End Sub
+
     End Class
 
 End Namespace

@@ -24,6 +24,9 @@ Public Class Accounts
 
         Button_tree_Click(sender, e)
         ComboBox_types.SelectedIndex = 0
+        ' The group editor's type box shares BindingSource_types; .NET's follows the position set
+        ' above, Mono's stays unselected after the fill, so it is set to the same position.
+        ComboBox_AccountType.SelectedIndex = BindingSource_types.Position
         ComboBox_groups.SelectedText = 0
         TreeView_accounts.Focus()
     End Sub
@@ -463,7 +466,9 @@ Public Class Accounts
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
 
         Dim sqlst As String
-        sqlst = "insert into accounts(upid, level ,internal,Name,CODE,faname) values (" & ComboBox_AccountType.SelectedValue.ToString & ",1," & TextBox_internalCodeLast.Text.ToString & ",'" & Text_nG_Groupname.Text.Trim.Replace("'", "''") & "'," & Text_nG_GroupCode.Text.ToString & ",'بدون نام');"
+        ' The group takes its type's TYPE letter, as the groups of the initial chart have it; the
+        ' trial balance reads TYPE on every account row.
+        sqlst = "insert into accounts(upid, level ,internal,Name,CODE,faname,type) values (" & ComboBox_AccountType.SelectedValue.ToString & ",1," & TextBox_internalCodeLast.Text.ToString & ",'" & Text_nG_Groupname.Text.Trim.Replace("'", "''") & "'," & Text_nG_GroupCode.Text.ToString & ",'بدون نام','" & Class_center.sql_internal2TypeField(ComboBox_AccountType.SelectedValue) & "');"
 
         Class_center.sql_cmd_datafile(sqlst)
         AccountsTableAdapter.Fill(Me.Data_tablesDataSet_accounts.accounts)

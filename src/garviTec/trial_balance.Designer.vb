@@ -66,7 +66,10 @@ Partial Class trial_balance
         'TrialbalanceBindingSource
         '
         Me.TrialbalanceBindingSource.DataMember = "trialbalance"
-        Me.TrialbalanceBindingSource.DataSource = Me.TrialBalanceDataSetBindingSource
+        ' Bound to the DataSet itself: Mono does not resolve DataMember through a second
+        ' BindingSource (it lists that BindingSource, which allows no removal); .NET reaches the
+        ' same trialbalance table either way.
+        Me.TrialbalanceBindingSource.DataSource = Me.TrialBalanceDataSet
         '
         'TrialBalanceDataSetBindingSource
         '
