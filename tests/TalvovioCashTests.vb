@@ -109,6 +109,62 @@ Namespace Tests
             End Using
         End Sub
 
+        <Fact>
+        Public Sub Chart_of_accounts_adds_renames_and_deletes_only_an_unused_account()
+            TalvovioFormsTests.NewBook()
+            Class_vouchers.insertvouchersdetails(1, 1, 10000, "Petty Cash", "", 5D, 0D, 1, 1, 1D, "USD", 1, #3/10/2024#, 70000, "", 61, 5D, 0D)
+            Using f As New Form_accounts()
+                f.Show()
+                Dim tree = f.TreeView_accounts
+                tree.SelectedNode = tree.Nodes.Find("6", True)(0)
+                Dim id As String = f.tx_AccountCode.Text
+                f.tx_AccountName.Text = "Rent"
+                f.Bt_NewAccountSave.PerformClick()
+                Assert.Equal("Rent", Class_center.IDtoaccName(id))
+                Assert.Equal(6, Class_center.IDtoparent(id))
+
+                tree.SelectedNode = tree.Nodes.Find(id, True)(0)
+                f.tx_e_AccountName.Text = "Office rent"
+                Answering(Sub() f.Bt_Save.PerformClick())
+                Assert.Equal("Office rent", Class_center.IDtoaccName(id))
+                Assert.Equal("Office rent", tree.SelectedNode.Text)
+
+                tree.SelectedNode = tree.Nodes.Find("10000", True)(0)
+                Answering(Sub() f.Bt_Delete_account.PerformClick())
+                Assert.Equal("Petty Cash", Class_center.IDtoaccName(10000))
+
+                tree.SelectedNode = tree.Nodes.Find(id, True)(0)
+                Answering(Sub() f.Bt_Delete_account.PerformClick())
+                Assert.Equal("", Class_center.IDtoaccName(id))
+                Assert.Empty(tree.Nodes.Find(id, True))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Gold_test_is_saved_listed_and_its_packet_found_by_number()
+            TalvovioFormsTests.NewBook()
+            Using f As New Form_Test()
+                f.Show()
+                Assert.Equal("1", f.Tx_pakatno.Text)
+                f.Tx_Customer.Text = "Bob Buyer"
+                f.tx_customer_id.Text = "11000"
+                f.Tx_MainWeight.Text = "12.5"
+                f.Tx_SampleWeight.Text = "0.25"
+                Answering(Sub() f.Bt_post.PerformClick())
+                Assert.Equal("2", f.Tx_pakatno.Text)
+                Dim t = f.DataSet_Gold.Gold_tests.Single()
+                Assert.Equal(11000, t.clientID)
+                Assert.Equal(1, t.MetalType)
+
+                ' The list tab's print button loads the packet into Form_print_pakat, which print.vb reads.
+                f.TabControl1.SelectedTab = f.TabPage2
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(f.print_column.Index, 0)})
+                Dim packet As DataRow = print.LoadSalesData(t.testno).Rows.Cast(Of DataRow)().Single()
+                Assert.Equal(12.5D, CDec(packet("MainWeight")))
+                Assert.Equal(0.25D, CDec(packet("SampleWeight")))
+            End Using
+        End Sub
+
     End Class
 
 End Namespace

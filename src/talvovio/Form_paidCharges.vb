@@ -3,11 +3,14 @@ Public Class Form_paidCharges
     ''' <summary>
     ''' Mono's BindingSource drops a DataMember set before a DataSource that is another BindingSource
     ''' (the designer's order), leaving the grid on that BindingSource's read-only list: set it again
-    ''' before the grid binds.
+    ''' before the grid binds. With a new row, Mono's grid opens a pending row in the list's
+    ''' BindingSource and then shows none of the vouchers filled after it: the read-only list gets no
+    ''' new row.
     ''' </summary>
     Public Sub New()
         InitializeComponent()
         VoucherdtlsBindingSource1.DataMember = "voucher_dtls"
+        DataGridView_list.AllowUserToAddRows = False
     End Sub
 
     ''' <summary>
