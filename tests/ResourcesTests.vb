@@ -11,7 +11,9 @@ Namespace Tests
         Public Sub Main_forms_and_My_Resources_load_their_images()
             Dim main As New talvovio.MDIParent1()
             Assert.IsType(Of Bitmap)(main.Button6.Image)
-            Dim forms As Form() = {New talvovio.Form_Start(), main, New garviTec.startup()}
+            Dim garviMain As New garviTec.MDIParent1()
+            Assert.IsType(Of Bitmap)(garviMain.Button1.Image)
+            Dim forms As Form() = {New talvovio.Form_Start(), main, New garviTec.startup(), garviMain}
             For Each f As Form In forms
                 f.Dispose()
             Next
