@@ -1766,11 +1766,11 @@ Public Class Report_DataSet_oneGJ
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property RPDETAILS() As String
             Get
-                Try 
+                If Me.IsRPDETAILSNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableacctrans.RPDETAILSColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RPDETAILS' in table 'acctrans' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableacctrans.RPDETAILSColumn) = value
