@@ -9,6 +9,7 @@ Namespace Tests
 
         ' A fresh copy of a company file: every table, the default chart of accounts and a company row.
         Friend Shared Function NewCompany() As String
+            TestSupport.CloseForms()
             If template Is Nothing Then
                 Dim t As String = IO.Path.Combine(IO.Path.GetTempPath(), "garvids-" & Guid.NewGuid().ToString("N") & ".iti_data")
                 IO.File.WriteAllBytes(t, New Byte() {}) ' what SqlCeEngine.CreateDatabase leaves: an empty database file

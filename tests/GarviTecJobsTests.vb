@@ -5,20 +5,6 @@ Namespace Tests
     ' garviTec jobs G5-G13 through the forms' own handlers, on a company made as GarviTecDataSetTests makes it.
     Public Class GarviTecJobsTests
 
-        ' Runs act while a timer answers each message box it opens with Yes (under Mono a message box is a form).
-        Private Shared Sub Answering(ByVal act As Action)
-            Using t As New Timer With {.Interval = 50}
-                AddHandler t.Tick, Sub()
-                                       For Each o As Form In New ArrayList(Application.OpenForms)
-                                           If o.GetType().Name = "MessageBoxForm" Then o.DialogResult = DialogResult.Yes
-                                       Next
-                                   End Sub
-                t.Start()
-                act()
-                t.Stop()
-            End Using
-        End Sub
-
         <Fact>
         Public Sub Journal_voucher_is_posted_balanced()
             GarviTecDataSetTests.NewCompany()

@@ -6,20 +6,6 @@ Namespace Tests
     ' talvovio T17-T19, T22, T26 through the forms' own handlers, on a book made as TalvovioFormsTests makes it.
     Public Class TalvovioCashTests
 
-        ' Runs act while a timer answers each message box it opens with Yes (under Mono a message box is a form).
-        Private Shared Sub Answering(ByVal act As Action)
-            Using t As New Timer With {.Interval = 50}
-                AddHandler t.Tick, Sub()
-                                       For Each o As Form In New ArrayList(Application.OpenForms)
-                                           If o.GetType().Name = "MessageBoxForm" Then o.DialogResult = DialogResult.Yes
-                                       Next
-                                   End Sub
-                t.Start()
-                act()
-                t.Stop()
-            End Using
-        End Sub
-
         ' One voucher line as a user enters it: New Row, the account number typed into its cell, then the
         ' other cells.
         Private Shared Sub AddLine(ByVal addRow As Button, ByVal g As DataGridView, ByVal accountColumn As Integer, ByVal account As Integer, ByVal text As String, ByVal amount As Decimal)

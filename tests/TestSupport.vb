@@ -4,11 +4,37 @@ Namespace Tests
 
         ' A fresh folder for the SqlClient stand-in's master registry and catalogs (SQLSTUB_ROOT).
         Public Function NewSqlRoot() As String
+            CloseForms()
             Dim root As String = IO.Path.Combine(IO.Path.GetTempPath(), "sqlstub-" & Guid.NewGuid().ToString("N"))
             IO.Directory.CreateDirectory(root)
             Environment.SetEnvironmentVariable("SQLSTUB_ROOT", root)
             Return root
         End Function
+
+        ' A test starts without the forms an earlier test left open (their queued events, such as the
+        ' programs' SendKeys, are delivered to them first, not to the next test's message boxes).
+        Public Sub CloseForms()
+            Application.DoEvents()
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                f.Dispose()
+            Next
+        End Sub
+
+        ' Runs act while a timer answers each message box it opens as a user would: a click on Yes (or OK).
+        Public Sub Answering(ByVal act As Action)
+            Using t As New Timer With {.Interval = 50}
+                AddHandler t.Tick, Sub()
+                                       For Each o As Form In New ArrayList(Application.OpenForms)
+                                           If o.GetType().Name <> "MessageBoxForm" OrElse Not o.Visible Then Continue For
+                                           Dim b As Button = o.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text = "Yes" OrElse x.Text = "OK")
+                                           If b IsNot Nothing Then b.PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                act()
+                t.Stop()
+            End Using
+        End Sub
 
     End Module
 
