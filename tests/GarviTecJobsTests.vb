@@ -2,29 +2,91 @@ Imports Xunit
 
 Namespace Tests
 
-    ' garviTec jobs G5-G13 through the forms' own handlers, on a company made as GarviTecDataSetTests makes it.
+    ' garviTec jobs G2 and G5-G13 through the forms' own handlers, on a company made as GarviTecDataSetTests makes it.
     Public Class GarviTecJobsTests
 
+        ' The main window Create_company shows last, kept from loading: its Load asks the web for the latest version.
+        Private Class MainWindow
+            Inherits garviTec.MDIParent1
+            Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
+            End Sub
+        End Class
+
+        ' File > New Company: Create_company shown modal, as the program shows its default instance each time.
+        Private Shared Sub NewCompanyDialog(ByVal f As garviTec.Create_company, ByVal name As String, ByVal comments As String)
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   ' typed into the boxes as they are shown; leaving the name box names the data file
+                                   f.Txt_company.Focus() : f.Txt_company.Text = name : f.Tx_comments.Focus() : f.Tx_comments.Text &= comments
+                                   Answering(Sub() f.Btn_create.PerformClick())
+                                   If f.Visible Then f.Close() ' Create left hidden creates nothing
+                               End Sub
+            t.Start()
+            f.ShowDialog()
+        End Sub
+
         <Fact>
-        Public Sub Journal_voucher_is_posted_balanced()
+        Public Sub New_company_twice_in_a_session_each_with_its_own_fields()
+            Dim baseiti As String = IO.Path.Combine(Application.StartupPath, "base.iti")
+            Dim made As Boolean = Not IO.File.Exists(baseiti)
+            Dim cwd As String = Environment.CurrentDirectory
+            Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName ' where the data files go
+            Dim forms As Object = GetType(garviTec.startup).Assembly.GetType("My.MyProject").GetProperty("Forms", System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.NonPublic).GetValue(Nothing)
+            Try
+                If made Then Call New garviTec.startup().createfile()
+                forms.m_MDIParent1 = New MainWindow()
+                Using f As New garviTec.Create_company()
+                    NewCompanyDialog(f, "Alpha", "first comment")
+                    NewCompanyDialog(f, "Beta", "")
+                End Using
+                Assert.Equal("Beta", garviTec.Class_center.company_title_2()) ' the active company
+                Dim w As New garviTec.Welcome
+                w.listcompanies()
+                Assert.Equal({"Alpha first comment False", "Beta  True"}, w.BaseDataSet1.companies.Where(Function(r) r.title = "Alpha" OrElse r.title = "Beta").Select(Function(r) r.title & " " & r.description & " " & r.ACTIVE).ToArray())
+            Finally
+                forms.m_MDIParent1 = Nothing
+                Environment.CurrentDirectory = cwd
+                If made Then
+                    For Each p In IO.Directory.GetFiles(Application.StartupPath, "base.iti*")
+                        IO.File.Delete(p)
+                    Next
+                End If
+            End Try
+        End Sub
+
+        <Fact>
+        Public Sub Journal_voucher_is_posted_balanced_and_one_saved_temporarily_comes_back()
             GarviTecDataSetTests.NewCompany()
             Using f As New garviTec.GJEntry()
                 f.Show()
-                f.newrowadd()
-                f.DataGridView1(1, 0).Value = 60 : f.DataGridView1(4, 0).Value = 250
-                f.newrowadd()
-                f.DataGridView1(1, 1).Value = 84 : f.DataGridView1(5, 1).Value = 250
-                f.newrowadd()
+                Dim lines = Sub()
+                                f.newrowadd()
+                                f.DataGridView1(1, 0).Value = 60 : f.DataGridView1(4, 0).Value = 250
+                                f.newrowadd()
+                                f.DataGridView1(1, 1).Value = 84 : f.DataGridView1(5, 1).Value = 250
+                                f.newrowadd()
+                            End Sub
+                lines()
                 Assert.Equal(3, f.DataGridView1.Rows.Count) ' one grid row per voucher row (Mono adds one per commit)
                 f.calculatebalances()
                 Assert.Equal({"250", "250", "0", "0"}, {f.TextBox_total_debit.Text, f.TextBox_total_credit.Text, f.TextBox_balance_debit.Text, f.TextBox_balance_credit.Text})
                 Answering(Sub() f.Button_save.PerformClick())
                 Assert.Equal(0, f.DataGridView1.Rows.Count)
                 Assert.Equal("2", f.TextBox_internalno.Text)
+                ' The new-voucher step after posting deletes unposted rows, so these balances are posted rows.
+                Assert.Equal(250D, garviTec.Class_center.account_balance(60))
+                Assert.Equal(-250D, garviTec.Class_center.account_balance(84))
+                lines() ' voucher 2, saved temporarily: the form clears and numbers the next one
+                Answering(Sub() f.Button_SaveUnposted.PerformClick())
+                Assert.Equal(0, f.DataGridView1.Rows.Count)
+                Assert.Equal("3", f.TextBox_internalno.Text)
             End Using
-            ' The new-voucher step after posting deletes unposted rows, so these balances are posted rows.
-            Assert.Equal(250D, garviTec.Class_center.account_balance(60))
-            Assert.Equal(-250D, garviTec.Class_center.account_balance(84))
+            Using f As New garviTec.GJEntry() ' General Journal > New again: voucher 2 is back
+                f.Show()
+                Assert.Equal({"2 60", "2 84"}, f.DataSet_acctrans.acctrans.Select(Function(r) r.NUMBER & " " & r.INTERNAL).ToArray())
+                Assert.Equal("3", f.TextBox_internalno.Text)
+            End Using
         End Sub
 
         ' One line on a cash voucher form (cash_in, cash_out, expenseForm), then a blank last row, which posting drops.
@@ -50,7 +112,7 @@ Namespace Tests
         End Sub
 
         <Fact>
-        Public Sub Chart_of_accounts_adds_and_renames_an_account_and_adds_a_group()
+        Public Sub Chart_of_accounts_adds_and_renames_an_account_and_adds_a_group_under_its_proposed_code()
             GarviTecDataSetTests.NewCompany()
             Using f As New garviTec.Accounts()
                 f.Show()
@@ -64,10 +126,11 @@ Namespace Tests
                 Answering(Sub() f.Button_update.PerformClick())
                 Assert.Equal("Customer Y", garviTec.Class_center.sql_internal2name(added))
                 f.Button5.PerformClick() ' Edit Groups, on the type shown first (Assets)
+                Assert.Equal("1510", f.TextBox_GroupCode.Text) ' the proposed code: Assets' last group code 1500 + 10
                 f.Text_nG_Groupname.Text = "Deposits"
                 f.ButtonAdd.PerformClick()
                 Dim group As Integer = garviTec.Class_center.sql_lastdigit_datafile("accounts", "internal")
-                Assert.Equal({"Deposits", "A"}, {garviTec.Class_center.sql_internal2name(group), garviTec.Class_center.sql_internal2TypeField(group)})
+                Assert.Equal({"Deposits", "A", "1510"}, {garviTec.Class_center.sql_internal2name(group), garviTec.Class_center.sql_internal2TypeField(group), garviTec.Class_center.sql_internal2code(group)})
                 Assert.NotNull(f.TreeView_accounts.Nodes.Find(group.ToString(), True).SingleOrDefault())
             End Using
         End Sub
@@ -98,13 +161,14 @@ Namespace Tests
         End Sub
 
         <Fact>
-        Public Sub Trial_balance_totals_are_equal()
+        Public Sub Trial_balance_has_one_row_per_account_with_a_balance_and_equal_totals()
             TwoVouchers()
             Using f As New garviTec.trial_balance()
                 f.Show()
                 Assert.Equal({"140", "-140"}, {f.TextBox_totalDebit.Text, f.TextBox_totalCredit.Text})
                 f.Button1.PerformClick() ' Refresh report clears the old rows first
                 Assert.Equal({"140", "-140"}, {f.TextBox_totalDebit.Text, f.TextBox_totalCredit.Text})
+                Assert.Equal({"60", "63", "84"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) "" & r.Cells(2).Value).OrderBy(Function(x) x).ToArray())
             End Using
         End Sub
 

@@ -460,7 +460,8 @@ Public Class Accounts
 
     ''' <summary>
     ''' Inserts a level-1 group under the chosen type, using TextBox_internalCodeLast as INTERNAL.
-    ''' CODE takes Text_nG_GroupCode, which Button5 and the type combo set to the type's INTERNAL.
+    ''' CODE takes the group code proposed in TextBox_GroupCode (lastcodeforgroup), which Button5 and
+    ''' the type combo fill.
     ''' faname is always the same fixed text, and only the group name is quote-escaped.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
@@ -468,7 +469,7 @@ Public Class Accounts
         Dim sqlst As String
         ' The group takes its type's TYPE letter, as the groups of the initial chart have it; the
         ' trial balance reads TYPE on every account row.
-        sqlst = "insert into accounts(upid, level ,internal,Name,CODE,faname,type) values (" & ComboBox_AccountType.SelectedValue.ToString & ",1," & TextBox_internalCodeLast.Text.ToString & ",'" & Text_nG_Groupname.Text.Trim.Replace("'", "''") & "'," & Text_nG_GroupCode.Text.ToString & ",'بدون نام','" & Class_center.sql_internal2TypeField(ComboBox_AccountType.SelectedValue) & "');"
+        sqlst = "insert into accounts(upid, level ,internal,Name,CODE,faname,type) values (" & ComboBox_AccountType.SelectedValue.ToString & ",1," & TextBox_internalCodeLast.Text.ToString & ",'" & Text_nG_Groupname.Text.Trim.Replace("'", "''") & "'," & TextBox_GroupCode.Text.ToString & ",'بدون نام','" & Class_center.sql_internal2TypeField(ComboBox_AccountType.SelectedValue) & "');"
 
         Class_center.sql_cmd_datafile(sqlst)
         AccountsTableAdapter.Fill(Me.Data_tablesDataSet_accounts.accounts)

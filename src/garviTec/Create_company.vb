@@ -194,6 +194,11 @@ Public Class Create_company
     End Sub
 
     Private Sub Create_company_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' File > New Company shows this same form again in the session: it starts as new, not as the
+        ' last company left it (Create hidden, the wait panel over it, that company's fields).
+        Btn_create.Visible = True : GroupBox2.Visible = False : ProgressBar1.Value = 0
+        Txt_company.Text = "" : Tx_phone.Text = "" : Tx_fax.Text = "" : Tx_email.Text = "" : Tx_webpage.Text = "" : Tx_comments.Text = ""
+        PictureBox_logo.BackgroundImage = Nothing
         addfilename()
 
     End Sub

@@ -350,8 +350,9 @@ Public Class GJEntry
     End Sub
     Private Sub Button_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_new.Click
 
-        ' This removes every unposted row in the data file, not only the rows shown here.
-        sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
+        ' This removes every unposted row in the data file, not only the rows shown here; after
+        ' Save temporarly it only clears and renumbers the form, keeping the rows just saved.
+        If sender IsNot Button_SaveUnposted Then sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
         Me.DataSet_acctrans.acctrans.Clear()
 
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
@@ -372,7 +373,7 @@ Public Class GJEntry
                         "Temporarly saving", MessageBoxButtons.OK, _
                         MessageBoxIcon.Information)
 
-        Button_new_Click(e, e)
+        Button_new_Click(Button_SaveUnposted, e)
     End Sub
 
     ''' <summary>

@@ -200,5 +200,13 @@ Public Class trial_balance
         PrintDocument1.Print()
 
     End Sub
+
+    ' As in GJEntry: Mono's grid adds a row with no data row behind it (always the last) when the
+    ' DataView repeats ItemAdded for a committed new row; .NET's grid ignores the repeat.
+    Private Sub TrialbalanceBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TrialbalanceBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso DataGridView1.Rows.Count > TrialbalanceBindingSource.Count Then
+            DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 1)
+        End If
+    End Sub
 End Class
 End Namespace
