@@ -1,6 +1,8 @@
 ' Stand-in plumbing shared by stubs/SqlClient (System.Data.SqlClient) and stubs/SqlServerCe
 ' (System.Data.SqlServerCe): the ADO.NET connection, command, parameter, reader and transaction
-' behaviour of SQL Server / SQL Server Compact, carried out by SQLite through Mono.Data.Sqlite.
+' behaviour of SQL Server / SQL Server Compact, carried out by SQLite through Mono.Data.Sqlite. As the
+' servers' own files do, a database file holds every committed row (its write-ahead log is copied into
+' it at each commit) and keeps a date or datetime column's values as dates in time order (ISO text).
 Imports System.Data.Common
 Imports System.Globalization
 Imports System.Text.RegularExpressions
@@ -42,19 +44,27 @@ Namespace SqlStub
                 s = Regex.Replace(s, "[\x00-\x1F]", " ")
                 ' Column definitions: [type](n) -> type(n), (max) dropped, text columns compare case-insensitively.
                 s = ColumnDef.Replace(s, AddressOf ColumnDefinition)
-                ' A bit column stores any nonzero value as 1 (SQL Server's rule; the programs send -1 for True).
+                ' A bit column stores any nonzero value as 1 (SQL Server's rule; the programs send -1 for True);
+                ' a date or datetime column stores a date as ISO text (see DateText), which sorts and compares
+                ' in time order, whatever text the program wrote (ToShortDateString in the current culture).
                 Dim table As String = Regex.Match(s, "^\s*(?:create|alter)\s+table\s+\[?(\w+)\]?", RegexOptions.IgnoreCase).Groups(1).Value
                 For Each m As Match In ColumnDef.Matches(s)
                     Dim col As String = m.Groups("name").Value.Trim("["c, "]"c)
-                    If table <> "" AndAlso m.Groups("type").Value.ToLowerInvariant() = "bit" Then
+                    Dim bit As Boolean = m.Groups("type").Value.ToLowerInvariant() = "bit"
+                    Dim fix As String = If(bit, "1", "sqlstub_date(NEW.[" & col & "])")
+                    If table <> "" AndAlso (bit OrElse ClrType(m.Groups("type").Value) Is GetType(DateTime)) Then
                         For Each ev As String In {"INSERT", "UPDATE OF [" & col & "]"}
-                            s &= "; CREATE TRIGGER [bit_" & table & "_" & col & "_" & ev.Substring(0, 1) & "] AFTER " & ev & " ON [" & table & "] WHEN NEW.[" & col & "] NOT IN (0, 1) BEGIN UPDATE [" & table & "] SET [" & col & "] = 1 WHERE rowid = NEW.rowid; END"
+                            s &= "; CREATE TRIGGER [" & If(bit, "bit_", "date_") & table & "_" & col & "_" & ev.Substring(0, 1) & "] AFTER " & ev & " ON [" & table & "] WHEN NEW.[" & col & "] " & If(bit, "NOT IN (0, 1)", "IS NOT " & fix) & " BEGIN UPDATE [" & table & "] SET [" & col & "] = " & fix & " WHERE rowid = NEW.rowid; END"
                         Next
                     End If
                 Next
                 ' ... and a dropped column takes its triggers with it.
                 Dim dropped As Match = Regex.Match(s, "^\s*alter\s+table\s+\[?(\w+)\]?\s+drop\s+column\s+\[?(\w+)\]?", RegexOptions.IgnoreCase)
-                If dropped.Success Then s = "DROP TRIGGER IF EXISTS [bit_" & table & "_" & dropped.Groups(2).Value & "_I]; DROP TRIGGER IF EXISTS [bit_" & table & "_" & dropped.Groups(2).Value & "_U]; " & s
+                If dropped.Success Then
+                    For Each t As String In {"bit_", "date_"}
+                        s = "DROP TRIGGER IF EXISTS [" & t & table & "_" & dropped.Groups(2).Value & "_I]; DROP TRIGGER IF EXISTS [" & t & table & "_" & dropped.Groups(2).Value & "_U]; " & s
+                    Next
+                End If
             End If
             Return s
         End Function
@@ -102,6 +112,15 @@ Namespace SqlStub
                 End Select
             End If
             Return value.ToString()
+        End Function
+
+        Private ReadOnly IsoDate() As String = {"yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-ddTHH:mm:ss", "yyyy-MM-dd"}
+
+        ''' <summary>A date in text: ISO as stored here, else as the program writes it (current culture), else invariant.</summary>
+        Public Function TryParseDate(ByVal s As String, ByRef d As DateTime) As Boolean
+            Return DateTime.TryParseExact(s, IsoDate, CultureInfo.InvariantCulture, DateTimeStyles.None, d) OrElse
+                DateTime.TryParse(s, CultureInfo.CurrentCulture, DateTimeStyles.None, d) OrElse
+                DateTime.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, d)
         End Function
 
         ''' <summary>A parameter value converted to its declared SqlDbType, as SQL Server converts it.</summary>
@@ -221,6 +240,21 @@ Namespace SqlStub
 
     End Module
 
+    ''' <summary>
+    ''' sqlstub_date(x), which the date columns' triggers call: date text (as TryParseDate reads it)
+    ''' becomes the ISO text ToStorage writes for a DateTime; any other value stays as given.
+    ''' </summary>
+    <SqliteFunction(Name:="sqlstub_date", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Public Class DateText
+        Inherits SqliteFunction
+
+        Public Overrides Function Invoke(ByVal args() As Object) As Object
+            Dim d As DateTime
+            If TypeOf args(0) Is String AndAlso TryParseDate(CStr(args(0)), d) Then Return ToStorage(d)
+            Return args(0)
+        End Function
+    End Class
+
     ''' <summary>An open SQLite file behind a SqlConnection / SqlCeConnection.</summary>
     Public MustInherit Class StubConnection
         Inherits DbConnection
@@ -230,6 +264,10 @@ Namespace SqlStub
         Friend Native As SqliteConnection
         ' Readers still open on this connection: closing the connection closes them, as on the server.
         Friend Readers As New List(Of StubDataReader)
+
+        Shared Sub New()
+            SqliteFunction.RegisterFunction(GetType(DateText))
+        End Sub
 
         Public Overrides Property ConnectionString As String
             Get
@@ -279,6 +317,13 @@ Namespace SqlStub
             ' writes (as SQL Server's row locks do not), and no open switches the journal back.
             Native = New SqliteConnection(b.ToString() & ";Journal Mode=WAL")
             Native.Open()
+            ' Each commit also copies the log into the file itself (a passive checkpoint, which waits for
+            ' no reader): the file holds every committed row, as SQL Server's and SQL Server Compact's
+            ' files do once the program has ended, also while the program leaves connections open.
+            Using c As SqliteCommand = Native.CreateCommand()
+                c.CommandText = "PRAGMA wal_autocheckpoint=1"
+                c.ExecuteNonQuery()
+            End Using
             _state = ConnectionState.Open
             OnStateChange(New StateChangeEventArgs(ConnectionState.Closed, ConnectionState.Open))
         End Sub
@@ -799,10 +844,9 @@ Namespace SqlStub
                 Return v
             End If
             If t Is GetType(DateTime) Then
-                Dim s As String = _inner.GetString(ordinal)
                 Dim d As DateTime
-                If DateTime.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return d
-                Return DateTime.Parse(s, CultureInfo.CurrentCulture)
+                If TryParseDate(_inner.GetString(ordinal), d) Then Return d
+                Return DateTime.Parse(_inner.GetString(ordinal), CultureInfo.CurrentCulture)
             End If
             If t Is GetType(TimeSpan) Then Return TimeSpan.Parse(_inner.GetString(ordinal), CultureInfo.InvariantCulture)
             If t Is GetType(String) Then
