@@ -86,7 +86,11 @@ Namespace Tests
                 f.Show()
                 Assert.Equal({"2 60", "2 84"}, f.DataSet_acctrans.acctrans.Select(Function(r) r.NUMBER & " " & r.INTERNAL).ToArray())
                 Assert.Equal("3", f.TextBox_internalno.Text)
+                f.calculatebalances()
+                Answering(Sub() f.Button_save.PerformClick()) ' its stored rows are flagged posted, so New Voucher's delete keeps them
+                Assert.Equal(0, f.DataGridView1.Rows.Count)
             End Using
+            Assert.Equal({500D, -500D}, {garviTec.Class_center.account_balance(60), garviTec.Class_center.account_balance(84)})
         End Sub
 
         ' One line on a cash voucher form (cash_in, cash_out, expenseForm), then a blank last row, which posting drops.

@@ -91,6 +91,9 @@ Public Class GJEntry
                 DataGridView1(10, I).Value = 1
                 I += 1
             Loop
+            ' The row the cursor is on stays in edit after its flag is set, and Update passes over a
+            ' row in edit; a stored row's edit is ended here (a new blank last row stays out).
+            If Not CType(AcctransBindingSource.Current, DataRowView).IsNew Then AcctransBindingSource.EndEdit()
 
             Me.AcctransTableAdapter.Update(Me.DataSet_acctrans.acctrans)
 
