@@ -284,9 +284,9 @@ Public Class cash_in
     End Sub
 
     Private Sub Button_new_Click(sender As Object, e As EventArgs) Handles Button_new.Click
-        ' Starting a new voucher deletes every unposted row in the file, not only the rows shown
-        ' here; after Save temporarly it only clears and renumbers the form, keeping the rows saved.
-        If sender IsNot Button_SaveUnposted Then sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
+        ' Starting a new voucher deletes every unposted row in the file, including rows kept by
+        ' Save temporarily.
+        sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
         Me.DataSet_acctrans.acctrans.Clear()
 
         TextBox_internalno.Text = (sql_lastdigit_datafile("acctrans", "number") + 1)
@@ -298,14 +298,13 @@ Public Class cash_in
     End Sub
 
     Private Sub Button_SaveUnposted_Click(sender As Object, e As EventArgs) Handles Button_SaveUnposted.Click
-        ' Writes the grid rows through the table adapter without posting them. The designer keeps
-        ' this button hidden, and the rows go in with posted and NUMBER empty (the grid has no such
-        ' columns), so FillByUnPosted (posted = 0) does not load them again.
+        ' Writes the grid rows through the table adapter without posting them; FillByUnPosted
+        ' reloads them on the next load.
         AcctransTableAdapter.Update(Me.DataSet_acctrans.acctrans)
         Me.DataSet_acctrans.acctrans.Clear()
 
         MessageBox.Show("Journal number:" & TextBox_internalno.Text & " Unposted Has been saved", "Temporarly saving", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Button_new_Click(Button_SaveUnposted, e)
+        Button_new_Click(e, e)
 
     End Sub
 

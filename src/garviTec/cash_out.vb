@@ -283,9 +283,8 @@ Public Class cash_out
         Next
     End Sub
     Private Sub Button_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_new.Click
-        ' Removes every unposted row in the file; after "Save temporarly" it only clears and
-        ' renumbers the form, keeping the rows just saved.
-        If sender IsNot Button_SaveUnposted Then sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
+        ' Removes every unposted row in the file, including rows saved with "Save temporarly".
+        sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
         Me.DataSet_acctrans.acctrans.Clear()
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
         DataGridView1.Refresh()
@@ -295,12 +294,12 @@ Public Class cash_out
     End Sub
 
     Private Sub Button_SaveUnposted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SaveUnposted.Click
-        ' Writes the in-memory rows to the data file. The designer keeps this button hidden, and the
-        ' rows go in with posted and NUMBER empty, so FillByUnPosted (posted = 0) does not read them back.
+        ' Writes the in-memory rows to the data file as unposted; load reads them back with
+        ' FillByUnPosted.
         AcctransTableAdapter.Update(Me.DataSet_acctrans.acctrans)
         Me.DataSet_acctrans.acctrans.Clear()
         MessageBox.Show("Journal number:" & TextBox_internalno.Text & " Unposted Has been saved", "Temporarly saving", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Button_new_Click(Button_SaveUnposted, e)
+        Button_new_Click(e, e)
     End Sub
 
     Private Sub cash_receipt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

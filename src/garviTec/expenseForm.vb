@@ -311,9 +311,8 @@ Public Class expenseForm
     End Sub
  
     Private Sub Button_new_Click(sender As System.Object, e As System.EventArgs) Handles Button_new.Click
-        ' Discards every unposted acctrans row in the data file, not only this voucher's rows;
-        ' after Save temporarly it only clears and renumbers the form, keeping the rows just saved.
-        If sender IsNot Button_SaveUnposted Then sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
+        ' Discards every unposted acctrans row in the data file, not only this voucher's rows.
+        sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
         Me.DataSet_acctrans.acctrans.Clear()
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
 
@@ -328,7 +327,7 @@ Public Class expenseForm
         AcctransTableAdapter.Update(Me.DataSet_acctrans.acctrans)
         Me.DataSet_acctrans.acctrans.Clear()
         MessageBox.Show("Journal number:" & TextBox_internalno.Text & " Unposted Has been saved", "Temporarly saving", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Button_new_Click(Button_SaveUnposted, e)
+        Button_new_Click(e, e)
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
