@@ -535,6 +535,18 @@ Public Class Form_goods
         End If
     End Sub
 
+    ''' <summary>
+    ''' Items without a picture (services, goods saved without one) store NULL. Mono's image cell hands
+    ''' it to the ImageConverter, which cannot convert DBNull and stops the grid painting (.NET shows no
+    ''' image): it is shown as none.
+    ''' </summary>
+    Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
+        If IsDBNull(e.Value) AndAlso e.ColumnIndex = Image_Column.Index Then
+            e.Value = Nothing
+            e.FormattingApplied = True
+        End If
+    End Sub
+
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Call Bt_New_Click(e, e)
     End Sub
