@@ -481,7 +481,7 @@ Public Class Form_purchase
         Invoice_headerTableAdapter.ClearBeforeFill = True
         ' The designer's connection names the first book: list the active book's purchases.
         Invoice_headerTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
-        Invoice_headerTableAdapter.Fill(DataSet_invoice.Invoice_header)
+        Invoice_headerTableAdapter.FillOnlyPurchase(DataSet_invoice.Invoice_header)
 
         DataGridView2.Refresh()
 
