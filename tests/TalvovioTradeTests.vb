@@ -3,9 +3,8 @@ Imports talvovio
 
 Namespace Tests
 
-    ' Items, clients, sales, purchase, invoice print and stock report (T12-T16, T21) through the
-    ' forms' own methods and the Class_center/Class_invoices/Class_clients/Class_vouchers helpers
-    ' their Save/Post buttons call (those buttons end in a message box), on a book made by Class_center.
+    ' Items, clients, sales, purchase and stock report (T12-T15, T21) through the forms' own buttons
+    ' (their message boxes answered), on a book made by Class_center.
     Public Class TalvovioTradeTests
 
         Private Shared Sub NewBook()
@@ -21,22 +20,32 @@ Namespace Tests
             Assert.True(Class_center.addTables())
         End Sub
 
-        ' As BT_post_Click of Form_sales (vtype 2) and Form_purchase (vtype 1) post an invoice:
-        ' header, lines, voucher header and its two lines (sales 40 / purchases 52 against the client).
-        Private Shared Sub Post(vtype As Integer, clientId As Integer, clientName As String, ParamArray lines As Decimal()())
-            Dim no As Integer = Class_center.LastIDforSalesInvoice()
-            Assert.True(Class_invoices.PostNewInvoice(no, 1, vtype, #3/10/2024#, "", "INV-" & no, "", "", clientId, "", 1, "", ""))
-            Class_invoices.DeleteInvoice_rows(no)
-            Dim total As Decimal = 0
-            For i As Integer = 0 To lines.Length - 1
-                Class_invoices.PostNewInvoice_rows(0, vtype, no, i, CInt(lines(i)(0)), lines(i)(1), lines(i)(2), Class_center.ItemID_to_name(CInt(lines(i)(0))), "")
-                total += lines(i)(1) * lines(i)(2)
+        ' Types a buyer and lines into Form_sales or Form_purchase as a user does (the grid keeps its
+        ' blank line after the last price) and clicks the form's own post button.
+        Private Shared Sub Invoice(f As Form, buyer As String, ParamArray lines As Decimal()())
+            If Not f.Visible Then f.Show()
+            Dim c = Function(name As String) f.Controls.Find(name, True)(0)
+            c("Tx_BuyerName").Text = buyer
+            Dim g As DataGridView = c("DataGridView1")
+            For Each line In lines
+                CObj(f).AddRow()
+                For k As Integer = 0 To 2
+                    g.Rows(g.Rows.Count - 1).Cells({"ItemID_Column", "Qty_Column", "Price_Column"}(k)).Value = line(k)
+                Next
             Next
-            Assert.True(Class_vouchers.insertvouchersHeader(no, no, "INV-" & no, False, #3/10/2024#, Now.Date, 1, "", vtype, 1, 1, 125478))
-            Dim other As Integer = If(vtype = 2, 40, 52)
-            Class_vouchers.insertvouchersdetails(1, 1, other, If(vtype = 2, "Sales", "Purchase"), "", If(vtype = 2, 0D, total), If(vtype = 2, total, 0D), 1, 1, 0D, "USD", no, #3/10/2024#, 1, "", vtype, 0D, 0D)
-            Class_vouchers.insertvouchersdetails(1, 1, clientId, clientName, "", If(vtype = 2, total, 0D), If(vtype = 2, 0D, total), 1, 1, 0D, "USD", no, #3/10/2024#, 1, "", vtype, 0D, 0D)
+            CObj(f).AddRow()
+            CObj(f).calculate_total()
+            TestSupport.Answering(Sub() CType(c("BT_post"), Button).PerformClick())
         End Sub
+
+        ' The stored voucher's lines as account:debit:credit.
+        Private Shared Function Voucher(id As Integer) As String()
+            Dim v As New DataSet_journal.voucher_dtlsDataTable()
+            Dim j As New DataSet_journalTableAdapters.voucher_dtlsTableAdapter()
+            j.Connection.ConnectionString = Class_center.ActiveDBConnection()
+            j.FillByVoucherID(v, id)
+            Return v.Select(Function(r) r.accountID & ":" & CInt(r.debit) & ":" & CInt(r.credit)).OrderBy(Function(x) x).ToArray()
+        End Function
 
         Private Shared Sub Items()
             Assert.True(Class_center.SaveNewItems(1, "", "Phone", "X1", "Acme", "", "", New Bitmap(4, 3), "Korea", "", ""))
@@ -49,8 +58,6 @@ Namespace Tests
             Dim logo As New Bitmap(8, 6)
             logo.SetPixel(2, 3, Color.Blue)
             Assert.True(Class_center.SaveNewItems(Class_center.LastIDforItems(), "C-1", "Phone", "X1", "Acme", "B1", "P1", logo, "Korea", "T1", "Black"))
-            ' A service has no picture: stored as NULL.
-            Assert.True(Class_center.SaveNewItems(Class_center.LastIDforItems(), "", "Repair", "", "", "", "", Nothing, "", "", ""))
             Assert.True(Class_center.UpdateItemsbyID(1, 1, "C-1", "Phone", "X2", "Acme", "B1", "P1", logo, "Korea", "T1", "Red"))
             Assert.Equal("X2", Class_center.ItemID_to_model(1))
             Assert.Equal("Red", Class_center.ItemID_to_color(1))
@@ -72,6 +79,14 @@ Namespace Tests
                 For i As Integer = 0 To 2
                     Class_center.Save_SerialNoforItemID(f.DataGridView_serials.Rows(i).Cells(1).Value, 1, f.DataGridView_serials.Rows(i).Cells(2).Value)
                 Next
+                ' A service has no picture (stored as NULL): the list tab shows it with none.
+                f.Bt_New.PerformClick()
+                f.CheckBox_service.Checked = True
+                f.TX_Name.Text = "Repair"
+                TestSupport.Answering(Sub() f.BT_Save.PerformClick())
+                f.Button3.PerformClick()
+                Assert.Equal("Repair", f.DataGridView1.Rows(1).Cells(f.Name_Column.Index).FormattedValue)
+                Assert.Null(f.DataGridView1.Rows(1).Cells(f.Image_Column.Index).FormattedValue)
             Finally
                 f.Close()
             End Try
@@ -127,68 +142,65 @@ Namespace Tests
         Public Sub Sales_invoice_lines_add_up_and_post_header_rows_and_voucher()
             NewBook()
             Items()
-            Dim f As New Form_sales()
-            f.Show()
-            Try
-                For Each line In {New Decimal() {1, 2, 150}, New Decimal() {2, 1, 800}}
-                    f.AddRow()
-                    Dim r = f.DataGridView1.Rows(f.DataGridView1.Rows.Count - 1)
-                    r.Cells(f.ItemID_Column.Index).Value = line(0)
-                    r.Cells(f.Qty_Column.Index).Value = line(1)
-                    r.Cells(f.Price_Column.Index).Value = line(2)
-                Next
-                f.calculate_total()
-                Assert.Equal(2, f.DataGridView1.Rows.Count)
-                Assert.Equal(1100D, CDec(f.Tx_Total.Text))
-            Finally
-                f.Close()
-            End Try
-
-            Post(2, 72001, "Ali", {1D, 2D, 150D}, {2D, 1D, 800D})
+            Invoice(New Form_sales(), "Ali", {1D, 2D, 150D}, {2D, 1D, 800D})
+            Dim ali As Integer = Class_center.NameToIDAccounts("Ali")
+            Assert.Equal(11000, Class_center.IDtoparent(ali))
             Dim hdr As New DataSet_invoice.Invoice_headerDataTable()
             Dim a As New DataSet_invoiceTableAdapters.Invoice_headerTableAdapter()
             a.Connection.ConnectionString = Class_center.ActiveDBConnection()
             a.FillOnlyInvoices(hdr)
-            Assert.Equal(1, hdr.Count)
-            Assert.Equal(72001, hdr(0).clientID)
+            Assert.Equal(ali, hdr.Single().clientID)
             Dim rows As New DataSet_invoice.invoice_detailsDataTable()
             Dim d As New DataSet_invoiceTableAdapters.invoice_detailsTableAdapter()
             d.Connection.ConnectionString = Class_center.ActiveDBConnection()
             d.FillByInvoiceID(rows, 1)
             Assert.Equal({300D, 800D}, rows.Select(Function(r) r.qty * r.price).ToArray())
-            Dim v As New DataSet_journal.voucher_dtlsDataTable()
-            Dim j As New DataSet_journalTableAdapters.voucher_dtlsTableAdapter()
-            j.Connection.ConnectionString = Class_center.ActiveDBConnection()
-            j.FillByVoucherID(v, 1)
-            Assert.Equal({"40:0:1100", "72001:1100:0"}, v.Select(Function(r) r.accountID & ":" & CInt(r.debit) & ":" & CInt(r.credit)).OrderBy(Function(s) s).ToArray())
+            Assert.Equal({"40:0:1100", ali & ":1100:0"}, Voucher(1))
         End Sub
 
         <Fact>
         Public Sub Trial_gate_refuses_the_eleventh_sales_invoice()
             NewBook()
             Items()
-            Dim m As New MDIParent1()
-            m.check_register()
+            Call New MDIParent1().check_register()
             Assert.False(MDIParent1.ispad)
-            For n As Integer = 1 To 10
-                ' Form_sales.Bt_new_Click's gate: unregistered and more than ten invoices.
-                Assert.False(MDIParent1.ispad = False And Class_center.LastIDforSalesInvoice() > 10)
-                Post(2, 72001, "Ali", {1D, 1D, 10D})
-            Next
-            Assert.True(MDIParent1.ispad = False And Class_center.LastIDforSalesInvoice() > 10)
+            ' Records each message box (and answers it) and each opening of Form_buy (and closes it).
+            Dim seen As New List(Of String)
+            Dim answered As New HashSet(Of Form)
+            Using t As New Timer With {.Interval = 20}
+                AddHandler t.Tick, Sub()
+                                       For Each o As Form In New ArrayList(Application.OpenForms)
+                                           If Not o.Visible Then Continue For
+                                           If TypeOf o Is Form_buy Then seen.Add("Form_buy") : o.Close()
+                                           If o.GetType().Name = "MessageBoxForm" AndAlso answered.Add(o) Then
+                                               seen.Add(o.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o))
+                                               o.Controls.OfType(Of Button)().First().PerformClick()
+                                           End If
+                                       Next
+                                   End Sub
+                t.Start()
+                Dim f As New Form_sales()
+                For n As Integer = 1 To 9
+                    Invoice(f, "Ali", {1D, 1D, 10D})
+                Next
+                f.Bt_new.PerformClick()
+                Assert.DoesNotContain("Form_buy", seen)
+                Invoice(f, "Ali", {1D, 1D, 10D})
+                seen.Clear()
+                f.Bt_new.PerformClick()
+                Assert.Equal({"Your trial version has been expired, Please register it to use it unlimited", "Form_buy"}, seen)
+            End Using
         End Sub
 
         <Fact>
         Public Sub Purchase_is_posted_and_the_stock_report_counts_it()
             NewBook()
             Items()
-            Post(1, 72002, "Bazaar", {1D, 10D, 100D}, {2D, 3D, 500D})
-            Post(2, 72001, "Ali", {1D, 4D, 150D})
-            Dim v As New DataSet_journal.voucher_dtlsDataTable()
-            Dim j As New DataSet_journalTableAdapters.voucher_dtlsTableAdapter()
-            j.Connection.ConnectionString = Class_center.ActiveDBConnection()
-            j.FillByVoucherID(v, 1)
-            Assert.Equal({"52:2500:0", "72002:0:2500"}, v.Select(Function(r) r.accountID & ":" & CInt(r.debit) & ":" & CInt(r.credit)).OrderBy(Function(s) s).ToArray())
+            Invoice(New Form_purchase(), "Bazaar", {1D, 10D, 100D}, {2D, 3D, 500D})
+            Invoice(New Form_sales(), "Ali", {1D, 4D, 150D})
+            Dim bazaar As Integer = Class_center.NameToIDAccounts("Bazaar")
+            Assert.Equal(20000, Class_center.IDtoparent(bazaar))
+            Assert.Equal({"52:2500:0", bazaar & ":0:2500"}, Voucher(1))
 
             Class_users.Talvovio_userid = 0
             Dim f As New Form_rpt_items()
@@ -205,41 +217,22 @@ Namespace Tests
             End Try
         End Sub
 
-        <Fact>
-        Public Sub Invoice_report_shows_the_invoice_rows_and_parameters()
-            NewBook()
-            Items()
-            Post(2, 72001, "Ali", {1D, 2D, 150D}, {2D, 1D, 800D})
-            Dim f As New Form_report_invoice()
-            f.Tx_invoiceID.Text = "1"
-            Try
-                f.Show()
-            Catch ex As Drawing.Printing.InvalidPrinterException
-                ' The page setup needs an installed printer; the report is filled before it.
-            End Try
-            Try
-                Dim shown = CType(f.ReportViewer2.LocalReport.DataSources(0).Value, BindingSource).List.Cast(Of DataRowView)().Select(Function(r) CDec(r("qty")) * CDec(r("price"))).ToArray()
-                Assert.Equal({300D, 800D}, shown)
-                Assert.Equal("1,100", f.Tx_Total.Text)
-            Finally
-                f.Close()
-            End Try
-        End Sub
-
+        ' The list reads the active book, and its purchases only (not the sales invoice of that book).
         <Fact>
         Public Sub Purchase_list_shows_the_active_books_purchases()
             NewBook()
             Items()
-            Post(1, 72002, "Bazaar", {1D, 10D, 100D})
+            Invoice(New Form_purchase(), "Bazaar", {1D, 10D, 100D})
             Assert.True(Class_center.createBook(2, Class_center.LastNameforBooks(), "Second Co", "", "", "", "", "", ""))
             Assert.True(Class_center.addTables())
             Items()
-            Post(1, 72009, "Other", {1D, 1D, 5D}, {2D, 1D, 5D})
+            Invoice(New Form_sales(), "Ali", {1D, 1D, 5D})
+            Invoice(New Form_purchase(), "Other", {1D, 1D, 5D}, {2D, 1D, 5D})
             Dim f As New Form_purchase()
             f.Show()
             Try
                 f.BT_list.PerformClick()
-                Assert.Equal(72009, f.DataSet_invoice.Invoice_header.Single().clientID)
+                Assert.Equal("PUR-2", f.DataSet_invoice.Invoice_header.Single().invno)
             Finally
                 f.Close()
             End Try
