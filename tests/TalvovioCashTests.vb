@@ -142,9 +142,9 @@ Namespace Tests
                 Assert.Equal(11000, t.clientID)
                 Assert.Equal(1, t.MetalType)
 
-                ' The list tab's print button loads the packet into Form_print_pakat, which print.vb reads.
+                ' The list tab's print button loads the packet into Form_print_pakat, which print.vb reads, and prints it.
                 f.TabControl1.SelectedTab = f.TabPage2
-                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(f.print_column.Index, 0)})
+                Answering(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(f.print_column.Index, 0)}))
                 Dim packet As DataRow = print.LoadSalesData(t.testno).Rows.Cast(Of DataRow)().Single()
                 Assert.Equal(12.5D, CDec(packet("MainWeight")))
                 Assert.Equal(0.25D, CDec(packet("SampleWeight")))

@@ -25,9 +25,10 @@ Public Class Form_print_pakat
         ' PaperSize takes hundredths of an inch, so 21 cm gives 2100 / 2.53 = 830 and 15 cm gives
         ' 593.
         myPageSetup.PaperSize = New System.Drawing.Printing.PaperSize("A5", CInt(rH * 100 / 2.53), CInt(rW * 100 / 2.53))
-        ' No margins. Reading PageSettings.Margins needs an installed printer under Mono (.NET keeps
-        ' them in a field), so the zero margins are set as one Margins.
-        myPageSetup.Margins = New System.Drawing.Printing.Margins(0, 0, 0, 0)
+        myPageSetup.Margins.Left = 0
+        myPageSetup.Margins.Right = 0
+        myPageSetup.Margins.Top = 0
+        myPageSetup.Margins.Bottom = 0
         ReportViewer1.SetPageSettings(myPageSetup)
         ReportViewer1.PrinterSettings = myPrinterSetup
         ReportViewer1.RefreshReport()

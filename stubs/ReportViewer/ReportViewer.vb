@@ -100,42 +100,52 @@ Namespace Microsoft.Reporting.WinForms
             Return New ReportParameterInfoCollection(Parameters.Select(Function(p) New ReportParameterInfo(p.Name, p.Value)).ToList())
         End Function
 
-        ''' <summary>The one output this stand-in renders: page images.</summary>
+        ''' <summary>The outputs this stand-in renders: page images and PDF.</summary>
         Public Function ListRenderingExtensions() As RenderingExtension()
-            Return {New RenderingExtension("Image")}
+            Return {New RenderingExtension("Image"), New RenderingExtension("PDF")}
         End Function
 
         ''' <summary>
-        ''' Renders the report's lines as page images, one stream per page from createStream. The page
-        ''' size and margins come from deviceInfo (PageWidth, PageHeight, Margin*; inches), the
-        ''' picture format from its OutputFormat (PNG, BMP, JPEG, GIF or TIFF; PNG when none is given).
+        ''' Renders the report's lines as pages: for "PDF" one PDF document, for "Image" one stream per
+        ''' page image, each stream from createStream. The page size and margins come from deviceInfo
+        ''' (PageWidth, PageHeight, Margin*; inches), the picture format from its OutputFormat (PNG, BMP,
+        ''' JPEG, GIF or TIFF; PNG when none is given).
         ''' </summary>
         Public Sub Render(format As String, deviceInfo As String, createStream As CreateStreamCallback, ByRef warnings As Warning())
-            If Not String.Equals(format, "Image", StringComparison.OrdinalIgnoreCase) Then
-                Throw New NotSupportedException("The report stand-in renders only the Image format, not " & format & ".")
+            Dim pdf As Boolean = String.Equals(format, "PDF", StringComparison.OrdinalIgnoreCase)
+            If Not pdf AndAlso Not String.Equals(format, "Image", StringComparison.OrdinalIgnoreCase) Then
+                Throw New NotSupportedException("The report stand-in renders only the Image and PDF formats, not " & format & ".")
             End If
             Dim info As String = If(deviceInfo, "")
+            Dim inch As Func(Of String, Double, Single) =
+                Function(tag, dflt)
+                    Dim m As Match = Regex.Match(info, "<" & tag & ">\s*([\d.]+)\s*in\s*<", RegexOptions.IgnoreCase)
+                    Return CSng(If(m.Success, Double.Parse(m.Groups(1).Value, Globalization.CultureInfo.InvariantCulture), dflt))
+                End Function
+            ' The page and the area within its margins, in inches.
+            Dim size As New SizeF(inch("PageWidth", 8.5), inch("PageHeight", 11))
+            Dim area As New RectangleF(inch("MarginLeft", 0.25), inch("MarginTop", 0.25), 0, 0)
+            area.Width = size.Width - area.Left - inch("MarginRight", 0.25)
+            area.Height = size.Height - area.Top - inch("MarginBottom", 0.25)
+            Dim lines As List(Of String) = ReportLines()
+            warnings = New Warning() {}
+            If pdf Then
+                WritePdf(createStream(If(ReportEmbeddedResource, "report"), "pdf", Nothing, "application/pdf", False), size, area, lines)
+                Return
+            End If
+
             Dim outFormat As String = Regex.Match(info, "<OutputFormat>\s*(\w+)\s*<", RegexOptions.IgnoreCase).Groups(1).Value.ToUpperInvariant()
             Dim formats As New Dictionary(Of String, ImageFormat) From {{"", ImageFormat.Png}, {"PNG", ImageFormat.Png}, {"BMP", ImageFormat.Bmp},
                 {"JPEG", ImageFormat.Jpeg}, {"GIF", ImageFormat.Gif}, {"TIFF", ImageFormat.Tiff}}
             If Not formats.ContainsKey(outFormat) Then
                 Throw New NotSupportedException("The report stand-in cannot write " & outFormat & " pages here; ask for PNG, BMP, JPEG, GIF or TIFF.")
             End If
-            Dim inch As Func(Of String, Double, Integer) =
-                Function(tag, dflt)
-                    Dim m As Match = Regex.Match(info, "<" & tag & ">\s*([\d.]+)\s*in\s*<", RegexOptions.IgnoreCase)
-                    Return CInt(If(m.Success, Double.Parse(m.Groups(1).Value, Globalization.CultureInfo.InvariantCulture), dflt) * 96)
-                End Function
-            Dim margins As New Rectangle(inch("MarginLeft", 0.25), inch("MarginTop", 0.25), 0, 0)
-            margins.Width = inch("PageWidth", 8.5) - margins.Left - inch("MarginRight", 0.25)
-            margins.Height = inch("PageHeight", 11) - margins.Top - inch("MarginBottom", 0.25)
-
-            Dim lines As List(Of String) = ReportLines()
+            Dim margins As Rectangle = Rectangle.Round(New RectangleF(area.X * 96, area.Y * 96, area.Width * 96, area.Height * 96))
             Dim index As Integer = 0
             Dim page As Integer = 0
             Do
                 page += 1
-                Using bmp As New Bitmap(margins.Right + inch("MarginRight", 0.25), margins.Bottom + inch("MarginBottom", 0.25))
+                Using bmp As New Bitmap(CInt(size.Width * 96), CInt(size.Height * 96))
                     Using g As Graphics = Graphics.FromImage(bmp)
                         g.Clear(Color.White)
                         DrawLines(g, margins, lines, index)
@@ -144,7 +154,35 @@ Namespace Microsoft.Reporting.WinForms
                     bmp.Save(createStream("page" & page, ext, Nothing, "image/" & ext, False), formats(outFormat))
                 End Using
             Loop While index < lines.Count
-            warnings = New Warning() {}
+        End Sub
+
+        ''' <summary>
+        ''' Writes the lines as a PDF document (PDFsharp) with pages of the given size (inches), each
+        ''' filled within area as DrawLines fills a printed page: one monospace line under the other.
+        ''' </summary>
+        Private Shared Sub WritePdf(stream As Stream, size As SizeF, area As RectangleF, lines As List(Of String))
+            If PdfSharp.Fonts.GlobalFontSettings.FontResolver Is Nothing Then PdfSharp.Fonts.GlobalFontSettings.FontResolver = New MonospaceFontResolver()
+            Using doc As New PdfSharp.Pdf.PdfDocument()
+                Dim font As New PdfSharp.Drawing.XFont("monospace", 8)
+                Dim h As Double = font.GetHeight()
+                Dim bounds As New PdfSharp.Drawing.XRect(area.X * 72, area.Y * 72, area.Width * 72, area.Height * 72)
+                Dim index As Integer = 0
+                Do
+                    Dim page As PdfSharp.Pdf.PdfPage = doc.AddPage()
+                    page.Width = PdfSharp.Drawing.XUnit.FromInch(size.Width)
+                    page.Height = PdfSharp.Drawing.XUnit.FromInch(size.Height)
+                    Using g As PdfSharp.Drawing.XGraphics = PdfSharp.Drawing.XGraphics.FromPdfPage(page)
+                        g.IntersectClip(bounds)
+                        Dim y As Double = bounds.Top
+                        Do While index < lines.Count AndAlso (y + h <= bounds.Bottom OrElse y = bounds.Top)
+                            g.DrawString(lines(index), font, PdfSharp.Drawing.XBrushes.Black, New PdfSharp.Drawing.XRect(bounds.Left, y, bounds.Width, h), PdfSharp.Drawing.XStringFormats.TopLeft)
+                            y += h
+                            index += 1
+                        Loop
+                    End Using
+                Loop While index < lines.Count
+                doc.Save(stream, False)
+            End Using
         End Sub
 
         ''' <summary>The report as text: its name, its parameters, then each data source's rows.</summary>
@@ -154,11 +192,15 @@ Namespace Microsoft.Reporting.WinForms
                 lines.Add("")
                 lines.Add("[" & ds.Name & "]")
                 If ds.Value Is Nothing Then Continue For
-                Dim props As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(ds.Value)
+                Dim items As List(Of Object) = CType(ListBindingHelper.GetList(ds.Value), IEnumerable).Cast(Of Object)().ToList()
+                ' The columns with a value in some row (all of them when there is no row), so that a
+                ' page's width holds what the rows say.
+                Dim props As List(Of PropertyDescriptor) = ListBindingHelper.GetListItemProperties(ds.Value).Cast(Of PropertyDescriptor)().
+                    Where(Function(p) items.Count = 0 OrElse items.Any(Function(item) Convert.ToString(p.GetValue(item)) <> "")).ToList()
                 Dim rows As New List(Of String())
-                rows.Add(props.Cast(Of PropertyDescriptor).Select(Function(p) p.Name).ToArray())
-                For Each item As Object In CType(ListBindingHelper.GetList(ds.Value), IEnumerable)
-                    rows.Add(props.Cast(Of PropertyDescriptor).Select(Function(p) Convert.ToString(p.GetValue(item)).Replace(vbCr, " ").Replace(vbLf, " ")).ToArray())
+                rows.Add(props.Select(Function(p) p.Name).ToArray())
+                For Each item As Object In items
+                    rows.Add(props.Select(Function(p) Convert.ToString(p.GetValue(item)).Replace(vbCr, " ").Replace(vbLf, " ")).ToArray())
                 Next
                 Dim widths = Enumerable.Range(0, props.Count).Select(Function(c) Math.Min(24, rows.Max(Function(r) r(c).Length))).ToArray()
                 For Each r As String() In rows
@@ -177,23 +219,47 @@ Namespace Microsoft.Reporting.WinForms
             Return lines
         End Function
 
-        ''' <summary>Draws lines from index on within bounds; index ends at the first line not drawn.</summary>
+        ''' <summary>
+        ''' Draws lines from index on within bounds; index ends at the first line not drawn. Each line is
+        ''' drawn from a point within a clip of bounds: on a printer's page Mono draws no text given a
+        ''' layout rectangle.
+        ''' </summary>
         Friend Shared Sub DrawLines(g As Graphics, bounds As Rectangle, lines As List(Of String), ByRef index As Integer)
             Using f As New Font(FontFamily.GenericMonospace, 8)
                 Dim y As Single = bounds.Top
                 Dim h As Single = f.GetHeight(g)
+                g.SetClip(bounds)
                 Do While index < lines.Count AndAlso (y + h <= bounds.Bottom OrElse y = bounds.Top)
-                    g.DrawString(lines(index), f, Brushes.Black, New RectangleF(bounds.Left, y, bounds.Width, h))
+                    g.DrawString(lines(index), f, Brushes.Black, bounds.Left, y)
                     y += h
                     index += 1
                 Loop
+                g.ResetClip()
             End Using
         End Sub
     End Class
 
     ''' <summary>
-    ''' The viewer: after RefreshReport it shows the report's name and parameters in a text box and
-    ''' each data source (name, then its rows in a grid).
+    ''' PDFsharp finds no font by itself under Mono on Linux: every typeface a PDF page asks for is the
+    ''' system's DejaVu Sans Mono (Debian's fonts-dejavu-core), the monospace font of the printed pages.
+    ''' </summary>
+    Friend Class MonospaceFontResolver
+        Implements PdfSharp.Fonts.IFontResolver
+
+        Public Function ResolveTypeface(familyName As String, bold As Boolean, italic As Boolean) As PdfSharp.Fonts.FontResolverInfo Implements PdfSharp.Fonts.IFontResolver.ResolveTypeface
+            Return New PdfSharp.Fonts.FontResolverInfo("DejaVuSansMono")
+        End Function
+
+        Public Function GetFont(faceName As String) As Byte() Implements PdfSharp.Fonts.IFontResolver.GetFont
+            Dim file As String = Directory.GetFiles("/usr/share/fonts", faceName & ".ttf", SearchOption.AllDirectories).FirstOrDefault()
+            If file Is Nothing Then Throw New FileNotFoundException("The PDF pages need the font " & faceName & ".ttf (Debian's fonts-dejavu-core).")
+            Return IO.File.ReadAllBytes(file)
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' The viewer: a toolbar (Print, Export) while ShowToolBar is on; after RefreshReport it shows the
+    ''' report's name and parameters in a text box and each data source (name, then its rows in a grid).
     ''' </summary>
     Public Class ReportViewer
         Inherits UserControl
@@ -205,9 +271,33 @@ Namespace Microsoft.Reporting.WinForms
         Public Property PageCountMode As PageCountMode = PageCountMode.Estimate
         Private _printerSettings As PrinterSettings
         Private _pageSettings As PageSettings
-        Private _completePending As Boolean
+        Private ReadOnly _toolBar As New ToolStrip With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden}
+        Private _showToolBar As Boolean = True
+        Private _report As Control
 
         Public Event RenderingComplete(sender As Object, e As RenderingCompleteEventArgs)
+
+        Public Sub New()
+            Dim export As New ToolStripDropDownButton("Export") With {.Name = "ExportButton"}
+            For Each extension As RenderingExtension In LocalReport.ListRenderingExtensions()
+                Dim ext As RenderingExtension = extension
+                export.DropDownItems.Add(New ToolStripMenuItem(ext.Name, Nothing, Sub() ExportDialog(ext)) With {.Name = "Export" & ext.Name})
+            Next
+            _toolBar.Items.Add(New ToolStripButton("Print", Nothing, Sub() PrintDialog()) With {.Name = "PrintButton"})
+            _toolBar.Items.Add(export)
+            Controls.Add(_toolBar)
+        End Sub
+
+        ''' <summary>Shows or hides the toolbar (Print, Export); on by default, as in the real viewer.</summary>
+        Public Property ShowToolBar As Boolean
+            Get
+                Return _showToolBar
+            End Get
+            Set(value As Boolean)
+                _showToolBar = value
+                _toolBar.Visible = value
+            End Set
+        End Property
 
         Public Property PrinterSettings As PrinterSettings
             Get
@@ -227,12 +317,14 @@ Namespace Microsoft.Reporting.WinForms
             _pageSettings = Nothing
         End Sub
 
-        ''' <summary>Shows the report's parameters and data sources as they are now.</summary>
+        ''' <summary>
+        ''' Shows the report's parameters and data sources as they are now. Like the real viewer, it
+        ''' raises RenderingComplete once the report is ready: after this call returns while the viewer
+        ''' has a window, at once while it has none (a report set up on a form that is not shown).
+        ''' </summary>
         Public Sub RefreshReport()
             SuspendLayout()
-            For Each c As Control In Controls.Cast(Of Control).ToList()
-                c.Dispose()
-            Next
+            If _report IsNot Nothing Then _report.Dispose()
             Dim table As New TableLayoutPanel With {.Dock = DockStyle.Fill, .ColumnCount = 1}
             table.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100))
             Dim paramLines As List(Of String) = LocalReport.ParameterLines()
@@ -249,17 +341,11 @@ Namespace Microsoft.Reporting.WinForms
             Next
             table.RowCount = table.RowStyles.Count
             Controls.Add(table)
+            ' In front of the toolbar, so the toolbar takes the top and the report the rest.
+            table.BringToFront()
+            _report = table
             ResumeLayout()
-            ' Like the real viewer, the report is finished after this call returns.
-            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf OnRenderingComplete)) Else _completePending = True
-        End Sub
-
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            If _completePending Then
-                _completePending = False
-                BeginInvoke(New MethodInvoker(AddressOf OnRenderingComplete))
-            End If
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf OnRenderingComplete)) Else OnRenderingComplete()
         End Sub
 
         Private Sub OnRenderingComplete()
@@ -286,16 +372,19 @@ Namespace Microsoft.Reporting.WinForms
             End Using
         End Function
 
-        ''' <summary>Asks for a file and writes the report there in the given rendering (page images:
-        ''' the first page at the chosen name, page n beside it as name_n).</summary>
+        ''' <summary>
+        ''' Asks for a file and writes the report there in the given rendering, on the pages it prints on
+        ''' (PDF: one file; page images: the first page at the chosen name, page n beside it as name_n).
+        ''' </summary>
         Public Function ExportDialog(extension As RenderingExtension) As DialogResult
-            Using dlg As New SaveFileDialog With {.Filter = "PNG image (*.png)|*.png", .DefaultExt = "png", .AddExtension = True}
+            Dim pdf As Boolean = String.Equals(extension.Name, "PDF", StringComparison.OrdinalIgnoreCase)
+            Using dlg As New SaveFileDialog With {.Filter = If(pdf, "PDF document (*.pdf)|*.pdf", "PNG image (*.png)|*.png"), .DefaultExt = If(pdf, "pdf", "png"), .AddExtension = True}
                 Dim result As DialogResult = dlg.ShowDialog(Me)
                 If result = DialogResult.OK Then
                     Dim streams As New List(Of Stream)
                     Dim warnings As Warning() = Nothing
                     Try
-                        LocalReport.Render(extension.Name, "<DeviceInfo><OutputFormat>PNG</OutputFormat></DeviceInfo>",
+                        LocalReport.Render(extension.Name, "<DeviceInfo><OutputFormat>PNG</OutputFormat>" & PageDeviceInfo() & "</DeviceInfo>",
                             Function(name, ext, enc, mime, seek)
                                 Dim file As String = If(streams.Count = 0, dlg.FileName,
                                     Path.Combine(Path.GetDirectoryName(dlg.FileName), Path.GetFileNameWithoutExtension(dlg.FileName) & "_" & (streams.Count + 1) & Path.GetExtension(dlg.FileName)))
@@ -308,6 +397,16 @@ Namespace Microsoft.Reporting.WinForms
                 End If
                 Return result
             End Using
+        End Function
+
+        ''' <summary>The page size and margins of the page settings set on the viewer, as DeviceInfo elements.</summary>
+        Private Function PageDeviceInfo() As String
+            If _pageSettings Is Nothing Then Return ""
+            Dim size As PaperSize = _pageSettings.PaperSize
+            Dim m As Margins = _pageSettings.Margins
+            Dim inches = Function(tag As String, hundredths As Integer) "<" & tag & ">" & (hundredths / 100).ToString(Globalization.CultureInfo.InvariantCulture) & "in</" & tag & ">"
+            Return inches("PageWidth", If(_pageSettings.Landscape, size.Height, size.Width)) & inches("PageHeight", If(_pageSettings.Landscape, size.Width, size.Height)) &
+                inches("MarginLeft", m.Left) & inches("MarginRight", m.Right) & inches("MarginTop", m.Top) & inches("MarginBottom", m.Bottom)
         End Function
     End Class
 

@@ -1,0 +1,66 @@
+Imports Xunit
+Imports talvovio
+
+Namespace Tests
+
+    ' Invoice print (T16) through Form_report_invoice with the machine's printer installed (the CUPS
+    ' PDF queue): the preview shows the invoice's lines and total, and Export writes them as a PDF.
+    Public Class PrintTests
+
+        ' A book with one saved sales invoice of two lines, as Form_sales' Save posts it; its print form
+        ' is shown, which runs the preview.
+        Private Shared Function PrintedInvoice() As Form_report_invoice
+            Dim root As String = TestSupport.NewSqlRoot()
+            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(root, "config"))
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Path.Combine(root, "data"))
+            Class_center.Basedibi = "iti_books"
+            Class_center.mmsrv = "(localdb)\talvoviodata"
+            Class_center.tahesh = ";Integrated Security=True;"
+            Assert.True(Class_center.createBaseDB() AndAlso Class_center.AddTablesToBase())
+            Assert.True(Class_center.createBook(1, Class_center.LastNameforBooks(), "Print Co", "", "", "", "", "", "") AndAlso Class_center.addTables())
+            Assert.True(Class_invoices.PostNewInvoice(1, 1, 2, #3/10/2024#, "", "INV-1", "", "", 72001, "", 1, "", ""))
+            Class_invoices.PostNewInvoice_rows(0, 2, 1, 0, 1, 2D, 150D, "Phone X1", "")
+            Class_invoices.PostNewInvoice_rows(0, 2, 1, 1, 2, 1D, 800D, "Laptop L5", "")
+            Dim f As New Form_report_invoice()
+            f.Tx_invoiceID.Text = "1"
+            f.Show()
+            Return f
+        End Function
+
+        <Fact>
+        Public Sub Invoice_preview_shows_the_invoices_lines_and_total()
+            Using f As Form_report_invoice = PrintedInvoice()
+                Dim rows = CType(f.ReportViewer2.LocalReport.DataSources(0).Value, BindingSource).List.Cast(Of DataRowView)()
+                Assert.Equal({"Phone X1 300", "Laptop L5 800"}, rows.Select(Function(r) r("itemDescrption") & " " & CDec(r("qty")) * CDec(r("price"))).ToArray())
+                Assert.Equal("1,100", f.ReportViewer2.LocalReport.GetParameters()("para_total").Values(0))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Export_writes_a_pdf_of_the_invoices_lines()
+            Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "invoice-" & Guid.NewGuid().ToString("N") & ".pdf")
+            Using f As Form_report_invoice = PrintedInvoice(), t As New Timer With {.Interval = 50}
+                ' The save dialog the Export button opens (Mono's own form) gets the file name typed and Save pressed.
+                AddHandler t.Tick, Sub()
+                                       For Each d As Form In New ArrayList(Application.OpenForms)
+                                           If d.GetType().Name <> "DialogForm" OrElse Not d.Visible Then Continue For
+                                           d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                           d.AcceptButton.PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                Answering(Sub() f.Button3.PerformClick())
+            End Using
+            Try
+                Dim text As String = Process.Start(New ProcessStartInfo("pdftotext", """" & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+                Assert.Contains("Phone X1", text)
+                Assert.Contains("Laptop L5", text)
+                Assert.Contains("para_total: 1,100", text)
+            Finally
+                IO.File.Delete(file)
+            End Try
+        End Sub
+
+    End Class
+
+End Namespace
