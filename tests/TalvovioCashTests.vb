@@ -96,6 +96,33 @@ Namespace Tests
         End Sub
 
         <Fact>
+        Public Sub Receipt_saved_with_a_blank_line_in_edit_is_followed_by_the_next_voucher_and_a_reopened_form()
+            TalvovioFormsTests.NewBook()
+            Using f As New Form_ReceiptCash()
+                f.Show()
+                Dim g = f.DataGridView1
+                f.Bt_AddRow.PerformClick()
+                Answering(Sub() f.BT_post.PerformClick())
+                ' The next voucher; its second line is added from the first line's amount cell.
+                AddLine(f.Bt_AddRow, g, f._Column_AccountID.Index, 11000, "first", 40D)
+                g.CurrentCell = g(f._Column_Amount.Index, 0)
+                AddLine(f.Bt_AddRow, g, f._Column_AccountID.Index, 11000, "second", 5D)
+                Answering(Sub() f.BT_post.PerformClick())
+                Assert.Equal({10000, 11000, 10000, 11000}, Lines(2).Select(Function(x) x.accountID).ToArray())
+                Assert.Equal({40D, 0D, 5D, 0D}, Lines(2).Select(Function(x) x.debit).ToArray())
+                ' Closed and opened again, as MDIParent1 shows it again with ShowDialog; the receipt book
+                ' opened while a blank line is in edit.
+                f.Hide()
+                f.Show()
+                f.Bt_AddRow.PerformClick()
+                f.Button_list.PerformClick()
+                f.Bt_new.PerformClick()
+                f.Bt_AddRow.PerformClick()
+                Assert.Equal(1, g.Rows.Count)
+            End Using
+        End Sub
+
+        <Fact>
         Public Sub Chart_of_accounts_adds_renames_and_deletes_only_an_unused_account()
             TalvovioFormsTests.NewBook()
             Class_vouchers.insertvouchersdetails(1, 1, 10000, "Petty Cash", "", 5D, 0D, 1, 1, 1D, "USD", 1, #3/10/2024#, 70000, "", 61, 5D, 0D)

@@ -52,6 +52,9 @@ Public Class Form_PaidCash
     Private Sub Bt_new_Click(sender As Object, e As EventArgs) Handles Bt_new.Click
         'hide list
         DataGridView_list.Visible = False
+        ' Mono's grid stays on an edited cell of the rows cleared below (a line left in edit, such as a blank
+        ' New Row line): the edit is dropped first, or the grid keeps pointing at a row that is gone.
+        DataGridView1.CancelEdit()
         'display next voucher system ID
         DataSet_journal.Clear()
         tx_voucher_system_id.Text = LastIDforJournalEntry()
@@ -200,6 +203,10 @@ Public Class Form_PaidCash
         DataGridView1.Rows(A).Cells(_Column_CurrencyID.Name).Value = 1
         DataGridView1.Rows(A).Cells(_column_CurrencyName.Name).Value = ComboBox1.Text
 
+        ' Mono's grid is already editing the new row's cell in the current column and keeps its empty
+        ' text, which it does not commit to a number cell (the cursor could not leave an empty amount):
+        ' the edit takes the values just set.
+        DataGridView1.RefreshEdit()
 
         calculat_total()
 
@@ -299,6 +306,8 @@ Public Class Form_PaidCash
         Voucher_hdrTableAdapter.Connection.Close()
         Voucher_hdrTableAdapter.Connection.ConnectionString = ActiveDBConnection()
         Voucher_hdrTableAdapter.Connection.Open()
+        ' As in Bt_new_Click: a line left in edit is dropped before the rows are cleared.
+        DataGridView1.CancelEdit()
         ' Clear also empties voucher_dtls, so an unsaved voucher in the entry grid is lost when
         ' the list opens.
         DataSet_journal.Clear()

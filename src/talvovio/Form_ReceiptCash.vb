@@ -45,6 +45,9 @@ Public Class Form_ReceiptCash
 
     Private Sub Bt_new_Click(sender As Object, e As EventArgs) Handles Bt_new.Click
         DataGridView_list.Visible = False
+        ' Mono's grid stays on an edited cell of the rows cleared below (a line left in edit, such as a blank
+        ' New Row line): the edit is dropped first, or the grid keeps pointing at a row that is gone.
+        DataGridView1.CancelEdit()
         ' Clears both the detail rows and the loaded book list, since both live in this dataset.
         DataSet_journal.Clear()
 
@@ -197,6 +200,10 @@ Public Class Form_ReceiptCash
         DataGridView1.Rows(currentrow).Cells(_Column_CurrencyID.Name).Value = 1
         DataGridView1.Rows(currentrow).Cells(_column_CurrencyName.Name).Value = ComboBox1.Text
 
+        ' Mono's grid is already editing the new row's cell in the current column and keeps its empty
+        ' text, which it does not commit to a number cell (the cursor could not leave an empty amount):
+        ' the edit takes the values just set.
+        DataGridView1.RefreshEdit()
 
         calculat_total()
         DataGridView1.CurrentCell = DataGridView1.Rows(currentrow).Cells(_Column_AccountID.Name)
@@ -298,6 +305,8 @@ Public Class Form_ReceiptCash
         Voucher_hdrTableAdapter.Connection.Close()
         Voucher_hdrTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection
         Voucher_hdrTableAdapter.Connection.Open()
+        ' As in Bt_new_Click: a line left in edit is dropped before the rows are cleared.
+        DataGridView1.CancelEdit()
         ' Clearing also drops any unsaved rows on the entry grid.
         DataSet_journal.Clear()
         Voucher_hdrTableAdapter.FillByCashReceipt(DataSet_journal.voucher_hdr)

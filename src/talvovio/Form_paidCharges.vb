@@ -57,6 +57,9 @@ Public Class Form_paidCharges
     ''' </summary>
     Private Sub Bt_new_Click(sender As Object, e As EventArgs) Handles Bt_new.Click
         DataGridView_list.Visible = False
+        ' Mono's grid stays on an edited cell of the rows cleared below (a line left in edit, such as a blank
+        ' New Row line): the edit is dropped first, or the grid keeps pointing at a row that is gone.
+        DataGridView1.CancelEdit()
         DataSet_journal.Clear()
         tx_voucher_system_id.Text = LastIDforJournalEntry()
         Voucher_dtlsTableAdapter.Connection.Close()
@@ -211,6 +214,10 @@ Public Class Form_paidCharges
         DataGridView1.Rows(r).Cells(_Column_CurrencyRate.Name).Value = 1
         DataGridView1.Rows(r).Cells(_Column_CurrencyID.Name).Value = 1
         DataGridView1.Rows(r).Cells(_column_CurrencyName.Name).Value = ComboBox1.Text
+        ' Mono's grid is already editing the new row's cell in the current column and keeps its empty
+        ' text, which it does not commit to a number cell (the cursor could not leave an empty amount):
+        ' the edit takes the values just set.
+        DataGridView1.RefreshEdit()
         calculat_total()
         DataGridView1.CurrentCell = DataGridView1.Rows(r).Cells(_Column_AccountID.Name)
         DataGridView1.Focus()
@@ -288,6 +295,8 @@ Public Class Form_paidCharges
         Voucher_hdrTableAdapter.Connection.Close()
         Voucher_hdrTableAdapter.Connection.ConnectionString = ActiveDBConnection()
         Voucher_hdrTableAdapter.Connection.Open()
+        ' As in Bt_new_Click: a line left in edit is dropped before the rows are cleared.
+        DataGridView1.CancelEdit()
         DataSet_journal.Clear()
         Voucher_hdrTableAdapter.FillByExpenseVouchers_61(DataSet_journal.voucher_hdr)
         ' The shade goes to the front first, so the list group box that follows is raised above
