@@ -168,11 +168,23 @@ Namespace Tests
                 Dim t = f.DataSet_Gold.Gold_tests.Single()
                 Assert.Equal(11000, t.clientID)
                 Assert.Equal(1, t.MetalType)
+                ' A test of Silver on 1405/02/03 (the year box holds 105).
+                f.Tx_Customer.Text = "Bob Buyer"
+                f.RB_Silver.Checked = True
+                f.Tx_Date_year.Text = "105"
+                f.Tx_Date_month.Text = "2"
+                f.Tx_Date_day.Text = "3"
+                f.Tx_MainWeight.Text = "3"
+                f.Tx_SampleWeight.Text = "0.1"
+                Answering(Sub() f.Bt_post.PerformClick())
 
                 ' The list tab's print button loads the packet into Form_print_pakat, which print.vb reads.
                 f.TabControl1.SelectedTab = f.TabPage2
+                Dim silver = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells(f.Testno_Column.Index).Value) = 2)
+                Assert.Equal("05/02/03", silver.Cells(f.FDate_Column.Index).Value)
+                Assert.Equal(Class_center.ID2MetalName(2), silver.Cells(f.MetalName_Column.Index).Value)
                 GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(f.print_column.Index, 0)})
-                Dim packet As DataRow = print.LoadSalesData(t.testno).Rows.Cast(Of DataRow)().Single()
+                Dim packet As DataRow = print.LoadSalesData(1).Rows.Cast(Of DataRow)().Single()
                 Assert.Equal(12.5D, CDec(packet("MainWeight")))
                 Assert.Equal(0.25D, CDec(packet("SampleWeight")))
             End Using

@@ -91,36 +91,46 @@ Public Class Form_Test
     End Sub
 
     Private Sub RB_Gold_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Gold.CheckedChanged
-        RB_Jewelery.Checked = False
-        RB_Pelatinuim.Checked = False
-        RB_Silver.Checked = False
-        RB_Unkonwen.Checked = False
+        If RB_Gold.Checked Then
+            RB_Jewelery.Checked = False
+            RB_Pelatinuim.Checked = False
+            RB_Silver.Checked = False
+            RB_Unkonwen.Checked = False
+        End If
     End Sub
     Private Sub RB_Silver_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Silver.CheckedChanged
-        RB_Gold.Checked = False
-        RB_Jewelery.Checked = False
-        RB_Pelatinuim.Checked = False
-        RB_Unkonwen.Checked = False
+        If RB_Silver.Checked Then
+            RB_Gold.Checked = False
+            RB_Jewelery.Checked = False
+            RB_Pelatinuim.Checked = False
+            RB_Unkonwen.Checked = False
+        End If
     End Sub
     Private Sub RB_Pelatinuim_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Pelatinuim.CheckedChanged
-        RB_Gold.Checked = False
-        RB_Jewelery.Checked = False
-        RB_Silver.Checked = False
-        RB_Unkonwen.Checked = False
+        If RB_Pelatinuim.Checked Then
+            RB_Gold.Checked = False
+            RB_Jewelery.Checked = False
+            RB_Silver.Checked = False
+            RB_Unkonwen.Checked = False
+        End If
     End Sub
 
     Private Sub RB_Jewelery_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Jewelery.CheckedChanged
-        RB_Gold.Checked = False
-        RB_Pelatinuim.Checked = False
-        RB_Silver.Checked = False
-        RB_Unkonwen.Checked = False
+        If RB_Jewelery.Checked Then
+            RB_Gold.Checked = False
+            RB_Pelatinuim.Checked = False
+            RB_Silver.Checked = False
+            RB_Unkonwen.Checked = False
+        End If
     End Sub
 
     Private Sub RB_Unkonwen_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Unkonwen.CheckedChanged
-        RB_Gold.Checked = False
-        RB_Jewelery.Checked = False
-        RB_Pelatinuim.Checked = False
-        RB_Silver.Checked = False
+        If RB_Unkonwen.Checked Then
+            RB_Gold.Checked = False
+            RB_Jewelery.Checked = False
+            RB_Pelatinuim.Checked = False
+            RB_Silver.Checked = False
+        End If
     End Sub
     ''' <summary>
     ''' Pressing Enter with a name looks up the account, and creates one if none exists. Pressing
@@ -163,10 +173,10 @@ Public Class Form_Test
     ''' </summary>
     Private Sub Bt_post_Click(sender As Object, e As EventArgs) Handles Bt_post.Click
         If Tx_MainWeight.Text > 0 And Tx_SampleWeight.Text > 0 And Tx_Customer.Text.Length > 0 And Tx_pakatno.Text > 0 And Tx_Date_day.Text > 0 And Tx_Date_month.Text > 0 And Tx_Date_year.Text > 0 Then
-            ' The date parts are joined as yymmdd, e.g. year 98, month 07, day 05 gives 980705.
-            ' The list tab and the receipt split this back into two-character pieces, so each part
-            ' must be two digits.
-            Dim dat As Integer = Val(Tx_Date_year.Text.ToString + Tx_Date_month.Text.ToString + Tx_Date_day.Text.ToString)
+            ' The date parts are joined as yymmdd, two digits each, e.g. year 98, month 7, day 5 gives
+            ' 980705: the list tab and the receipt split this back into two-character pieces. The year
+            ' box holds the year less 1300 (105 for 1405), so its last two digits are kept.
+            Dim dat As Integer = Val(Format(Val(Tx_Date_year.Text) Mod 100, "00") + Format(Val(Tx_Date_month.Text), "00") + Format(Val(Tx_Date_day.Text), "00"))
             ' Codes 1 to 5 are stored as MetalType and shown as a name through ID2MetalName in the
             ' list tab. The code is 0 if no button is checked.
             Dim metaltype As Integer = 0
@@ -294,11 +304,15 @@ Public Class Form_Test
     ''' </summary>
     Private Sub TabControl1_Selected(sender As Object, e As TabControlEventArgs) Handles TabControl1.Selected
         Dim FullDate As String
+        ' Mono raises Selected before it shows the page: the grid, shown later, makes its handle then and
+        ' reads its rows again, dropping the metal names set below. The page is shown first.
+        e.TabPage.Show()
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
             DataGridView1.Rows(i).Cells(ClientName_Column.Name).Value = IDtoaccName(DataGridView1.Rows(i).Cells(clientID_column.Name).Value)
 
-            FullDate = DataGridView1.Rows(i).Cells(FDate_Column.Name).Value
-            ' 980705 becomes 98/07/05.
+            ' 980705 becomes 98/07/05; a year 00 to 09 lost its leading zero in the stored number
+            ' (50924 is 05/09/24).
+            FullDate = CStr(DataGridView1.Rows(i).Cells(FDate_Column.Name).Value).PadLeft(6, "0"c)
             FullDate = FullDate.Substring(0, 2) + "/" + FullDate.Substring(2, 2) + "/" + FullDate.Substring(4, 2)
             DataGridView1.Rows(i).Cells(FDate_Column.Name).Value = FullDate
             DataGridView1.Rows(i).Cells(MetalName_Column.Name).Value = ID2MetalName(DataGridView1.Rows(i).Cells(MetalType_Column.Name).Value)
