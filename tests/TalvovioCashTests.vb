@@ -96,6 +96,33 @@ Namespace Tests
         End Sub
 
         <Fact>
+        Public Sub Receipt_saved_with_a_blank_line_in_edit_is_followed_by_the_next_voucher_and_a_reopened_form()
+            TalvovioFormsTests.NewBook()
+            Using f As New Form_ReceiptCash()
+                f.Show()
+                Dim g = f.DataGridView1
+                f.Bt_AddRow.PerformClick()
+                Answering(Sub() f.BT_post.PerformClick())
+                ' The next voucher; its second line is added from the first line's amount cell.
+                AddLine(f.Bt_AddRow, g, f._Column_AccountID.Index, 11000, "first", 40D)
+                g.CurrentCell = g(f._Column_Amount.Index, 0)
+                AddLine(f.Bt_AddRow, g, f._Column_AccountID.Index, 11000, "second", 5D)
+                Answering(Sub() f.BT_post.PerformClick())
+                Assert.Equal({10000, 11000, 10000, 11000}, Lines(2).Select(Function(x) x.accountID).ToArray())
+                Assert.Equal({40D, 0D, 5D, 0D}, Lines(2).Select(Function(x) x.debit).ToArray())
+                ' Closed and opened again, as MDIParent1 shows it again with ShowDialog; the receipt book
+                ' opened while a blank line is in edit.
+                f.Hide()
+                f.Show()
+                f.Bt_AddRow.PerformClick()
+                f.Button_list.PerformClick()
+                f.Bt_new.PerformClick()
+                f.Bt_AddRow.PerformClick()
+                Assert.Equal(1, g.Rows.Count)
+            End Using
+        End Sub
+
+        <Fact>
         Public Sub Chart_of_accounts_adds_renames_and_deletes_only_an_unused_account()
             TalvovioFormsTests.NewBook()
             Class_vouchers.insertvouchersdetails(1, 1, 10000, "Petty Cash", "", 5D, 0D, 1, 1, 1D, "USD", 1, #3/10/2024#, 70000, "", 61, 5D, 0D)
@@ -141,11 +168,29 @@ Namespace Tests
                 Dim t = f.DataSet_Gold.Gold_tests.Single()
                 Assert.Equal(11000, t.clientID)
                 Assert.Equal(1, t.MetalType)
+                ' A test of Silver on 1405/02/03 (the year box holds 105).
+                f.Tx_Customer.Text = "Bob Buyer"
+                f.RB_Silver.Checked = True
+                f.Tx_Date_year.Text = "105"
+                f.Tx_Date_month.Text = "2"
+                f.Tx_Date_day.Text = "3"
+                f.Tx_MainWeight.Text = "3"
+                f.Tx_SampleWeight.Text = "0.1"
+                Answering(Sub() f.Bt_post.PerformClick())
 
                 ' The list tab's print button loads the packet into Form_print_pakat, which print.vb reads, and prints it.
                 f.TabControl1.SelectedTab = f.TabPage2
+                Dim silver = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells(f.Testno_Column.Index).Value) = 2)
+                Assert.Equal("05/02/03", silver.Cells(f.FDate_Column.Index).Value)
+                Assert.Equal(Class_center.ID2MetalName(2), silver.Cells(f.MetalName_Column.Index).Value)
                 Answering(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(f.print_column.Index, 0)}))
-                Dim packet As DataRow = print.LoadSalesData(t.testno).Rows.Cast(Of DataRow)().Single()
+                Dim packet As DataRow = print.LoadSalesData(1).Rows.Cast(Of DataRow)().Single()
+                ' The packet and a later visit of the list read the date as the list shows it.
+                Dim pakat As Form_print_pakat = GetType(Form_Test).Assembly.GetType("My.MyProject").GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing).Form_print_pakat
+                Assert.Equal(f.DataGridView1.Rows(0).Cells(f.FDate_Column.Index).Value, pakat.ReportViewer1.LocalReport.GetParameters()("FDate_Parameter").Values(0))
+                f.TabControl1.SelectedTab = f.TabPage1
+                f.TabControl1.SelectedTab = f.TabPage2
+                Assert.Equal("05/02/03", silver.Cells(f.FDate_Column.Index).Value)
                 Assert.Equal(12.5D, CDec(packet("MainWeight")))
                 Assert.Equal(0.25D, CDec(packet("SampleWeight")))
             End Using
