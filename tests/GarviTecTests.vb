@@ -2,7 +2,7 @@ Imports Xunit
 
 Namespace Tests
 
-    ' garviTec: the company picker (Welcome), upidfinder and lng.
+    ' garviTec: the company picker (Welcome), the company's info and logo, About/Register, upidfinder and lng.
     Public Class GarviTecTests
 
         ' A company file made as Create_company makes it: empty database file, Create_tables 1 to 100, then the default chart.
@@ -50,6 +50,67 @@ Namespace Tests
                     Next
                 End If
             End Try
+        End Sub
+
+        <Fact>
+        Public Sub Company_info_and_logo_are_edited_from_the_menu_and_shown_on_the_main_window()
+            TestSupport.CloseForms()
+            NewCompany()
+            garviTec.Class_center.sql_cmd_datafile("INSERT INTO company (name1, address1) VALUES ('First Co', 'Road 1')")
+            Dim logo As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
+            Using b As New Bitmap(600, 300)
+                b.Save(logo)
+            End Using
+            Dim main As New garviTec.MDIParent1()
+            Dim loaded As String() = Nothing
+            Dim msgs = StartTests.Playing(Sub() main.EditCompanyToolStripMenuItem.PerformClick(),
+                StartTests.Sees(Of garviTec.company)(Sub(c)
+                                                         loaded = {c.Tx_name.Text, c.Tx_Address.Text}
+                                                         c.Tx_name.Text = "Garvi Trading"
+                                                         c.Button_selectphoto.PerformClick()
+                                                     End Sub),
+                Opens(logo),
+                StartTests.Sees(Of garviTec.company)(Sub(c) c.Save.PerformClick()))
+            Assert.Equal({"First Co", "Road 1"}, loaded)
+            Assert.Equal({"The Changes has been saved"}, msgs)
+            main.loadlogo() ' as the main window's Paint does
+            Dim mainLogo As PictureBox = main.Controls.Find("PictureBox_logo", True).Single()
+            Assert.Equal("* Open Company: Garvi Trading", main.Label_company.Text)
+            Assert.Equal(300, mainLogo.BackgroundImage.Width) ' 600 px scaled by 600 / 250, rounded to 2
+            ' The logo and the company label open the same form.
+            StartTests.Playing(Sub()
+                                   StartTests.Click(mainLogo)
+                                   StartTests.Click(main.Label_company)
+                               End Sub,
+                StartTests.Sees(Of garviTec.company)(Sub(c) c.Close()),
+                StartTests.Sees(Of garviTec.company)(Sub(c) c.Close()))
+        End Sub
+
+        ' Types path into a file dialog (Mono's own form) as a user does and presses Open.
+        Private Shared Function Opens(ByVal path As String) As KeyValuePair(Of String, Action(Of Form))
+            Dim field = Function(o As Object, t As Type, n As String) t.GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o)
+            Return New KeyValuePair(Of String, Action(Of Form))("DialogForm", Sub(f)
+                                                                                 Dim d As Object = field(f, f.GetType(), "owner")
+                                                                                 field(d, GetType(FileDialog), "fileNameComboBox").Text = path
+                                                                                 field(d, GetType(FileDialog), "openSaveButton").PerformClick()
+                                                                             End Sub)
+        End Function
+
+        <Fact>
+        Public Sub Help_About_shows_the_version_and_Register_says_the_copy_is_free()
+            TestSupport.CloseForms()
+            Dim main As New garviTec.MDIParent1()
+            Dim version As String = Nothing
+            Dim msgs = StartTests.Playing(Sub()
+                                              main.AboutToolStripMenuItem.PerformClick()
+                                              main.RegisterToolStripMenuItem1.PerformClick()
+                                          End Sub,
+                StartTests.Sees(Of garviTec.About)(Sub(a)
+                                                       version = a.Label_version.Text
+                                                       a.Button_ok.PerformClick()
+                                                   End Sub))
+            Assert.Equal({"This version of garviTec accounting is free"}, msgs)
+            Assert.Equal("Version: " & Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyInformationalVersionAttribute)(GetType(garviTec.About).Assembly).InformationalVersion, version)
         End Sub
 
         <Fact>

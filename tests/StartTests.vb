@@ -41,6 +41,66 @@ Namespace Tests
             conn.Close()
         End Sub
 
+        ' Plays the user while act runs and until every step has run. The window shown last is on top: a
+        ' message box there is answered Yes/OK (its text kept); another runs the next step when the step
+        ' names its type, once it has been on top a moment (as a user's click comes: Mono closes a dialog
+        ' in steps, and one shown again at once never appeared). After 60 s every window is closed and the
+        ' test fails. The windows closed by then are disposed here (left to the finalizer, Mono's owned
+        ' forms can fail at unload). Returns the message boxes' texts.
+        Friend Shared Function Playing(ByVal act As Action, ByVal ParamArray steps() As KeyValuePair(Of String, Action(Of Form))) As List(Of String)
+            Dim msgs As New List(Of String), shown As New List(Of Form), answered As New HashSet(Of Form), seen As New HashSet(Of Form), top As Form = Nothing, since As Date
+            Dim todo As New Queue(Of KeyValuePair(Of String, Action(Of Form)))(steps), left As Integer = steps.Length
+            Dim until As Date = Now.AddSeconds(60), timedOut As Boolean = False
+            Using t As New Timer With {.Interval = 50}
+                AddHandler t.Tick, Sub()
+                                       If Now > until Then
+                                           timedOut = True
+                                           TestSupport.CloseForms()
+                                       End If
+                                       shown.RemoveAll(Function(f) f.IsDisposed OrElse Not f.Visible)
+                                       shown.AddRange(Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not shown.Contains(f)).ToList())
+                                       seen.UnionWith(shown)
+                                       If shown.LastOrDefault() IsNot top Then since = Now
+                                       top = shown.LastOrDefault()
+                                       If top Is Nothing OrElse Now < since.AddMilliseconds(300) Then Return
+                                       If top.GetType().Name = "MessageBoxForm" AndAlso answered.Add(top) Then
+                                           msgs.Add(top.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(top))
+                                           Dim b As Button = top.Controls.OfType(Of Button)().First(Function(x) x.Text = "Yes" OrElse x.Text = "OK")
+                                           top.BeginInvoke(New Action(AddressOf b.PerformClick))
+                                       ElseIf todo.Count > 0 AndAlso todo.Peek().Key = top.GetType().Name Then
+                                           Dim s As Action(Of Form) = todo.Dequeue().Value, f As Form = top
+                                           since = Now
+                                           top.BeginInvoke(Sub()
+                                                               s(f)
+                                                               left -= 1
+                                                           End Sub)
+                                       End If
+                                   End Sub
+                t.Start()
+                act()
+                Do While left > 0 AndAlso Not timedOut
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(10)
+                Loop
+                t.Stop()
+            End Using
+            For Each f As Form In seen.Where(Function(x) Not x.Visible)
+                f.Dispose()
+            Next
+            Assert.False(timedOut, "steps left: " & String.Join(", ", todo.Select(Function(x) x.Key)))
+            Return msgs
+        End Function
+
+        ' A step of Playing: act on the window of type T once it is on top.
+        Friend Shared Function Sees(Of T As Form)(ByVal act As Action(Of T)) As KeyValuePair(Of String, Action(Of Form))
+            Return New KeyValuePair(Of String, Action(Of Form))(GetType(T).Name, Sub(f) act(DirectCast(f, T)))
+        End Function
+
+        ' A user's click on a label or picture (they have no PerformClick).
+        Friend Shared Sub Click(ByVal c As Control)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        End Sub
+
         <Fact>
         Public Sub First_start_creates_settings_base_and_active_book()
             Dim dbname As String = FirstStart()
@@ -92,6 +152,47 @@ Namespace Tests
             Assert.Equal(1, Class_center.LastTestNoforTestInvoice())
             Class_users.AddUser(3, "pw", "Clerk", "", 1, True)
             Assert.True(Class_users.checkAdminofUser(3))
+        End Sub
+
+        <Fact>
+        Public Sub Logout_logs_in_the_next_user_and_Exit_closes_the_program()
+            FirstStart()
+            Class_users.AddUser(7, "secret", "Manager", "", 1, True)
+            Class_users.AddUser(8, "pw8", "Clerk", "", 1, False)
+            Dim users As New List(Of String)
+            Dim start As New Form_Start()
+            Dim msgs = Playing(Sub() start.Show(),
+                Sees(Of Form_login)(Sub(f) LogIn(f, "7", "secret")),
+                Sees(Of MDIParent1)(Sub(m)
+                                        users.Add(m.userID_ToolStripStatusLabel.Text)
+                                        Click(m.PictureBox3)
+                                    End Sub),
+                Sees(Of Form_login)(Sub(f) LogIn(f, "8", "pw8")),
+                Sees(Of MDIParent1)(Sub(m)
+                                        users.Add(m.userID_ToolStripStatusLabel.Text)
+                                        m.خروجToolStripMenuItem.PerformClick()
+                                    End Sub))
+            Assert.Equal({"Are you sure to logout?"}, msgs)
+            Assert.Equal({"User: Manager (Admin)", "User: Clerk (Not Admin!)"}, users)
+            Assert.False(Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Visible))
+        End Sub
+
+        Private Shared Sub LogIn(ByVal f As Form_login, ByVal id As String, ByVal pass As String)
+            f.UsernameTextBox.Text = id
+            f.PasswordTextBox.Text = pass
+            f.OK.PerformClick()
+        End Sub
+
+        <Fact>
+        Public Sub This_Version_shows_the_programs_own_version()
+            TestSupport.CloseForms()
+            Dim version As String = Nothing
+            Playing(Sub() Call New MDIParent1().ThisVersionToolStripMenuItem.PerformClick(),
+                    Sees(Of SplashScreen1)(Sub(s)
+                                               version = s.ApplicationTitle.Text & " " & s.Version.Text
+                                               s.Button_OK.PerformClick()
+                                           End Sub))
+            Assert.Equal("talvovio Version " & GetType(SplashScreen1).Assembly.GetName().Version.ToString(), version)
         End Sub
 
     End Class

@@ -61,6 +61,45 @@ Namespace Tests
         End Sub
 
         <Fact>
+        Public Sub Missing_book_at_start_then_companies_are_switched_and_renamed_through_Form_selectBook()
+            NewBook()
+            For Each b In {"Second Co", "Gone Co"}
+                Assert.True(Class_center.createBook(Class_center.LastIDforBooks(), Class_center.LastNameforBooks(), b, "", "", "", "", "", ""))
+                Assert.True(Class_center.addTables())
+            Next
+            IO.File.Delete(IO.Path.Combine(Application.UserAppDataPath, "iti_bk_3.mdf"))
+            Dim books As New List(Of String)
+            Dim start As New Form_Start()
+            Dim msgs = StartTests.Playing(Sub() start.Show(),
+                StartTests.Sees(Of Form_selectBook)(Sub(f) f.Bt_select.PerformClick()),
+                StartTests.Sees(Of MDIParent1)(Sub(m)
+                                                   books.Add(m.ToolStripStatusLabel1.Text)
+                                                   m.SelectOtherCompanyToolStripMenuItem.PerformClick()
+                                               End Sub),
+                StartTests.Sees(Of Form_selectBook)(Sub(f)
+                                                        f.DataGridView1.CurrentCell = f.DataGridView1(1, 1)
+                                                        f.Bt_select.PerformClick()
+                                                    End Sub),
+                StartTests.Sees(Of MDIParent1)(Sub(m)
+                                                   books.Add(m.ToolStripStatusLabel1.Text)
+                                                   m.لیستدورههایحسابداریToolStripMenuItem.PerformClick()
+                                               End Sub),
+                StartTests.Sees(Of Form_selectBook)(Sub(f)
+                                                        f.DataGridView1.CurrentCell = f.DataGridView1(1, 1)
+                                                        f.Tx_title.Text = "Renamed Co"
+                                                        f.Bt_save.PerformClick()
+                                                        f.Bt_close.PerformClick()
+                                                    End Sub),
+                StartTests.Sees(Of MDIParent1)(Sub(m)
+                                                   books.Add(m.ToolStripStatusLabel1.Text)
+                                                   m.خروجToolStripMenuItem.PerformClick()
+                                               End Sub))
+            Assert.Equal({"Selected Database:iti_bk_3 is not available"}, msgs)
+            Assert.Equal({"Database:  Company Co", "Database:  Second Co", "Database:  Renamed Co"}, books)
+            Assert.Equal("iti_bk_2", Class_center.ActiveDataBase())
+        End Sub
+
+        <Fact>
         Public Sub Recovered_data_file_is_attached_and_becomes_the_active_book()
             NewBook()
             Dim file As String = IO.Path.Combine(Application.UserAppDataPath, Class_center.ActiveDataBase() & ".mdf")
