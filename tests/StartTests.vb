@@ -8,7 +8,7 @@ Namespace Tests
         ' Form_Start's first-start calls in its order, without its dialogs: default settings written and
         ' read back, server reached, base catalog and books table created, then Form_CreateBook's
         ' createBook + addTables for the first company. Returns the new book's catalog name.
-        Private Shared Function FirstStart() As String
+        Private Shared Function FirstStart(Optional ByVal withBook As Boolean = True) As String
             Dim root As String = TestSupport.NewSqlRoot()
             ' The .mdf files go under Application.UserAppDataPath: keep them in the test's folder.
             Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(root, "config"))
@@ -24,6 +24,7 @@ Namespace Tests
             Assert.False(Class_center.CheckDBBooksExists())
             Assert.True(Class_center.createBaseDB())
             Assert.True(Class_center.AddTablesToBase())
+            If Not withBook Then Return Nothing
             Dim dbname As String = Class_center.LastNameforBooks()
             Assert.True(Class_center.createBook(Class_center.LastIDforBooks(), dbname, "First company", "", "", "", "", "", ""))
             Assert.True(Class_center.addTables())
@@ -113,6 +114,24 @@ Namespace Tests
             Assert.Equal("First company", Class_center.ActiveDataBaseName())
             Assert.True(Class_center.CheckDB_Exists(dbname))
             Assert.False(Class_users.HasUsers())
+        End Sub
+
+        ' A start after the first one ended before a company was made (the books catalog is there, no
+        ' company): Form_CreateBook makes one and the main window opens on it.
+        <Fact>
+        Public Sub Start_without_a_company_creates_one_and_opens_the_main_window()
+            FirstStart(withBook:=False)
+            Dim book As String = Nothing
+            Playing(Sub() Call New Form_Start().Show(),
+                Sees(Of Form_CreateBook)(Sub(f)
+                                             f.Tx_business.Text = "Started Co"
+                                             f.Bt_Create.PerformClick()
+                                         End Sub),
+                Sees(Of MDIParent1)(Sub(m)
+                                        book = m.ToolStripStatusLabel1.Text
+                                        m.خروجToolStripMenuItem.PerformClick()
+                                    End Sub))
+            Assert.Equal("Database:  Started Co", book)
         End Sub
 
         <Fact>

@@ -107,6 +107,8 @@ Public Class Form_Start
                     Form_CreateBook.ShowDialog()
                     If Form_CreateBook.CheckBox_created.Checked Then
                         Me.Hide()
+                        MDIParent1.ShowDialog()
+                        Me.Close()
                     Else
                         MsgBox("You should create a company to start!")
                         Application.Exit()
