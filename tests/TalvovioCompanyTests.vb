@@ -7,19 +7,8 @@ Namespace Tests
     ' handlers and Class_center, on a book made by Class_center.
     Public Class TalvovioCompanyTests
 
-        ' A new company the way Form_Start / Form_CreateBook make it: base catalog, books table, book, tables.
         Private Shared Sub NewBook()
-            Dim root As String = TestSupport.NewSqlRoot()
-            ' The .mdf files go under Application.UserAppDataPath: keep them in the test's folder.
-            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(root, "config"))
-            Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Path.Combine(root, "data"))
-            Class_center.Basedibi = "iti_books"
-            Class_center.mmsrv = "(localdb)\talvoviodata"
-            Class_center.tahesh = ";Integrated Security=True;"
-            Assert.True(Class_center.createBaseDB())
-            Assert.True(Class_center.AddTablesToBase())
-            Assert.True(Class_center.createBook(1, Class_center.LastNameforBooks(), "Company Co", "", "", "", "", "", ""))
-            Assert.True(Class_center.addTables())
+            TestSupport.NewBook("Company Co")
         End Sub
 
         ' Answers the dialogs a handler opens, as a user would: OK on a message box, the given path

@@ -8,16 +8,7 @@ Namespace Tests
     Public Class TalvovioTradeTests
 
         Private Shared Sub NewBook()
-            Dim root As String = TestSupport.NewSqlRoot()
-            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(root, "config"))
-            Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Path.Combine(root, "data"))
-            Class_center.Basedibi = "iti_books"
-            Class_center.mmsrv = "(localdb)\talvoviodata"
-            Class_center.tahesh = ";Integrated Security=True;"
-            Assert.True(Class_center.createBaseDB())
-            Assert.True(Class_center.AddTablesToBase())
-            Assert.True(Class_center.createBook(1, Class_center.LastNameforBooks(), "Trade Co", "", "", "", "", "", ""))
-            Assert.True(Class_center.addTables())
+            TestSupport.NewBook("Trade Co")
         End Sub
 
         ' Types a buyer and lines into Form_sales or Form_purchase as a user does (the grid keeps its
