@@ -55,42 +55,48 @@ Namespace Tests
             End Try
         End Sub
 
+        ' General Journal > New: a voucher of debit 100 and credit 60 saved temporarily; the form closed and
+        ' opened again; Post refused; + Add Row, a credit of 40; Post.
         <Fact>
         Public Sub Journal_voucher_is_posted_balanced_and_one_saved_temporarily_comes_back()
             GarviTecDataSetTests.NewCompany()
-            Using f As New garviTec.GJEntry()
-                f.Show()
-                Dim lines = Sub()
-                                f.newrowadd()
-                                f.DataGridView1(1, 0).Value = 60 : f.DataGridView1(4, 0).Value = 250
-                                f.newrowadd()
-                                f.DataGridView1(1, 1).Value = 84 : f.DataGridView1(5, 1).Value = 250
-                                f.newrowadd()
-                            End Sub
-                lines()
-                Assert.Equal(3, f.DataGridView1.Rows.Count) ' one grid row per voucher row (Mono adds one per commit)
-                f.calculatebalances()
-                Assert.Equal({"250", "250", "0", "0"}, {f.TextBox_total_debit.Text, f.TextBox_total_credit.Text, f.TextBox_balance_debit.Text, f.TextBox_balance_credit.Text})
-                Answering(Sub() f.Button_save.PerformClick())
-                Assert.Equal(0, f.DataGridView1.Rows.Count)
-                Assert.Equal("2", f.TextBox_internalno.Text)
-                ' The new-voucher step after posting deletes unposted rows, so these balances are posted rows.
-                Assert.Equal(250D, garviTec.Class_center.account_balance(60))
-                Assert.Equal(-250D, garviTec.Class_center.account_balance(84))
-                lines() ' voucher 2, saved temporarily: the form clears and numbers the next one
-                Answering(Sub() f.Button_SaveUnposted.PerformClick())
-                Assert.Equal(0, f.DataGridView1.Rows.Count)
-                Assert.Equal("3", f.TextBox_internalno.Text)
-            End Using
-            Using f As New garviTec.GJEntry() ' General Journal > New again: voucher 2 is back
-                f.Show()
-                Assert.Equal({"2 60", "2 84"}, f.DataSet_acctrans.acctrans.Select(Function(r) r.NUMBER & " " & r.INTERNAL).ToArray())
-                Assert.Equal("3", f.TextBox_internalno.Text)
-                f.calculatebalances()
-                Answering(Sub() f.Button_save.PerformClick()) ' its stored rows are flagged posted, so New Voucher's delete keeps them
-                Assert.Equal(0, f.DataGridView1.Rows.Count)
-            End Using
-            Assert.Equal({500D, -500D}, {garviTec.Class_center.account_balance(60), garviTec.Class_center.account_balance(84)})
+            Dim main As New garviTec.MDIParent1()
+            ' The account and the amount typed into the last row, then Tab to its Details (which totals the voucher and adds a row).
+            Dim typed = Sub(g As DataGridView, account As Integer, column As Integer, amount As Decimal)
+                            Dim r As Integer = g.Rows.Count - 1
+                            For Each c In {New KeyValuePair(Of Integer, Decimal)(1, account), New KeyValuePair(Of Integer, Decimal)(column, amount)}
+                                g.CurrentCell = g(c.Key, r) : g.BeginEdit(True) : g.EditingControl.Text = c.Value.ToString() : g.EndEdit()
+                            Next
+                            g.CurrentCell = g(3, r)
+                        End Sub
+            Dim shown As String() = Nothing
+            Dim msgs = StartTests.Playing(Sub()
+                                              main.NewJournalEntryToolStripMenuItem.PerformClick()
+                                              main.NewJournalEntryToolStripMenuItem.PerformClick()
+                                          End Sub,
+                StartTests.Sees(Of garviTec.GJEntry)(Sub(f)
+                                                         f.DateTimePicker1.Value = #3/10/2024# : f.TextBox_RefNo.Text = "R-7"
+                                                         f.Button1.PerformClick()
+                                                         typed(f.DataGridView1, 60, 4, 100D)
+                                                         typed(f.DataGridView1, 84, 5, 60D)
+                                                         f.Button_SaveUnposted.PerformClick()
+                                                         f.Close()
+                                                     End Sub),
+                StartTests.Sees(Of garviTec.GJEntry)(Sub(f)
+                                                         shown = {f.TextBox_internalno.Text, f.DateTimePicker1.Value.ToShortDateString(), f.TextBox_RefNo.Text, f.TextBox_total_debit.Text, f.TextBox_total_credit.Text, f.TextBox_balance_credit.Text}
+                                                         f.Button_save.PerformClick()
+                                                         f.Button1.PerformClick()
+                                                         typed(f.DataGridView1, 84, 5, 40D)
+                                                         f.Button_save.PerformClick()
+                                                         f.Close()
+                                                     End Sub))
+            Assert.Equal({"1", #3/10/2024#.ToShortDateString(), "R-7", "100", "60", "40"}, shown) ' voucher 1 is back as it was saved
+            Assert.Equal({"Journal number:1 Unposted Has been saved",
+                          "Out of balance journal could not be saved" & vbCr & "Journal is out of balance in Credit column as: 40" & vbCr & "Please add new row in Debit with amount:40",
+                          "Are you sure to save and post this voucher?", "Journal number:1 Has been saved"}, msgs)
+            ' All three lines posted under number 1 (unposted rows are deleted after posting), none under 2.
+            Assert.Equal({100D, -100D}, {garviTec.Class_center.account_balance(60), garviTec.Class_center.account_balance(84)})
+            Assert.Equal(1, garviTec.Class_center.sql_lastdigit_datafile("acctrans", "number"))
         End Sub
 
         ' One line on a cash voucher form (cash_in, cash_out, expenseForm), then a blank last row, which posting drops.

@@ -30,13 +30,19 @@ Public Class GJEntry
         Me.AcctransTableAdapter.Connection.Open()
 
 
-        ' Only unposted rows are loaded, so a voucher saved temporarily reappears here.
-        Me.AcctransTableAdapter.FillByUnPosted(Me.DataSet_acctrans.acctrans)
-
-
-        ' The next voucher number is one more than the value sql_lastdigit_datafile returns for
-        ' acctrans.number.
-        TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
+        ' Only unposted rows are loaded, so a voucher saved temporarily reappears here, with its
+        ' number, date and reference from its first row (the columns newrowadd copies them to)
+        ' and its balances.
+        If Me.AcctransTableAdapter.FillByUnPosted(Me.DataSet_acctrans.acctrans) > 0 Then
+            TextBox_internalno.Text = DataGridView1(8, 0).Value
+            DateTimePicker1.Value = DataGridView1(7, 0).Value
+            TextBox_RefNo.Text = DataGridView1(12, 0).Value.ToString
+            calculatebalances()
+        Else
+            ' The next voucher number is one more than the value sql_lastdigit_datafile returns for
+            ' acctrans.number.
+            TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
+        End If
 
         Dim x As New shamsi
         ' The hidden TextBox1 holds the solar-calendar form of the picker date. Load writes the
