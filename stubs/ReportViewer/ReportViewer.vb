@@ -173,8 +173,10 @@ Namespace Microsoft.Reporting.WinForms
                     page.Height = PdfSharp.Drawing.XUnit.FromInch(size.Height)
                     Using g As PdfSharp.Drawing.XGraphics = PdfSharp.Drawing.XGraphics.FromPdfPage(page)
                         g.IntersectClip(bounds)
+                        Dim columns As Integer = CInt(Math.Floor(bounds.Width / g.MeasureString("0", font).Width))
                         Dim y As Double = bounds.Top
                         Do While index < lines.Count AndAlso (y + h <= bounds.Bottom OrElse y = bounds.Top)
+                            WrapLine(lines, index, columns)
                             g.DrawString(lines(index), font, PdfSharp.Drawing.XBrushes.Black, New PdfSharp.Drawing.XRect(bounds.Left, y, bounds.Width, h), PdfSharp.Drawing.XStringFormats.TopLeft)
                             y += h
                             index += 1
@@ -202,9 +204,10 @@ Namespace Microsoft.Reporting.WinForms
                 For Each item As Object In items
                     rows.Add(props.Select(Function(p) Convert.ToString(p.GetValue(item)).Replace(vbCr, " ").Replace(vbLf, " ")).ToArray())
                 Next
-                Dim widths = Enumerable.Range(0, props.Count).Select(Function(c) Math.Min(24, rows.Max(Function(r) r(c).Length))).ToArray()
+                ' Each value whole: a line wider than the page goes on over the next lines (WrapLine).
+                Dim widths = Enumerable.Range(0, props.Count).Select(Function(c) rows.Max(Function(r) r(c).Length)).ToArray()
                 For Each r As String() In rows
-                    lines.Add(String.Join(" | ", r.Select(Function(v, c) If(v.Length > widths(c), v.Substring(0, widths(c)), v.PadRight(widths(c))))))
+                    lines.Add(String.Join(" | ", r.Select(Function(v, c) v.PadRight(widths(c)))))
                 Next
             Next
             Return lines
@@ -220,22 +223,45 @@ Namespace Microsoft.Reporting.WinForms
         End Function
 
         ''' <summary>
-        ''' Draws lines from index on within bounds; index ends at the first line not drawn. Each line is
-        ''' drawn from a point within a clip of bounds: on a printer's page Mono draws no text given a
-        ''' layout rectangle.
+        ''' Draws lines from index on within bounds; index ends at the first line not drawn. A line wider
+        ''' than bounds goes on over the next lines (WrapLine). Each line is drawn from a point within a
+        ''' clip of bounds: on a printer's page Mono draws no text given a layout rectangle.
         ''' </summary>
         Friend Shared Sub DrawLines(g As Graphics, bounds As Rectangle, lines As List(Of String), ByRef index As Integer)
             Using f As New Font(FontFamily.GenericMonospace, 8)
                 Dim y As Single = bounds.Top
-                Dim h As Single = f.GetHeight(g)
+                ' Lines and columns as the text is drawn (on a printer's page Mono draws it larger than GetHeight says).
+                Dim text As SizeF = g.MeasureString(New String("0"c, 100), f)
+                Dim h As Single = text.Height
+                Dim columns As Integer = CInt(Math.Floor(bounds.Width * 100 / text.Width))
                 g.SetClip(bounds)
                 Do While index < lines.Count AndAlso (y + h <= bounds.Bottom OrElse y = bounds.Top)
+                    WrapLine(lines, index, columns)
                     g.DrawString(lines(index), f, Brushes.Black, bounds.Left, y)
                     y += h
                     index += 1
                 Loop
                 g.ResetClip()
             End Using
+        End Sub
+
+        ''' <summary>
+        ''' Fits lines(index) into a page's width of columns characters: a longer line is cut before the
+        ''' last column separator that fits (else after columns characters), and the rest, indented, is
+        ''' put in as the next line, so every value of the line is on the page.
+        ''' </summary>
+        Friend Shared Sub WrapLine(lines As List(Of String), index As Integer, columns As Integer)
+            Dim line As String = lines(index).TrimEnd()
+            columns = Math.Max(columns, 8)
+            If line.Length <= columns Then Return
+            Dim cut As Integer = line.LastIndexOf(" | ", Math.Min(columns + 2, line.Length - 1), StringComparison.Ordinal)
+            If cut > 0 Then
+                lines(index) = line.Substring(0, cut)
+                lines.Insert(index + 1, "  " & line.Substring(cut + 3))
+            Else
+                lines(index) = line.Substring(0, columns)
+                lines.Insert(index + 1, "  " & line.Substring(columns))
+            End If
         End Sub
     End Class
 
@@ -363,7 +389,11 @@ Namespace Microsoft.Reporting.WinForms
                     Dim index As Integer = 0
                     AddHandler doc.PrintPage,
                         Sub(s, ev)
-                            LocalReport.DrawLines(ev.Graphics, ev.MarginBounds, lines, index)
+                            ' In points: on a printer's page Mono draws text in points whatever the page unit
+                            ' (clip and lines follow the unit), so the margins (hundredths of an inch) go in points.
+                            ev.Graphics.PageUnit = GraphicsUnit.Point
+                            Dim m As Rectangle = ev.MarginBounds
+                            LocalReport.DrawLines(ev.Graphics, Rectangle.Round(New RectangleF(m.X * 0.72F, m.Y * 0.72F, m.Width * 0.72F, m.Height * 0.72F)), lines, index)
                             ev.HasMorePages = index < lines.Count
                         End Sub
                     doc.Print()
