@@ -139,29 +139,52 @@ Namespace Tests
             End Using
         End Sub
 
-        ' Voucher 7: Cash on Hand 100 debit against Rent 100 credit; cash receipt 8 of 40 from Customer #1.
+        ' Voucher 7: Cash on Hand 100 debit against Rent 100 credit; cash receipt 8 of 40 from Customer #1. Each line
+        ' carries its account's name, as the voucher forms post it.
         Private Shared Sub TwoVouchers()
             GarviTecDataSetTests.NewCompany()
-            GarviTecDataSetTests.Voucher(7, "GJ", 60, 100D, 0D, True)
-            GarviTecDataSetTests.Voucher(7, "GJ", 84, 0D, 100D, True)
-            GarviTecDataSetTests.Voucher(8, "CI", 60, 40D, 0D, True)
-            GarviTecDataSetTests.Voucher(8, "CI", 63, 0D, 40D, True)
+            Dim post = Sub(number As Integer, type As String, account As Integer, debit As Decimal, credit As Decimal) garviTec.Class_center.AddRecordAcctrans(number, "R" & number, type, 0, "", #1/15/2024#, 1, account, garviTec.Class_center.sql_internal2name(account), "", debit, credit, "d", "", "", False, "c", "", True)
+            post(7, "GJ", 60, 100D, 0D)
+            post(7, "GJ", 84, 0D, 100D)
+            post(8, "CI", 60, 40D, 0D)
+            post(8, "CI", 63, 0D, 40D)
         End Sub
 
         <Fact>
         Public Sub Journals_list_shows_the_vouchers_and_one_voucher_goes_to_the_report()
             TwoVouchers()
+            Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "voucher-" & Guid.NewGuid().ToString("N") & ".pdf")
             Using l As New garviTec.GJ_lists()
                 l.Show()
                 Assert.Equal(New Decimal() {7D, 8D}, l.DataSet_acctrans.acctrans.Select(Function(r) r.NUMBER).ToArray())
-                Assert.Equal(2, l.Report_DataSet_oneGJ.acctrans.Count)
+                l.Button1.PerformClick() ' Print at once: the first voucher, no row clicked
+                Using r As garviTec.account_one_reports = Application.OpenForms.OfType(Of garviTec.account_one_reports)().Single()
+                    Dim p = r.ReportViewer1.LocalReport.GetParameters()
+                    Assert.Equal({"7", #1/15/2024#.ToShortDateString(), "R7"}, {p("JNumber").Values(0), p("JDate").Values(0), p("refno").Values(0)})
+                    ' The viewer's Export > PDF; its save dialog (Mono's own form) gets the file name typed and Save pressed, once.
+                    Dim export = CType(r.ReportViewer1.Controls.OfType(Of ToolStrip)().Single().Items("ExportButton"), ToolStripDropDownButton).DropDownItems("ExportPDF")
+                    Using t As New Timer With {.Interval = 200}
+                        AddHandler t.Tick, Sub()
+                                               Dim d As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
+                                               If d Is Nothing Then Return
+                                               t.Stop()
+                                               d.BeginInvoke(Sub()
+                                                                 d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                                                 d.AcceptButton.PerformClick()
+                                                             End Sub)
+                                           End Sub
+                        t.Start()
+                        export.PerformClick()
+                    End Using
+                End Using
             End Using
-            Using r As New garviTec.account_one_reports() ' as GJ_lists' Print button fills it
-                r.TextBox1.Text = "8" : r.Label_date.Text = #1/15/2024#.ToShortDateString() : r.Label_comments.Text = "..."
-                r.Show()
-                Assert.Equal({40D, 40D}, {r.Report_DataSet_oneGJ.acctrans.Sum(Function(x) x.debit), r.Report_DataSet_oneGJ.acctrans.Sum(Function(x) x.credita)})
-                Assert.Equal("8", r.ReportViewer1.LocalReport.GetParameters()("JNumber").Values(0))
-            End Using
+            Try
+                Dim text As String = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+                Assert.Matches("Cash on Hand[\s|]+100[\s|]+0\s", text) ' each line's account name, debit and credit
+                Assert.Matches("Rent or Lease Expense[\s|]+0[\s|]+100\s", text)
+            Finally
+                IO.File.Delete(file)
+            End Try
         End Sub
 
         <Fact>

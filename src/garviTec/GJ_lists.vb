@@ -26,6 +26,9 @@ Public Class GJ_lists
             Me.AcctransTableAdapter1.Connection.Open()
             Me.AcctransTableAdapter1.FillBy(Me.Report_DataSet_oneGJ.acctrans, Me.Label_voucherno.Text)
             Me.DataGridView1.Refresh()
+            ' The first voucher became current while the grid had no rows yet: its date and reference
+            ' for Print are taken now that its rows are on the grid.
+            AcctransBindingSource_CurrentChanged(AcctransBindingSource, EventArgs.Empty)
 
         Else
             Me.GroupBox_norecord.Visible = True
