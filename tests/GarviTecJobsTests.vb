@@ -221,6 +221,8 @@ Namespace Tests
         <Fact>
         Public Sub Account_statement_report_gives_the_account_balance()
             TwoVouchers()
+            ' as GJEntry stores a line: its empty side and report details null
+            garviTec.Class_center.sql_cmd_datafile("UPDATE acctrans SET credita = NULL, RPDETAILS = NULL WHERE credita = 0")
             Using f As New garviTec.acc_statement_report()
                 f.Show()
                 f.Text_N_accountcode.Text = "60"

@@ -114,15 +114,15 @@ Public Class acc_statement_report
         Dim dend As Date = DataSet_acctrans_report_001.acctrans(aa)._DATE
         Dim lastbalance As Decimal = 0.0
         For i = 0 To DataSet_acctrans_report_001.acctrans.Rows.Count - 1
-            ' Reading a null column of a typed row throws, so a missing credit jumps past the
-            ' subtraction to the debit step.
+            ' A missing credit (GJEntry stores the empty side of a line as null) skips the
+            ' subtraction; a typed row's own null test reads it without throwing.
             On Error GoTo L0
-            If Not IsDBNull(DataSet_acctrans_report_001.acctrans(i).credita) Then lastbalance = lastbalance - DataSet_acctrans_report_001.acctrans(i).credita
-' A missing debit likewise jumps to storing the balance unchanged.
+            If Not DataSet_acctrans_report_001.acctrans(i).IscreditaNull Then lastbalance = lastbalance - DataSet_acctrans_report_001.acctrans(i).credita
+' A missing debit likewise leaves the balance unchanged.
 L0:         On Error GoTo L1
-            If Not IsDBNull(DataSet_acctrans_report_001.acctrans(i).debit) Then lastbalance = lastbalance + DataSet_acctrans_report_001.acctrans(i).debit
+            If Not DataSet_acctrans_report_001.acctrans(i).IsdebitNull Then lastbalance = lastbalance + DataSet_acctrans_report_001.acctrans(i).debit
 L1:         DataSet_acctrans_report_001.acctrans(i).balance = lastbalance
-            If IsDBNull(DataSet_acctrans_report_001.acctrans(i).RPDETAILS) Then DataSet_acctrans_report_001.acctrans(i).RPDETAILS = "-"
+            If DataSet_acctrans_report_001.acctrans(i).IsRPDETAILSNull Then DataSet_acctrans_report_001.acctrans(i).RPDETAILS = "-"
             ' Known type codes replace the details with a label and the entry number, and the
             ' row's own details are then appended. For example, type GJ, number 12 and details
             ' "Rent" give "Journal Entry:12 Rent".
