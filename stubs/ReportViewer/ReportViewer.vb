@@ -247,21 +247,23 @@ Namespace Microsoft.Reporting.WinForms
 
         ''' <summary>
         ''' Fits lines(index) into a page's width of columns characters: a longer line is cut before the
-        ''' last column separator that fits (else after columns characters), and the rest, indented, is
-        ''' put in as the next line, so every value of the line is on the page.
+        ''' last column separator that fits (else at a space, else after columns characters), and the
+        ''' rest, indented, is put in as the next line, so every value of the line is on the page.
         ''' </summary>
         Friend Shared Sub WrapLine(lines As List(Of String), index As Integer, columns As Integer)
             Dim line As String = lines(index).TrimEnd()
             columns = Math.Max(columns, 8)
             If line.Length <= columns Then Return
             Dim cut As Integer = line.LastIndexOf(" | ", Math.Min(columns + 2, line.Length - 1), StringComparison.Ordinal)
-            If cut > 0 Then
-                lines(index) = line.Substring(0, cut)
-                lines.Insert(index + 1, "  " & line.Substring(cut + 3))
-            Else
-                lines(index) = line.Substring(0, columns)
-                lines.Insert(index + 1, "  " & line.Substring(columns))
+            Dim gap As Integer = 3
+            If cut <= 0 Then
+                ' One value wider than the page: cut at its last space that fits, else after columns characters.
+                cut = line.LastIndexOf(" "c, columns)
+                gap = 1
+                If cut <= 2 Then cut = columns : gap = 0
             End If
+            lines(index) = line.Substring(0, cut)
+            lines.Insert(index + 1, "  " & line.Substring(cut + gap))
         End Sub
     End Class
 
