@@ -14,16 +14,12 @@ Namespace Tests
 
         ' File > New Company: Create_company shown modal, as the program shows its default instance each time.
         Private Shared Sub NewCompanyDialog(ByVal f As garviTec.Create_company, ByVal name As String, ByVal comments As String)
-            Dim t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   t.Stop()
-                                   ' typed into the boxes as they are shown; leaving the name box names the data file
-                                   f.Txt_company.Focus() : f.Txt_company.Text = name : f.Tx_comments.Focus() : f.Tx_comments.Text &= comments
-                                   Answering(Sub() f.Btn_create.PerformClick())
-                                   If f.Visible Then f.Close() ' Create left hidden creates nothing
-                               End Sub
-            t.Start()
-            f.ShowDialog()
+            StartTests.Playing(Sub() f.ShowDialog(), StartTests.Sees(Of garviTec.Create_company)(Sub(c)
+                                                                                                  ' typed into the boxes as they are shown; leaving the name box names the data file
+                                                                                                  c.Txt_company.Focus() : c.Txt_company.Text = name : c.Tx_comments.Focus() : c.Tx_comments.Text &= comments
+                                                                                                  c.Btn_create.PerformClick()
+                                                                                                  If c.Visible Then c.Close() ' Create left hidden creates nothing
+                                                                                              End Sub))
         End Sub
 
         <Fact>

@@ -69,7 +69,7 @@ Namespace Tests
                                                          c.Tx_name.Text = "Garvi Trading"
                                                          c.Button_selectphoto.PerformClick()
                                                      End Sub),
-                Opens(logo),
+                StartTests.Chooses(logo),
                 StartTests.Sees(Of garviTec.company)(Sub(c) c.Save.PerformClick()))
             Assert.Equal({"First Co", "Road 1"}, loaded)
             Assert.Equal({"The Changes has been saved"}, msgs)
@@ -85,16 +85,6 @@ Namespace Tests
                 StartTests.Sees(Of garviTec.company)(Sub(c) c.Close()),
                 StartTests.Sees(Of garviTec.company)(Sub(c) c.Close()))
         End Sub
-
-        ' Types path into a file dialog (Mono's own form) as a user does and presses Open.
-        Private Shared Function Opens(ByVal path As String) As KeyValuePair(Of String, Action(Of Form))
-            Dim field = Function(o As Object, t As Type, n As String) t.GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o)
-            Return New KeyValuePair(Of String, Action(Of Form))("DialogForm", Sub(f)
-                                                                                 Dim d As Object = field(f, f.GetType(), "owner")
-                                                                                 field(d, GetType(FileDialog), "fileNameComboBox").Text = path
-                                                                                 field(d, GetType(FileDialog), "openSaveButton").PerformClick()
-                                                                             End Sub)
-        End Function
 
         <Fact>
         Public Sub Help_About_shows_the_version_and_Register_says_the_copy_is_free()

@@ -39,17 +39,9 @@ Namespace Tests
         <Fact>
         Public Sub Export_writes_a_pdf_of_the_invoices_lines()
             Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "invoice-" & Guid.NewGuid().ToString("N") & ".pdf")
-            Using f As Form_report_invoice = PrintedInvoice(), t As New Timer With {.Interval = 50}
-                ' The save dialog the Export button opens (Mono's own form) gets the file name typed and Save pressed.
-                AddHandler t.Tick, Sub()
-                                       For Each d As Form In New ArrayList(Application.OpenForms)
-                                           If d.GetType().Name <> "DialogForm" OrElse Not d.Visible Then Continue For
-                                           d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                           d.AcceptButton.PerformClick()
-                                       Next
-                                   End Sub
-                t.Start()
-                Answering(Sub() f.Button3.PerformClick())
+            Using f As Form_report_invoice = PrintedInvoice()
+                ' The save dialog the Export button opens gets the file name typed and Save pressed.
+                StartTests.Playing(Sub() f.Button3.PerformClick(), StartTests.Chooses(file))
             End Using
             Try
                 Dim text As String = Process.Start(New ProcessStartInfo("pdftotext", """" & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()

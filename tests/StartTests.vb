@@ -43,58 +43,72 @@ Namespace Tests
         End Sub
 
         ' Plays the user while act runs and until every step has run. The window shown last is on top: a
-        ' message box there is answered Yes/OK (its text kept); another runs the next step when the step
-        ' names its type, once it has been on top a moment (as a user's click comes: Mono closes a dialog
-        ' in steps, and one shown again at once never appeared). After 60 s every window is closed and the
-        ' test fails. The windows closed by then are disposed here (left to the finalizer, Mono's owned
-        ' forms can fail at unload). Returns the message boxes' texts.
+        ' message box there is answered Yes/OK (its text kept), as is a print dialog; another runs the next
+        ' step when the step names its type. Each window is acted on once, after it has been on top a moment
+        ' (as a user's click comes: Mono closes a dialog in steps, and one shown again at once never
+        ' appeared), with the click posted to it, not made inside the timer's tick. After 60 s the window on
+        ' top is closed, one by one, and the test fails: a modal window's loop ends only when its window
+        ' closes (disposed, Mono's loop waits on for ever). Mono's own windows closed by then (message boxes,
+        ' dialogs) are disposed here (left to the finalizer, these owned forms can fail at unload); the
+        ' programs' own stay as the programs keep them. Returns the message boxes' texts.
         Friend Shared Function Playing(ByVal act As Action, ByVal ParamArray steps() As KeyValuePair(Of String, Action(Of Form))) As List(Of String)
             Dim msgs As New List(Of String), shown As New List(Of Form), answered As New HashSet(Of Form), seen As New HashSet(Of Form), top As Form = Nothing, since As Date
             Dim todo As New Queue(Of KeyValuePair(Of String, Action(Of Form)))(steps), left As Integer = steps.Length
-            Dim until As Date = Now.AddSeconds(60), timedOut As Boolean = False
+            Dim until As Date = Now.AddSeconds(60), closed As New List(Of String)
             Using t As New Timer With {.Interval = 50}
                 AddHandler t.Tick, Sub()
-                                       If Now > until Then
-                                           timedOut = True
-                                           TestSupport.CloseForms()
-                                       End If
                                        shown.RemoveAll(Function(f) f.IsDisposed OrElse Not f.Visible)
                                        shown.AddRange(Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not shown.Contains(f)).ToList())
                                        seen.UnionWith(shown)
                                        If shown.LastOrDefault() IsNot top Then since = Now
                                        top = shown.LastOrDefault()
                                        If top Is Nothing OrElse Now < since.AddMilliseconds(300) Then Return
-                                       If top.GetType().Name = "MessageBoxForm" AndAlso answered.Add(top) Then
-                                           msgs.Add(top.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(top))
-                                           Dim b As Button = top.Controls.OfType(Of Button)().First(Function(x) x.Text = "Yes" OrElse x.Text = "OK")
-                                           top.BeginInvoke(New Action(AddressOf b.PerformClick))
-                                       ElseIf todo.Count > 0 AndAlso todo.Peek().Key = top.GetType().Name Then
-                                           Dim s As Action(Of Form) = todo.Dequeue().Value, f As Form = top
+                                       Dim w As Form = top, b As Button = w.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text = "Yes" OrElse x.Text = "OK")
+                                       If Now > until Then
+                                           closed.Add(w.GetType().Name)
                                            since = Now
-                                           top.BeginInvoke(Sub()
-                                                               s(f)
-                                                               left -= 1
-                                                           End Sub)
+                                           If w.Modal Then w.BeginInvoke(New Action(AddressOf w.Close)) Else w.Dispose()
+                                       ElseIf b IsNot Nothing AndAlso {"MessageBoxForm", "DialogForm"}.Contains(w.GetType().Name) AndAlso answered.Add(w) Then
+                                           Dim text = w.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                           If text IsNot Nothing Then msgs.Add(text.GetValue(w))
+                                           w.BeginInvoke(New Action(AddressOf b.PerformClick))
+                                       ElseIf todo.Count > 0 AndAlso todo.Peek().Key = w.GetType().Name AndAlso answered.Add(w) Then
+                                           Dim s As Action(Of Form) = todo.Dequeue().Value
+                                           w.BeginInvoke(Sub()
+                                                             s(w)
+                                                             answered.Remove(w) ' the next step may act on it again
+                                                             left -= 1
+                                                         End Sub)
                                        End If
                                    End Sub
                 t.Start()
                 act()
-                Do While left > 0 AndAlso Not timedOut
+                Do While left > 0 AndAlso Now < until
                     Application.DoEvents()
                     Threading.Thread.Sleep(10)
                 Loop
                 t.Stop()
             End Using
-            For Each f As Form In seen.Where(Function(x) Not x.Visible)
+            For Each f As Form In seen.Where(Function(x) Not x.Visible AndAlso x.GetType().Assembly Is GetType(Form).Assembly)
                 f.Dispose()
             Next
-            Assert.False(timedOut, "steps left: " & String.Join(", ", todo.Select(Function(x) x.Key)))
+            Assert.True(left = 0 AndAlso closed.Count = 0, "after 60 s, closed: " & String.Join(", ", closed) & "; steps left: " & String.Join(", ", todo.Select(Function(x) x.Key)))
             Return msgs
         End Function
 
         ' A step of Playing: act on the window of type T once it is on top.
         Friend Shared Function Sees(Of T As Form)(ByVal act As Action(Of T)) As KeyValuePair(Of String, Action(Of Form))
             Return New KeyValuePair(Of String, Action(Of Form))(GetType(T).Name, Sub(f) act(DirectCast(f, T)))
+        End Function
+
+        ' A step of Playing: path typed into a file dialog (Mono's own form) as a user does, and Open or Save pressed.
+        Friend Shared Function Chooses(ByVal path As String) As KeyValuePair(Of String, Action(Of Form))
+            Dim field = Function(o As Object, t As Type, n As String) t.GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o)
+            Return New KeyValuePair(Of String, Action(Of Form))("DialogForm", Sub(f)
+                                                                                 Dim d As Object = field(f, f.GetType(), "owner")
+                                                                                 field(d, GetType(FileDialog), "fileNameComboBox").Text = path
+                                                                                 field(d, GetType(FileDialog), "openSaveButton").PerformClick()
+                                                                             End Sub)
         End Function
 
         ' A user's click on a label or picture (they have no PerformClick).

@@ -11,27 +11,6 @@ Namespace Tests
             TestSupport.NewBook("Company Co")
         End Sub
 
-        ' Answers the dialogs a handler opens, as a user would: OK on a message box, the given path
-        ' typed into a file dialog. A WinForms timer ticks inside the dialog's modal loop.
-        Private Shared Function Answer(Optional ByVal path As String = Nothing) As Timer
-            Dim t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.GetType().Name = "MessageBoxForm" Then f.Close()
-                                       If f.GetType().Name = "DialogForm" Then
-                                           AllControls(f).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text <> "").Text = path
-                                           AllControls(f).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            Return t
-        End Function
-
-        Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
-            Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c))).ToList()
-        End Function
-
         <Fact>
         Public Sub New_company_from_Form_CreateBook_becomes_the_active_book()
             NewBook()
@@ -40,9 +19,7 @@ Namespace Tests
             Assert.Equal("2", f.Tx_DbCode.Text)
             Assert.Equal("iti_bk_2", f.Tx_dbname.Text)
             f.Tx_business.Text = "Second Co"
-            Dim t As Timer = Answer()
-            f.Bt_Create.PerformClick()
-            t.Stop()
+            TestSupport.Answering(Sub() f.Bt_Create.PerformClick())
             Assert.True(f.CheckBox_created.Checked)
             Assert.Equal("iti_bk_2", Class_center.ActiveDataBase())
             Assert.Equal("Second Co", Class_center.ActiveDataBaseName())
@@ -95,9 +72,7 @@ Namespace Tests
             Class_users.AddUser(4, "pw", "Old Clerk", "", 1, False)
             ' Another installation with its own company list recovers that file, as Form_attach does.
             NewBook()
-            Dim t As Timer = Answer()
-            Assert.True(Class_center.attachDB("Recovered", "oldbook", file, file.Replace(".mdf", "_log.ldf")))
-            t.Stop()
+            TestSupport.Answering(Sub() Assert.True(Class_center.attachDB("Recovered", "oldbook", file, file.Replace(".mdf", "_log.ldf"))))
             Assert.Equal("oldbook", Class_center.ActiveDataBase())
             Assert.Equal("Recovered", Class_center.ActiveDataBaseName())
             Assert.Equal("Old Clerk", Class_users.checkusers(4, "pw"))
@@ -116,9 +91,7 @@ Namespace Tests
             f.TextBox_UserName.Text = "Clerk Eight"
             f.TextBox_pass1.Text = "pw8"
             f.TextBox_pass2.Text = "pw8"
-            Dim t As Timer = Answer()
-            f.Button1.PerformClick()
-            t.Stop()
+            TestSupport.Answering(Sub() f.Button1.PerformClick())
             Dim users As New DataSet_usersTableAdapters.usersTableAdapter()
             users.Connection.ConnectionString = Class_center.ActiveDBConnection()
             Dim row = users.GetDataByUsers().Single()
@@ -145,16 +118,14 @@ Namespace Tests
             NewBook()
             Dim f As New Form_read_online()
             f.Show()
-            Dim t As Timer = Answer()
             f.Tx_new_symbol.Text = "GBP"
             f.Tx_new_name.Text = "Pound"
             f.Tx_new_rate1.Text = "0.79"
-            f.Button4.PerformClick()
+            TestSupport.Answering(Sub() f.Button4.PerformClick())
             Assert.Equal(4, f.DataGridView2.Rows.Count)
             ' The rate typed into the grid is saved with the rest; the base stays the base.
             f.DataGridView2.Rows(2).Cells(f._column_Rate.Name).Value = 3.7D
-            f.Bt_save.PerformClick()
-            t.Stop()
+            TestSupport.Answering(Sub() f.Bt_save.PerformClick())
             Assert.Equal(3.7D, Class_center.Currency_Rate("AED"))
             Assert.Equal(0.79D, Class_center.Currency_Rate("GBP"))
             Assert.Equal("USD", Class_center.BaseCurrencySymbol())
@@ -173,9 +144,7 @@ Namespace Tests
             f.tx_country.Text = "Afghanistan"
             f.tx_city.Text = "Herat"
             f.tx_address.Text = "Road 1"
-            Dim t As Timer = Answer(path)
-            f.Button_register_online.PerformClick()
-            t.Stop()
+            StartTests.Playing(Sub() f.Button_register_online.PerformClick(), StartTests.Chooses(path))
             Dim text As String = IO.File.ReadAllText(path)
             Assert.DoesNotContain("Ann", text)
             Assert.NotEmpty(Convert.FromBase64String(text))

@@ -11,9 +11,14 @@ Namespace Tests
             TestSupport.NewBook("Trade Co")
         End Sub
 
-        ' Types a buyer and lines into Form_sales or Form_purchase as a user does (the grid keeps its
-        ' blank line after the last price) and clicks the form's own post button.
+        ' Types a buyer and lines into Form_sales or Form_purchase as a user does and clicks the form's own post button.
         Private Shared Sub Invoice(f As Form, buyer As String, ParamArray lines As Decimal()())
+            TestSupport.Answering(Typed(f, buyer, lines))
+        End Sub
+
+        ' Types a buyer and lines into the form (the grid keeps its blank line after the last price); returns
+        ' the click on its post button.
+        Private Shared Function Typed(f As Form, buyer As String, ParamArray lines As Decimal()()) As Action
             If Not f.Visible Then f.Show()
             Dim c = Function(name As String) f.Controls.Find(name, True)(0)
             c("Tx_BuyerName").Text = buyer
@@ -26,8 +31,8 @@ Namespace Tests
             Next
             CObj(f).AddRow()
             CObj(f).calculate_total()
-            TestSupport.Answering(Sub() CType(c("BT_post"), Button).PerformClick())
-        End Sub
+            Return Sub() CType(c("BT_post"), Button).PerformClick()
+        End Function
 
         ' The stored voucher's lines as account:debit:credit.
         Private Shared Function Voucher(id As Integer) As String()
@@ -155,32 +160,13 @@ Namespace Tests
             Items()
             Call New MDIParent1().check_register()
             Assert.False(MDIParent1.ispad)
-            ' Records each message box (and answers it) and each opening of Form_buy (and closes it).
-            Dim seen As New List(Of String)
-            Dim answered As New HashSet(Of Form)
-            Using t As New Timer With {.Interval = 20}
-                AddHandler t.Tick, Sub()
-                                       For Each o As Form In New ArrayList(Application.OpenForms)
-                                           If Not o.Visible Then Continue For
-                                           If TypeOf o Is Form_buy Then seen.Add("Form_buy") : o.Close()
-                                           If o.GetType().Name = "MessageBoxForm" AndAlso answered.Add(o) Then
-                                               seen.Add(o.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o))
-                                               o.Controls.OfType(Of Button)().First().PerformClick()
-                                           End If
-                                       Next
-                                   End Sub
-                t.Start()
-                Dim f As New Form_sales()
-                For n As Integer = 1 To 9
-                    Invoice(f, "Ali", {1D, 1D, 10D})
-                Next
-                f.Bt_new.PerformClick()
-                Assert.DoesNotContain("Form_buy", seen)
+            Dim f As New Form_sales()
+            For n As Integer = 1 To 9 ' each post opens the next invoice, the tenth at last (a Form_buy would fail it at the time limit)
                 Invoice(f, "Ali", {1D, 1D, 10D})
-                seen.Clear()
-                f.Bt_new.PerformClick()
-                Assert.Equal({"Your trial version has been expired, Please register it to use it unlimited", "Form_buy"}, seen)
-            End Using
+            Next
+            ' The tenth is posted; the invoice after it is refused: the expiry message, then Form_buy.
+            Dim msgs = StartTests.Playing(Typed(f, "Ali", {1D, 1D, 10D}), StartTests.Sees(Of Form_buy)(Sub(b) b.Close()))
+            Assert.Equal({"Invoice has been saved", "Your trial version has been expired, Please register it to use it unlimited"}, msgs)
         End Sub
 
         <Fact>

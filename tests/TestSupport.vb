@@ -35,20 +35,9 @@ Namespace Tests
             Next
         End Sub
 
-        ' Runs act while a timer answers each message box (and print dialog) it opens as a user would: a click on Yes (or OK).
+        ' Runs act while each message box (and print dialog) it opens is answered as a user would: a click on Yes (or OK).
         Public Sub Answering(ByVal act As Action)
-            Using t As New Timer With {.Interval = 50}
-                AddHandler t.Tick, Sub()
-                                       For Each o As Form In New ArrayList(Application.OpenForms)
-                                           If (o.GetType().Name <> "MessageBoxForm" AndAlso o.GetType().Name <> "DialogForm") OrElse Not o.Visible Then Continue For
-                                           Dim b As Button = o.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text = "Yes" OrElse x.Text = "OK")
-                                           If b IsNot Nothing Then b.PerformClick()
-                                       Next
-                                   End Sub
-                t.Start()
-                act()
-                t.Stop()
-            End Using
+            StartTests.Playing(act)
         End Sub
 
     End Module
