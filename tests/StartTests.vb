@@ -92,7 +92,7 @@ Namespace Tests
             For Each f As Form In seen.Where(Function(x) Not x.Visible AndAlso x.GetType().Assembly Is GetType(Form).Assembly)
                 f.Dispose()
             Next
-            Assert.True(left = 0 AndAlso closed.Count = 0, "after 60 s, closed: " & String.Join(", ", closed) & "; steps left: " & String.Join(", ", todo.Select(Function(x) x.Key)))
+            Assert.True(left = 0 AndAlso closed.Count = 0, "after 60 s, closed: " & String.Join(", ", closed) & "; steps left: " & String.Join(", ", todo.Select(Function(x) x.Key)) & "; messages: " & String.Join(" | ", msgs))
             Return msgs
         End Function
 
