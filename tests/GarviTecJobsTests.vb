@@ -163,21 +163,9 @@ Namespace Tests
                 Using r As garviTec.account_one_reports = Application.OpenForms.OfType(Of garviTec.account_one_reports)().Single()
                     Dim p = r.ReportViewer1.LocalReport.GetParameters()
                     Assert.Equal({"7", #1/15/2024#.ToShortDateString(), "R7"}, {p("JNumber").Values(0), p("JDate").Values(0), p("refno").Values(0)})
-                    ' The viewer's Export > PDF; its save dialog (Mono's own form) gets the file name typed and Save pressed, once.
+                    ' The viewer's Export > PDF; its save dialog gets the file name typed and Save pressed.
                     Dim export = CType(r.ReportViewer1.Controls.OfType(Of ToolStrip)().Single().Items("ExportButton"), ToolStripDropDownButton).DropDownItems("ExportPDF")
-                    Using t As New Timer With {.Interval = 200}
-                        AddHandler t.Tick, Sub()
-                                               Dim d As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
-                                               If d Is Nothing Then Return
-                                               t.Stop()
-                                               d.BeginInvoke(Sub()
-                                                                 d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                                                 d.AcceptButton.PerformClick()
-                                                             End Sub)
-                                           End Sub
-                        t.Start()
-                        export.PerformClick()
-                    End Using
+                    StartTests.Playing(Sub() export.PerformClick(), StartTests.Chooses(file))
                 End Using
             End Using
             Try
