@@ -34,8 +34,9 @@ Namespace Tests
             c.Open()
         End Sub
 
+        ' One acctrans line carrying its account's name, as the voucher forms post it.
         Friend Shared Sub Voucher(ByVal number As Integer, ByVal type As String, ByVal account As Integer, ByVal debit As Decimal, ByVal credit As Decimal, ByVal posted As Boolean)
-            garviTec.Class_center.AddRecordAcctrans(number, "R" & number, type, 0, "", #1/15/2024#, 1, account, "acc " & account, "", debit, credit, "d", "", "", False, "c", "", posted)
+            garviTec.Class_center.AddRecordAcctrans(number, "R" & number, type, 0, "", #1/15/2024#, 1, account, garviTec.Class_center.sql_internal2name(account), "", debit, credit, "d", "", "", False, "c", "", posted)
         End Sub
 
         <Fact>

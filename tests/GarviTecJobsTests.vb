@@ -141,15 +141,13 @@ Namespace Tests
             End Using
         End Sub
 
-        ' Voucher 7: Cash on Hand 100 debit against Rent 100 credit; cash receipt 8 of 40 from Customer #1. Each line
-        ' carries its account's name, as the voucher forms post it.
+        ' Voucher 7: Cash on Hand 100 debit against Rent 100 credit; cash receipt 8 of 40 from Customer #1.
         Private Shared Sub TwoVouchers()
             GarviTecDataSetTests.NewCompany()
-            Dim post = Sub(number As Integer, type As String, account As Integer, debit As Decimal, credit As Decimal) garviTec.Class_center.AddRecordAcctrans(number, "R" & number, type, 0, "", #1/15/2024#, 1, account, garviTec.Class_center.sql_internal2name(account), "", debit, credit, "d", "", "", False, "c", "", True)
-            post(7, "GJ", 60, 100D, 0D)
-            post(7, "GJ", 84, 0D, 100D)
-            post(8, "CI", 60, 40D, 0D)
-            post(8, "CI", 63, 0D, 40D)
+            GarviTecDataSetTests.Voucher(7, "GJ", 60, 100D, 0D, True)
+            GarviTecDataSetTests.Voucher(7, "GJ", 84, 0D, 100D, True)
+            GarviTecDataSetTests.Voucher(8, "CI", 60, 40D, 0D, True)
+            GarviTecDataSetTests.Voucher(8, "CI", 63, 0D, 40D, True)
         End Sub
 
         <Fact>

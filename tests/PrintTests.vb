@@ -10,14 +10,7 @@ Namespace Tests
         ' A book with one saved sales invoice of two lines, as Form_sales' Save posts it; its print form
         ' is shown, which runs the preview.
         Private Shared Function PrintedInvoice() As Form_report_invoice
-            Dim root As String = TestSupport.NewSqlRoot()
-            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(root, "config"))
-            Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Path.Combine(root, "data"))
-            Class_center.Basedibi = "iti_books"
-            Class_center.mmsrv = "(localdb)\talvoviodata"
-            Class_center.tahesh = ";Integrated Security=True;"
-            Assert.True(Class_center.createBaseDB() AndAlso Class_center.AddTablesToBase())
-            Assert.True(Class_center.createBook(1, Class_center.LastNameforBooks(), "Print Co", "", "", "", "", "", "") AndAlso Class_center.addTables())
+            TestSupport.NewBook("Print Co")
             Assert.True(Class_invoices.PostNewInvoice(1, 1, 2, #3/10/2024#, "", "INV-1", "", "", 72001, "", 1, "", ""))
             Class_invoices.PostNewInvoice_rows(0, 2, 1, 0, 1, 2D, 150D, "Phone X1", "")
             Class_invoices.PostNewInvoice_rows(0, 2, 1, 1, 2, 1D, 800D, "Laptop L5", "")
