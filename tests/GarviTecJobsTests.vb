@@ -71,7 +71,7 @@ Namespace Tests
                                               main.NewJournalEntryToolStripMenuItem.PerformClick()
                                           End Sub,
                 StartTests.Sees(Of garviTec.GJEntry)(Sub(f)
-                                                         f.DateTimePicker1.Value = #3/10/2024# : f.TextBox_RefNo.Text = "R-7"
+                                                         f.DateTimePicker1.Value = #3/10/2024# : f.TextBox_RefNo.Text = "R-7" : f.TextBox_Comments.Text = "March rent, part paid"
                                                          f.Button1.PerformClick()
                                                          typed(f.DataGridView1, 60, 4, 100D)
                                                          typed(f.DataGridView1, 84, 5, 60D)
@@ -79,20 +79,24 @@ Namespace Tests
                                                          f.Close()
                                                      End Sub),
                 StartTests.Sees(Of garviTec.GJEntry)(Sub(f)
-                                                         shown = {f.TextBox_internalno.Text, f.DateTimePicker1.Value.ToShortDateString(), f.TextBox_RefNo.Text, f.TextBox_total_debit.Text, f.TextBox_total_credit.Text, f.TextBox_balance_credit.Text}
+                                                         shown = {f.TextBox_internalno.Text, f.DateTimePicker1.Value.ToShortDateString(), f.TextBox_RefNo.Text, f.TextBox_Comments.Text, f.TextBox_total_debit.Text, f.TextBox_total_credit.Text, f.TextBox_balance_credit.Text}
                                                          f.Button_save.PerformClick()
                                                          f.Button1.PerformClick()
                                                          typed(f.DataGridView1, 84, 5, 40D)
                                                          f.Button_save.PerformClick()
                                                          f.Close()
                                                      End Sub))
-            Assert.Equal({"1", #3/10/2024#.ToShortDateString(), "R-7", "100", "60", "40"}, shown) ' voucher 1 is back as it was saved
+            Assert.Equal({"1", #3/10/2024#.ToShortDateString(), "R-7", "March rent, part paid", "100", "60", "40"}, shown) ' voucher 1 is back as it was saved
             Assert.Equal({"Journal number:1 Unposted Has been saved",
                           "Out of balance journal could not be saved" & vbCr & "Journal is out of balance in Credit column as: 40" & vbCr & "Please add new row in Debit with amount:40",
                           "Are you sure to save and post this voucher?", "Journal number:1 Has been saved"}, msgs)
             ' All three lines posted under number 1 (unposted rows are deleted after posting), none under 2.
             Assert.Equal({100D, -100D}, {garviTec.Class_center.account_balance(60), garviTec.Class_center.account_balance(84)})
             Assert.Equal(1, garviTec.Class_center.sql_lastdigit_datafile("acctrans", "number"))
+            Using l As New garviTec.GJ_lists() ' Journals list: every stored line of voucher 1 holds its comment
+                l.Show()
+                Assert.Equal({"March rent, part paid"}, l.Report_DataSet_oneGJ.acctrans.Select(Function(r) r.comments).Distinct())
+            End Using
         End Sub
 
         ' One line on a cash voucher form (cash_in, cash_out, expenseForm), then a blank last row, which posting drops.

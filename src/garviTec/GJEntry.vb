@@ -31,12 +31,13 @@ Public Class GJEntry
 
 
         ' Only unposted rows are loaded, so a voucher saved temporarily reappears here, with its
-        ' number, date and reference from its first row (the columns newrowadd copies them to)
-        ' and its balances.
+        ' number, date, comment and reference from its first row (the columns newrowadd copies
+        ' them to) and its balances.
         If Me.AcctransTableAdapter.FillByUnPosted(Me.DataSet_acctrans.acctrans) > 0 Then
             TextBox_internalno.Text = DataGridView1(8, 0).Value
             DateTimePicker1.Value = DataGridView1(7, 0).Value
             TextBox_RefNo.Text = DataGridView1(12, 0).Value.ToString
+            TextBox_Comments.Text = DataGridView1(9, 0).Value.ToString
             calculatebalances()
         Else
             ' The next voucher number is one more than the value sql_lastdigit_datafile returns for
