@@ -25,6 +25,8 @@ Namespace Tests
             Using f As Form_report_invoice = PrintedInvoice()
                 Dim rows = CType(f.ReportViewer2.LocalReport.DataSources(0).Value, BindingSource).List.Cast(Of DataRowView)()
                 Assert.Equal({"Phone X1 300", "Laptop L5 800"}, rows.Select(Function(r) r("itemDescrption") & " " & CDec(r("qty")) * CDec(r("price"))).ToArray())
+                ' Each line carries the sort number and total that Preview wrote into the report's rows.
+                Assert.Equal({"1 300", "2 800"}, rows.Select(Function(r) r("sortno") & " " & r("Total")).ToArray())
                 Assert.Equal("1,100", f.ReportViewer2.LocalReport.GetParameters()("para_total").Values(0))
             End Using
         End Sub

@@ -28,7 +28,8 @@ Public Class Form_report_invoice
 
     Sub print2()
         Me.Text = "Print Invoice No:" & Tx_invoiceID.Text.ToString.Trim
-        Me.Invoice_detailsTableAdapter.FillByInvoiceID(Me.DataSet_invoice.invoice_details, Tx_invoiceID.Text)
+        ' Loaded only when not yet held: a refill would drop the sortno and Total Preview wrote.
+        If DataSet_invoice.invoice_details.Select("invoiceID = " & Val(Tx_invoiceID.Text)).Length = 0 Then Me.Invoice_detailsTableAdapter.FillByInvoiceID(Me.DataSet_invoice.invoice_details, Tx_invoiceID.Text)
 
         ReportViewer1.ResetPageSettings()
         ' Both layouts follow the form's text direction.
