@@ -235,10 +235,15 @@ Namespace Microsoft.Reporting.WinForms
                 Dim h As Single = text.Height
                 Dim columns As Integer = CInt(Math.Floor(bounds.Width * 100 / text.Width))
                 g.SetClip(bounds)
-                Do While index < lines.Count AndAlso (y + h <= bounds.Bottom OrElse y = bounds.Top)
+                Do While index < lines.Count
                     WrapLine(lines, index, columns)
-                    g.DrawString(lines(index), f, Brushes.Black, bounds.Left, y)
-                    y += h
+                    ' Each line as high as it is drawn (Mono draws a line that needs another font, as Persian does, lower
+                    ' and taller), and lowered by what its glyphs reach above its top (a bar, |), so no line touches the next.
+                    Dim drawn As Single = g.MeasureString(lines(index), f).Height
+                    Dim lineHeight As Single = Math.Max(h, drawn)
+                    If y + lineHeight > bounds.Bottom AndAlso y > bounds.Top Then Exit Do
+                    g.DrawString(lines(index), f, Brushes.Black, bounds.Left, y + drawn - g.MeasureString(lines(index), f, PointF.Empty, StringFormat.GenericTypographic).Height)
+                    y += lineHeight
                     index += 1
                 Loop
                 g.ResetClip()
@@ -251,7 +256,8 @@ Namespace Microsoft.Reporting.WinForms
         ''' rest, indented, is put in as the next line, so every value of the line is on the page.
         ''' </summary>
         Friend Shared Sub WrapLine(lines As List(Of String), index As Integer, columns As Integer)
-            Dim line As String = lines(index).TrimEnd()
+            ' Measured with its trailing blanks: a heading and its rows, padded to the same column widths, wrap alike.
+            Dim line As String = lines(index)
             columns = Math.Max(columns, 8)
             If line.Length <= columns Then Return
             Dim cut As Integer = line.LastIndexOf(" | ", Math.Min(columns + 2, line.Length - 1), StringComparison.Ordinal)
