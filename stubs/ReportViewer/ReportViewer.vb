@@ -228,7 +228,7 @@ Namespace Microsoft.Reporting.WinForms
         ''' clip of bounds: on a printer's page Mono draws no text given a layout rectangle.
         ''' </summary>
         Friend Shared Sub DrawLines(g As Graphics, bounds As Rectangle, lines As List(Of String), ByRef index As Integer)
-            Using f As New Font(FontFamily.GenericMonospace, 8)
+            Using f As New Font("DejaVu Sans Mono", 8)
                 Dim y As Single = bounds.Top
                 ' Lines and columns as the text is drawn (on a printer's page Mono draws it larger than GetHeight says).
                 Dim text As SizeF = g.MeasureString(New String("0"c, 100), f)
@@ -239,10 +239,14 @@ Namespace Microsoft.Reporting.WinForms
                     WrapLine(lines, index, columns)
                     ' Each line as high as it is drawn (Mono draws a line that needs another font, as Persian does, lower
                     ' and taller), and lowered by what its glyphs reach above its top (a bar, |), so no line touches the next.
-                    Dim drawn As Single = g.MeasureString(lines(index), f).Height
+                    ' A left-to-right mark first and before each column separator keeps the columns left to right, in the
+                    ' heading's order, where a value is Persian (else a line starting with it is drawn right to left, and a
+                    ' number after it joins it).
+                    Dim line As String = ChrW(&H200E) & lines(index).Replace(" | ", ChrW(&H200E) & " | ")
+                    Dim drawn As Single = g.MeasureString(line, f).Height
                     Dim lineHeight As Single = Math.Max(h, drawn)
                     If y + lineHeight > bounds.Bottom AndAlso y > bounds.Top Then Exit Do
-                    g.DrawString(lines(index), f, Brushes.Black, bounds.Left, y + drawn - g.MeasureString(lines(index), f, PointF.Empty, StringFormat.GenericTypographic).Height)
+                    g.DrawString(line, f, Brushes.Black, bounds.Left, y + drawn - g.MeasureString(line, f, PointF.Empty, StringFormat.GenericTypographic).Height)
                     y += lineHeight
                     index += 1
                 Loop
