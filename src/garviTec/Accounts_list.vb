@@ -77,22 +77,23 @@ Public Class Accounts_list
 
         Me.AccountsTableAdapter.FillByHits(Me.Data_tablesDataSet_accounts_hits.accounts)
         If Me.Data_tablesDataSet_accounts_hits.accounts.Count > 0 Then
-            ' The Top Hits group is keyed "1000", and its children are keyed INTERNAL plus "th";
-            ' the Enter handler depends on that suffix.
-            TreeView_accounts.Nodes.Add("1000", "Top Hits")
-            TreeView_accounts.Nodes("1000").NodeFont = _
+            ' The Top Hits group is keyed "TopHits", which is not numeric, so it never matches an
+            ' account's INTERNAL key; its children are keyed INTERNAL plus "th", and the Enter handler
+            ' depends on that suffix.
+            TreeView_accounts.Nodes.Add("TopHits", "Top Hits")
+            TreeView_accounts.Nodes("TopHits").NodeFont = _
                         New Drawing.Font(TreeView_accounts.Font, Drawing.FontStyle.Bold)
-            TreeView_accounts.Nodes("1000").ForeColor = Color.BurlyWood
-            TreeView_accounts.Nodes("1000").BackColor = Color.Violet
-            ' Up to six hit rows are all listed; with seven or more only rows 0 to 4 are listed,
+            TreeView_accounts.Nodes("TopHits").ForeColor = Color.BurlyWood
+            TreeView_accounts.Nodes("TopHits").BackColor = Color.Violet
+            ' Up to five hit rows are all listed; with six or more only rows 0 to 4 are listed,
             ' in the order FillByHits returns.
-            If Me.Data_tablesDataSet_accounts_hits.accounts.Count - 1 < 6 Then
+            If Me.Data_tablesDataSet_accounts_hits.accounts.Count - 1 < 5 Then
                 For i As Integer = 0 To Me.Data_tablesDataSet_accounts_hits.accounts.Count - 1
-                    TreeView_accounts.Nodes("1000").Nodes.Add(Me.Data_tablesDataSet_accounts_hits.accounts.Item(i).INTERNAL.ToString & "th", Me.Data_tablesDataSet_accounts_hits.accounts.Item(i).NAME.ToString)
+                    TreeView_accounts.Nodes("TopHits").Nodes.Add(Me.Data_tablesDataSet_accounts_hits.accounts.Item(i).INTERNAL.ToString & "th", Me.Data_tablesDataSet_accounts_hits.accounts.Item(i).NAME.ToString)
                 Next
             Else
                 For i As Integer = 0 To 4
-                    TreeView_accounts.Nodes("1000").Nodes.Add(Me.Data_tablesDataSet_accounts_hits.accounts.Item(i).INTERNAL.ToString & "th", Me.Data_tablesDataSet_accounts_hits.accounts.Item(i).NAME.ToString)
+                    TreeView_accounts.Nodes("TopHits").Nodes.Add(Me.Data_tablesDataSet_accounts_hits.accounts.Item(i).INTERNAL.ToString & "th", Me.Data_tablesDataSet_accounts_hits.accounts.Item(i).NAME.ToString)
                 Next
 
             End If
@@ -233,9 +234,11 @@ Public Class Accounts_list
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Me.TreeView_accounts.Visible = False
         collapser()
-        find_expand_type(TextBox1.Text)
-        find_expand_group(TextBox1.Text)
-        find_expand_account(TextBox1.Text)
+        If TextBox1.Text.Trim.Length > 0 Then
+            find_expand_type(TextBox1.Text)
+            find_expand_group(TextBox1.Text)
+            find_expand_account(TextBox1.Text)
+        End If
 
         Me.TreeView_accounts.Visible = True
         TreeView_accounts.Refresh()
