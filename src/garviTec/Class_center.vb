@@ -78,7 +78,7 @@ Public Class Class_center
         cmd1.Parameters("@voucherNo").Value = pvoucherno
         cmd1.Parameters("@Type").Value = ptype
         cmd1.Parameters("@Invoice").Value = pinvoice
-        cmd1.Parameters("@InvType").Value = 0
+        cmd1.Parameters("@InvType").Value = pinvtype
         cmd1.Parameters("@date").Value = pdate
         cmd1.Parameters("@SortNo").Value = psortno
         cmd1.Parameters("@AccountNo").Value = paccountno
@@ -102,9 +102,13 @@ Public Class Class_center
         cmd1.CommandText = sSQL
         ' Returns the rows affected, which is 1 for this single-row insert. A failed insert raises
         ' an exception instead of returning 0.
-        rslt = cmd1.ExecuteNonQuery()
-        sqlcnt.Close()
-        cmd1.Dispose()
+        Try
+            rslt = cmd1.ExecuteNonQuery()
+        Finally
+            sqlcnt.Close()
+            cmd1.Dispose()
+            sqlcnt.Dispose()
+        End Try
         Return rslt
     End Function
     '
@@ -159,8 +163,8 @@ Public Class Class_center
             ConvertNum = FindNumber(CLng(Input))
             Exit Function
         End If
-        strInput = Input
-        lngDigits = Input.ToString.Length
+        strInput = CLng(Input).ToString
+        lngDigits = strInput.Length
         Do
             If lngDigits - 3 <= 0 Then Exit Do
             ' Commas are inserted from the right in steps of three. Each insert lies to the left
@@ -173,7 +177,7 @@ Public Class Class_center
         ' lngDigits restarts at the full length and drops by 3 per group, so at each group it
         ' counts the digits from that group's first digit to the end. For 1234567, group "1" sees
         ' 7 (Million) and group "234" sees 4 (Thousand).
-        lngDigits = Input.ToString.Length
+        lngDigits = CLng(Input).ToString.Length
         lngCtr = 0
         For Each strVal In Groups
             ' Group strings keep their leading zeros, such as "005", and CLng reads them as plain
@@ -328,7 +332,7 @@ Public Class Class_center
         Dim strconnect As String
         strconnect = "Data Source = " + companydatafile
         'by default the active database is selected.
-        sSQL = "select hits from accounts where internal=" + cinternal.ToString
+        sSQL = "select type from accounts where internal=" + cinternal.ToString
         Dim cmd1 As New SqlCeCommand
         Dim sqlcnt As New SqlCeConnection()
         cmd1.Connection = sqlcnt
@@ -855,10 +859,13 @@ Public Class Class_center
         End Select
         ' The command runs only when a case set the text. Creating a table that already exists
         ' raises an error, so each value should be run once per file.
-        If scmd.CommandText.Length > 0 Then scmd.ExecuteNonQuery()
-        sconn.Close()
-        scmd.Dispose()
-        sconn.Dispose()
+        Try
+            If scmd.CommandText.Length > 0 Then scmd.ExecuteNonQuery()
+        Finally
+            sconn.Close()
+            scmd.Dispose()
+            sconn.Dispose()
+        End Try
         ' Always True. Failures surface as exceptions.
         Return True
     End Function
