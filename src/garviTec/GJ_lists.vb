@@ -17,6 +17,7 @@ Public Class GJ_lists
         Me.AcctransTableAdapter.Connection.ConnectionString = constringupdate
         Me.AcctransTableAdapter.Connection.Open()
         Me.AcctransTableAdapter.FillByGJournals(Me.DataSet_acctrans.acctrans)
+        Me.AcctransTableAdapter.Connection.Close()
         ' With no vouchers, the notice is shown and focus goes to its close button.
         If Me.DataSet_acctrans.acctrans.Count > 0 Then
             Me.GroupBox_norecord.Visible = False
@@ -25,6 +26,7 @@ Public Class GJ_lists
             Me.AcctransTableAdapter1.Connection.ConnectionString = constringupdate
             Me.AcctransTableAdapter1.Connection.Open()
             Me.AcctransTableAdapter1.FillBy(Me.Report_DataSet_oneGJ.acctrans, Me.Label_voucherno.Text)
+            Me.AcctransTableAdapter1.Connection.Close()
             Me.DataGridView1.Refresh()
             ' The first voucher became current while the grid had no rows yet: its date and reference
             ' for Print are taken now that its rows are on the grid.
