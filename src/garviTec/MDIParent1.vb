@@ -87,9 +87,9 @@ Public Class MDIParent1
     End Sub
 
     Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        ' Closing this window ends the program through its Disposed handler. The startup window
+        ' cannot be shown again here: it closes itself at once, reopening this window.
         Me.Close()
-        startup.WindowState = FormWindowState.Normal
-        startup.Show()
     End Sub
 
 
@@ -137,8 +137,7 @@ Public Class MDIParent1
     End Sub
 
     Private Sub OnlineManualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnlineManualToolStripMenuItem.Click
-        Dim webbrowser_help1 As New WebBrowser
-        webbrowser_help1.Navigate("http://www.talvovio.example/help/?id=1")
+        System.Diagnostics.Process.Start("http://www.talvovio.example/help/?id=1")
     End Sub
 
     Private Sub RegisterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterToolStripMenuItem.Click
@@ -147,18 +146,15 @@ Public Class MDIParent1
     End Sub
 
     Private Sub EmailToSupportToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailToSupportToolStripMenuItem1.Click
-        Dim webbrowser_help4 As New WebBrowser
-        webbrowser_help4.Navigate("http://www.talvovio.example/contactus/?id=1")
+        System.Diagnostics.Process.Start("http://www.talvovio.example/contactus/?id=1")
     End Sub
 
     Private Sub VisitOurWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisitOurWebToolStripMenuItem.Click
-        Dim webbrowser_help5 As New WebBrowser
-        webbrowser_help5.Navigate("http://www.talvovio.example/?id=1")
+        System.Diagnostics.Process.Start("http://www.talvovio.example/?id=1")
     End Sub
 
     Private Sub CheckLastVersionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckLastVersionToolStripMenuItem.Click
-        Dim webbrowser_help6 As New WebBrowser
-        webbrowser_help6.Navigate("http://www.talvovio.example/updates/?id=1")
+        System.Diagnostics.Process.Start("http://www.talvovio.example/updates/?id=1")
     End Sub
 
     Private Sub JournalBookToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JournalBookToolStripMenuItem.Click
@@ -334,10 +330,12 @@ Public Class MDIParent1
             ' The MemoryStream is left open because an Image made by FromStream needs its stream
             ' for as long as the image is used.
             Dim ms As New MemoryStream(blob)
+            Dim oldLogo As Image = PictureBox_logo.BackgroundImage
             ' After these three steps, Image and BackgroundImage both hold the decoded logo.
             PictureBox_logo.Image = PictureBox_logo.BackgroundImage
             PictureBox_logo.BackgroundImage = Image.FromStream(ms)
             PictureBox_logo.Image = PictureBox_logo.BackgroundImage
+            If oldLogo IsNot Nothing Then oldLogo.Dispose()
         End If
 
     End Sub
