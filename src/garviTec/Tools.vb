@@ -308,7 +308,7 @@ Public Class shamsi
             Feb29 = 366
         Else
             AddOne = 79
-            Feb29 = 365
+            Feb29 = If(System.DateTime.IsLeapYear(gYear), 366, 365)
         End If
 
         NewDayOfYear = AddOne + TempDayOfYear
@@ -467,10 +467,14 @@ Public Class shamsi
     Public Sub AddDay(DayToAdd As Integer)
         ' This walks month by month while the total overflows the current month. Example:
         ' Farvardin 25 plus 10 gives 35, which is over 31, so the date becomes Ordibehesht 4. A
-        ' negative DayToAdd never enters the loop.
+        ' negative DayToAdd skips this loop and walks back through the second one.
         Do While DayToAdd + Me.Day > Me.NumberOfMonthDays(Me.Month, Me.Year)
             DayToAdd -= Me.NumberOfMonthDays(Me.Month, Me.Year)
             Me.AddMonth(1)
+        Loop
+        Do While DayToAdd + Me.Day < 1
+            Me.AddMonth(-1)
+            DayToAdd += Me.NumberOfMonthDays(Me.Month, Me.Year)
         Loop
         Me.Day += DayToAdd
     End Sub
@@ -494,9 +498,9 @@ Public Class shamsi
     Public Sub AddMonth(MonthToAdd As Integer)
         ' Whole years go to AddYear and the remainder is added here. Example: adding 14 gives one
         ' year plus two months. Day is never adjusted to the new month's length.
-        Dim tmpMonth As Integer = MonthToAdd Mod 12
         Dim YearToAdd As Integer = Int(MonthToAdd / 12)
-        If YearToAdd >= 1 Then
+        Dim tmpMonth As Integer = MonthToAdd - YearToAdd * 12
+        If YearToAdd <> 0 Then
             Me.AddYear(YearToAdd)
         End If
 
