@@ -58,6 +58,10 @@ Public Class acc_statement_report
         Me.DataSet_acctrans_report_001.acctrans.Clear()
         ProgressBar_wait.Value = 30
         adp_report.Fill(Me.DataSet_acctrans_report_001.acctrans)
+        adp_report.Dispose()
+        cmd_report.Dispose()
+        con_report.Close()
+        con_report.Dispose()
         ProgressBar_wait.Value = 40
         ' An account with no rows stops here, before calculatebalance, which reads the first and
         ' last rows.
@@ -119,9 +123,12 @@ Public Class acc_statement_report
             On Error GoTo L0
             If Not DataSet_acctrans_report_001.acctrans(i).IscreditaNull Then lastbalance = lastbalance - DataSet_acctrans_report_001.acctrans(i).credita
 ' A missing debit likewise leaves the balance unchanged.
-L0:         On Error GoTo L1
+L0:         On Error GoTo -1
+            On Error GoTo L1
             If Not DataSet_acctrans_report_001.acctrans(i).IsdebitNull Then lastbalance = lastbalance + DataSet_acctrans_report_001.acctrans(i).debit
-L1:         DataSet_acctrans_report_001.acctrans(i).balance = lastbalance
+L1:         On Error GoTo -1
+            DataSet_acctrans_report_001.acctrans(i).balance = lastbalance
+            On Error GoTo 0
             If DataSet_acctrans_report_001.acctrans(i).IsRPDETAILSNull Then DataSet_acctrans_report_001.acctrans(i).RPDETAILS = "-"
             ' Known type codes replace the details with a label and the entry number, and the
             ' row's own details are then appended. For example, type GJ, number 12 and details
