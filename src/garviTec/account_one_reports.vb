@@ -23,15 +23,18 @@ Public Class account_one_reports
 
             Dim jnumber As New ReportParameter("JNumber", TextBox1.Text, True)
             Dim refno As New ReportParameter("refno", Label_refno.Text, True)
-            Dim jdate As New ReportParameter("date", Label_date.Text, True)
+            Dim jdate As New ReportParameter("JDate", Label_date.Text, True)
 
 
             ReportViewer1.LocalReport.SetParameters(Comments)
             ReportViewer1.LocalReport.SetParameters(jnumber)
             ReportViewer1.LocalReport.SetParameters(refno)
 
+            ReportViewer1.LocalReport.SetParameters(jdate)
+
             ' Fill has no voucher filter, so every acctrans row is loaded.
             Me.acctransTableAdapter.Fill(Me.Report_DataSet_oneGJ.acctrans)
+            Me.acctransTableAdapter.Connection.Close()
             Me.ReportViewer1.RefreshReport()
 
         End If
@@ -71,6 +74,7 @@ Public Class account_one_reports
 
         ' ClearBeforeFill is set, so earlier rows are replaced.
         Me.acctransTableAdapter.FillBy(Me.Report_DataSet_oneGJ.acctrans, TextBox1.Text)
+        Me.acctransTableAdapter.Connection.Close()
         Me.ReportViewer1.RefreshReport()
 
 
