@@ -45,6 +45,9 @@ Public Class account_statement
         If oldbalance < 0 Then
             TextBox_balance.Text = Format(Math.Abs(oldbalance), "N2").ToString + " Cr"
         End If
+        If oldbalance = 0 Then
+            TextBox_balance.Text = Format(Math.Abs(oldbalance), "N2").ToString
+        End If
         Label_daterange.Text = "From: " + FormatDateTime(accstartdate, DateFormat.ShortDate).ToString + ControlChars.NewLine + "To: " + FormatDateTime(accstopdate, DateFormat.ShortDate).ToString
         Label_dtow.Text = Class_center.ConvertNum(Math.Abs(oldbalance))
         Button_print.Enabled = True
@@ -71,11 +74,18 @@ Public Class account_statement
         sqlcm.Connection = dbcon
         sqlcm.CommandType = CommandType.Text
         dbcon.Open()
-        sqlcm.CommandText = sql
-        sqlcm.Parameters.AddWithValue("@internal", CDbl(Text_N_accountcode.Text))
-        dbAdapter.SelectCommand = sqlcm
-        DataSet_account_statement.acctrans.Clear()
-        dbAdapter.Fill(DataSet_account_statement.acctrans)
+        Try
+            sqlcm.CommandText = sql
+            sqlcm.Parameters.AddWithValue("@internal", CDbl(Text_N_accountcode.Text))
+            dbAdapter.SelectCommand = sqlcm
+            DataSet_account_statement.acctrans.Clear()
+            dbAdapter.Fill(DataSet_account_statement.acctrans)
+        Finally
+            dbAdapter.Dispose()
+            sqlcm.Dispose()
+            dbcon.Close()
+            dbcon.Dispose()
+        End Try
         If DataSet_account_statement.acctrans.Rows.Count = 0 Then
             MsgBox("This account has no transaction in general journal")
             Button_print.Enabled = False
@@ -83,6 +93,7 @@ Public Class account_statement
             Text_N_accountcode.Text = 0
             Label_daterange.Text = ""
             Label_dtow.Text = ""
+            TextBox_balance.Text = ""
             Text_N_accountcode.Focus()
         Else
             calculatebalance()
