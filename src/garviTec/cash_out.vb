@@ -17,7 +17,7 @@ Public Class cash_out
         For index As Integer = DataGridView1.Rows.Count - 1 To 0 Step -1
             ' A row is dropped when its payee name (column 2) is blank or its amount (column 4) is
             ' null or zero.
-            If IsDBNull(DataGridView1(2, index).Value) Or DataGridView1(2, index).Value.ToString().Trim() = "" Or IsDBNull(DataGridView1(4, index).Value) = True Or DataGridView1(4, index).Value = 0 Then
+            If IsDBNull(DataGridView1(2, index).Value) OrElse DataGridView1(2, index).Value.ToString().Trim() = "" OrElse IsDBNull(DataGridView1(4, index).Value) = True OrElse DataGridView1(4, index).Value = 0 Then
                 DataGridView1.Rows.Remove(DataGridView1.Rows(index))
             End If
         Next
@@ -29,11 +29,15 @@ Public Class cash_out
             Exit Sub
         End If
         If MessageBox.Show("Are you sure to save and post this voucher?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = vbYes Then
-            ' Blank rows are dropped only after the empty check above. A voucher holding only
-            ' blank rows therefore gets past that check, and the loop posts nothing.
+            ' Blank rows are dropped only after the empty check above, so the count is checked
+            ' again once they are removed.
             deleteBlankRow()
+            If DataGridView1.Rows.Count = 0 Then
+                MsgBox("Please add rows of voucher first !")
+                Exit Sub
+            End If
             Dim cashaccountinternal As Integer = ComboBox1.SelectedValue
-            Dim cashaccountname As String = ComboBox1.SelectedText
+            Dim cashaccountname As String = ComboBox1.Text
             Dim descrip As String
             Dim internal As Integer
             Dim accnm As String
@@ -49,7 +53,7 @@ Public Class cash_out
 
                 ' Each grid row posts two lines with the same voucher number, type "CO" and row
                 ' index. The cash account gets the amount in the second amount slot.
-                value2 = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CO", 0, "", DateTimePicker1.Value.ToShortDateString, index, ComboBox1.SelectedValue, ComboBox1.SelectedText, "", 0, debitamt, descrip, "Cash Payment: " & descrip, "پرداخت نقدی", False, TextBox_Comments.Text, "شرح فارسی", True)
+                value2 = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CO", 0, "", DateTimePicker1.Value.ToShortDateString, index, ComboBox1.SelectedValue, cashaccountname, "", 0, debitamt, descrip, "Cash Payment: " & descrip, "پرداخت نقدی", False, TextBox_Comments.Text, "شرح فارسی", True)
                 ' The payee line swaps the two amount slots, so it holds the opposite side of the
                 ' same amount.
                 value2 = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CO", 0, "", DateTimePicker1.Value.ToShortDateString, index, internal, accnm, "", debitamt, 0, descrip, "Cash Receipt: " & descrip, "دریافت نقدی", False, TextBox_Comments.Text, "شرح فارسی", True)
@@ -119,6 +123,13 @@ Public Class cash_out
         End If
     End Sub
 
+    ' The grid's own Enter handling moves the current cell down a row before KeyPress runs, so the
+    ' row Enter was pressed on is kept here.
+    Private enterrow As Integer
+    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1.CurrentCell IsNot Nothing Then enterrow = DataGridView1.CurrentCell.RowIndex
+    End Sub
+
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         ' Chr(46) is the period character; pressing it in the payee number column offers to delete
         ' the row.
@@ -134,15 +145,15 @@ Public Class cash_out
                 SendKeys.Send("{tab}")
             End If
             If DataGridView1.CurrentCell.ColumnIndex = 1 Then
-                If (DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value.ToString.Trim.Length = 0 Or DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value = 0) Then
+                If (DataGridView1.Item(1, enterrow).Value.ToString.Trim.Length = 0 OrElse DataGridView1.Item(1, enterrow).Value = 0) Then
                     Accounts_list.TextBox1.Text = ""
                     ' The picker's result is reset to 0 first, so closing it without a choice
                     ' writes nothing to the row.
                     vendors.Label_selectedInternal.Text = 0
                     vendors.ShowDialog()
                     If Int32.Parse(vendors.Label_selectedInternal.Text) > 0 Then
-                        DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value = Int32.Parse(vendors.Label_selectedInternal.Text)
-                        DataGridView1.Item(2, AcctransBindingSource.Count - 1).Value = vendors.Label_SelectedCustomerName.Text
+                        DataGridView1.Item(1, enterrow).Value = Int32.Parse(vendors.Label_selectedInternal.Text)
+                        DataGridView1.Item(2, enterrow).Value = vendors.Label_SelectedCustomerName.Text
                     End If
                 End If
                 ' Two tabs go from the payee number, past the name column, to Details.
