@@ -15,11 +15,12 @@ Public Class customers
         End If
 
         Me.AccountsTableAdapter.FillByAccountsReceivable(Me.Data_tablesDataSet_accounts.accounts)
+        Me.AccountsTableAdapter.Connection.Close()
 
     End Sub
 
     Private Sub DataGridView_main_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView_main.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso Me.DataGridView_main.CurrentRow IsNot Nothing Then
             Me.Label_selectedInternal.Text = Me.DataGridView_main.CurrentRow.Cells(Column_internal2.Name).Value
             Me.Label_SelectedCustomerName.Text = Me.DataGridView_main.CurrentRow.Cells(Column_accname.Name).Value
             Me.Close()
