@@ -73,31 +73,34 @@ Public Class customers_list
         End If
     End Sub
 
+    Private Sub Accounts_list_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        AccountsTableAdapter.Connection.Close()
+    End Sub
+
     Public Sub fulfill()
         'deleting old nodes ---------------------------------------------------------------------------
         TreeView_accounts.Nodes.Clear()
         'loading top hits -----------------------------------------------------------------------------
         AccountsTableAdapter.FillByHits(Data_tablesDataSet_accounts_hits.accounts)
         If Data_tablesDataSet_accounts_hits.accounts.Count > 0 Then
-            ' A level-0 account whose INTERNAL is 1000 would get the same key. The string indexer
-            ' returns the first node with that key, which is this one, because it is added first.
-            TreeView_accounts.Nodes.Add("1000", "Top Hits")
-            TreeView_accounts.Nodes("1000").NodeFont = New Font(TreeView_accounts.Font, FontStyle.Bold)
-            TreeView_accounts.Nodes("1000").ForeColor = Color.BurlyWood
-            TreeView_accounts.Nodes("1000").BackColor = Color.Violet
-            ' Up to 6 hit rows are all listed; with 7 or more, only the first 5 (i = 0 to 4) are
+            ' The key is not numeric, so it never matches an account's INTERNAL key.
+            TreeView_accounts.Nodes.Add("TopHits", "Top Hits")
+            TreeView_accounts.Nodes("TopHits").NodeFont = New Font(TreeView_accounts.Font, FontStyle.Bold)
+            TreeView_accounts.Nodes("TopHits").ForeColor = Color.BurlyWood
+            TreeView_accounts.Nodes("TopHits").BackColor = Color.Violet
+            ' Up to 5 hit rows are all listed; with 6 or more, only the first 5 (i = 0 to 4) are
             ' listed.
-            If Data_tablesDataSet_accounts_hits.accounts.Count - 1 < 6 Then
+            If Data_tablesDataSet_accounts_hits.accounts.Count - 1 < 5 Then
                 For i = 0 To Data_tablesDataSet_accounts_hits.accounts.Count - 1
                     ' Top Hits children are keyed INTERNAL + "th", e.g. 5012 becomes "5012th". The
                     ' Enter handler relies on this suffix to tell them apart and strips it to get
                     ' the account back.
-                    TreeView_accounts.Nodes("1000").Nodes.Add(Data_tablesDataSet_accounts_hits.accounts(i).INTERNAL.ToString + "th", _
+                    TreeView_accounts.Nodes("TopHits").Nodes.Add(Data_tablesDataSet_accounts_hits.accounts(i).INTERNAL.ToString + "th", _
                       Data_tablesDataSet_accounts_hits.accounts(i).NAME.ToString)
                 Next
             Else
                 For i = 0 To 4
-                    TreeView_accounts.Nodes("1000").Nodes.Add(Data_tablesDataSet_accounts_hits.accounts(i).INTERNAL.ToString + "th", _
+                    TreeView_accounts.Nodes("TopHits").Nodes.Add(Data_tablesDataSet_accounts_hits.accounts(i).INTERNAL.ToString + "th", _
                       Data_tablesDataSet_accounts_hits.accounts(i).NAME.ToString)
                 Next
             End If
@@ -267,7 +270,7 @@ Public Class customers_list
         ' " becomes "a". Setting Text re-runs the search through TextChanged.
         If Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8 Then
 
-            If TextBox1.Text.Length > 0 Then
+            If TextBox1.Text.Trim.Length > 0 Then
                 TextBox1.Text = TextBox1.Text.Substring(0, TextBox1.Text.Trim.Length - 1)
             Else
                 TreeView_accounts.Visible = False
