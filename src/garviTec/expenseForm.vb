@@ -17,9 +17,9 @@ Public Class expenseForm
             ' A row is dropped when its account name (column 2) is blank or its amount (column 4)
             ' is null or zero.
             If IsDBNull(DataGridView1.Item(2, i).Value) _
-            Or DataGridView1.Item(2, i).Value.ToString().Trim = "" _
-            Or IsDBNull(DataGridView1.Item(4, i).Value) = True _
-            Or DataGridView1.Item(4, i).Value = 0 _
+            OrElse DataGridView1.Item(2, i).Value.ToString().Trim = "" _
+            OrElse IsDBNull(DataGridView1.Item(4, i).Value) = True _
+            OrElse DataGridView1.Item(4, i).Value = 0 _
             Then DataGridView1.Rows.Remove(DataGridView1.Rows.Item(i))
         Next i
 
@@ -36,6 +36,7 @@ Public Class expenseForm
         If MessageBox.Show("Are you sure to save and post this voucher?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             ' Blank rows go first so that every row read below has a name and a non-zero amount.
             deleteBlankRow()
+            If DataGridView1.Rows.Count = 0 Then MsgBox("Please add rows of voucher first !") : Exit Sub
             Dim cashaccount As Integer = ComboBox1.SelectedValue
             Dim cashaccountName = ComboBox1.SelectedText
 
@@ -47,13 +48,13 @@ Public Class expenseForm
                 detail = DataGridView1.Item(3, i).Value
                 debit = DataGridView1.Item(4, i).Value
                 ' Cash side. The amount goes in the slot after the zero, the mirror of the expense
-                ' record below. Sort number is i + 1.
-                num = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CH", 0, "", DateTimePicker1.Value.ToShortDateString, i + 1, _
+                ' record below. Sort number is i * 2 + 1.
+                num = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CH", 0, "", DateTimePicker1.Value.ToShortDateString, i * 2 + 1, _
                                             ComboBox1.SelectedValue, ComboBox1.Text.Trim, "", 0, debit, detail, "General Expense: " + detail, "پرداخت هزینه عمومی", _
                                             False, TextBox_Comments.Text, "شرح فارسی", True)
 
-                ' Expense side. The amount goes in the slot before the zero. Sort number is i + 2.
-                num = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CH", 0, "", DateTimePicker1.Value.ToShortDateString, i + 2, _
+                ' Expense side. The amount goes in the slot before the zero. Sort number is i * 2 + 2.
+                num = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CH", 0, "", DateTimePicker1.Value.ToShortDateString, i * 2 + 2, _
                                         accno, accountname, "", debit, 0, detail, "General Expense: " + detail, "هزینه عمومی", _
                                         False, TextBox_Comments.Text, "شرح فارسی", True)
             Next i
@@ -90,7 +91,7 @@ Public Class expenseForm
     End Sub
 
     Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
-        ' Zeroed first because calculatebalances and totalamount both add onto the current text.
+        ' Zeroed first so the total starts from nothing when neither sum below runs.
         TextBox_total.Text = 0
         ' As in GJEntry: clearing the voucher makes Mono's grid leave its current cell before it
         ' drops its rows; with no row left there is no last row to read.
@@ -114,10 +115,17 @@ Public Class expenseForm
             End If
         End If
     End Sub
+    ' The grid's own Enter handling moves the current cell down a row before KeyPress runs, so the
+    ' row Enter was pressed on is kept here.
+    Private enterrow As Integer
+    Private Sub DataGridView1_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyDown
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1.CurrentCell IsNot Nothing Then enterrow = DataGridView1.CurrentCell.RowIndex
+    End Sub
     Private Sub DataGridView1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DataGridView1.KeyPress
         If e.KeyChar = "."c Then
-            ' A "." typed in the account column removes the current row.
-            If DataGridView1.CurrentCell.ColumnIndex = 1 Then : MsgBox("Delete row?") : AcctransBindingSource.RemoveCurrent()
+            ' A "." typed in the account column removes the current row once the user confirms.
+            If DataGridView1.CurrentCell.ColumnIndex = 1 Then
+                If MsgBox("Delete row?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then AcctransBindingSource.RemoveCurrent()
             End If
         End If
 
@@ -126,11 +134,11 @@ Public Class expenseForm
             End If
             If DataGridView1.CurrentCell.ColumnIndex = 1 Then
                 ' Enter on an empty or zero account code opens Accounts_list (accounttypes = 1)
-                ' and copies its choice into the last row. The two tabs then skip the name column.
-                If DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value.ToString.Trim.Length = 0 Or DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value = 0 Then
+                ' and copies its choice into that row. The two tabs then skip the name column.
+                If DataGridView1.Item(1, enterrow).Value.ToString.Trim.Length = 0 OrElse DataGridView1.Item(1, enterrow).Value = 0 Then
                     Accounts_list.TextBox1.Text = "" : Accounts_list.accounttypes = 1 : Accounts_list.ShowDialog()
-                    DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value = Accounts_list.selectedaccount
-                    DataGridView1.Item(2, AcctransBindingSource.Count - 1).Value = Accounts_list.selectaccountname
+                    DataGridView1.Item(1, enterrow).Value = Accounts_list.selectedaccount
+                    DataGridView1.Item(2, enterrow).Value = Accounts_list.selectaccountname
                 End If
                 SendKeys.Send("{tab}") : SendKeys.Send("{tab}")
             End If
@@ -289,9 +297,11 @@ Public Class expenseForm
 
     End Sub
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If e.ColumnIndex = 6 Then
+        If e.ColumnIndex = Delete.Index AndAlso e.RowIndex >= 0 Then
             If MessageBox.Show("Delete row " & DataGridView1.Item(0, e.RowIndex).Value.ToString & " ?", "Delete row", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                AcctransBindingSource.RemoveCurrent() : DataGridView1.Refresh() : calculatebalances() : sortrows() : DataGridView1.Refresh() : DataGridView1.CurrentCell = DataGridView1.Item(1, AcctransBindingSource.Count - 1) : DataGridView1.Focus()
+                AcctransBindingSource.RemoveCurrent() : DataGridView1.Refresh() : calculatebalances() : sortrows() : DataGridView1.Refresh()
+                If AcctransBindingSource.Count > 0 Then DataGridView1.CurrentCell = DataGridView1.Item(1, AcctransBindingSource.Count - 1)
+                DataGridView1.Focus()
             End If
         End If
     End Sub
@@ -304,6 +314,7 @@ Public Class expenseForm
         Next i
     End Sub
     Sub calculatebalances()
+        TextBox_total.Text = 0
         For i = 0 To AcctransBindingSource.Count - 1
 
             TextBox_total.Text = TextBox_total.Text + DataGridView1.Item(5, i).Value
