@@ -145,7 +145,7 @@ Public Class initialrecords
         sql_cmd_datafile(sql)
         sql = "insert into accounts(posting, type, inactive, upid, level, code, " +
                 "internal, Name,details,FaNAME, hits) values " +
-                "(1, 'L', 0,14, 2,'2310',14,'Sales Tax Payable' , 'Other Current Liabilities','مالیات فروش',0);"
+                "(1, 'L', 0,14, 2,'2310',73,'Sales Tax Payable' , 'Other Current Liabilities','مالیات فروش',0);"
         sql_cmd_datafile(sql)
 
         ' The tax rows under Taxes Payable are not inserted in code order. Here 2380 comes before
