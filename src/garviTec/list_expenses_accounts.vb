@@ -2,7 +2,7 @@ Namespace garviTec
 Public Class list_expenses_accounts
 
     Private Sub DataGridView_main_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGridView_main.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView_main.CurrentRow IsNot Nothing Then
             ' Hidden column bound to INTERNAL; the calling screen reads the result from these
             ' labels.
             Me.Label_selectedInternal.Text = DataGridView_main.CurrentRow.Cells(Me.Column_internal2.Name).Value
@@ -22,6 +22,7 @@ Public Class list_expenses_accounts
             Me.AccountsTableAdapter.Connection.Open()
         End If
         Me.AccountsTableAdapter.FillByCharges(Me.Data_tablesDataSet_accounts.accounts)
+        Me.AccountsTableAdapter.Connection.Close()
 
     End Sub
 End Class
