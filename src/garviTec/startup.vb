@@ -48,6 +48,8 @@ Public Class startup
             Finally
                 ' Runs on every exit, including a throwing query, and the exception still reaches
                 ' the caller.
+                If dr IsNot Nothing Then dr.Dispose()
+                If cmd IsNot Nothing Then cmd.Dispose()
                 con.Close()
             End Try
         Else : existdatafile = False
@@ -68,15 +70,19 @@ Public Class startup
         Dim cn As New SqlCeConnection                                                                             '''' define connection to company's system data file
         cn.ConnectionString = str
         co.Connection = cn
-        cn.Open()
-        Dim strsql As String = ""
-        co.CommandType = System.Data.CommandType.Text
-        ' ACTIVE bit matches the ACTIVE = 1 filter in starter. datafile holds the path starter
-        ' checks, up to 254 characters.
-        strsql = "CREATE TABLE companies ( code numeric , title nvarchar(100), description ntext, ACTIVE bit , datafile nvarchar(254) )"
-        co.CommandText = strsql
-        co.ExecuteNonQuery()
-        cn.close()
+        Try
+            cn.Open()
+            Dim strsql As String = ""
+            co.CommandType = System.Data.CommandType.Text
+            ' ACTIVE bit matches the ACTIVE = 1 filter in starter. datafile holds the path starter
+            ' checks, up to 254 characters.
+            strsql = "CREATE TABLE companies ( code numeric , title nvarchar(100), description ntext, ACTIVE bit , datafile nvarchar(254) )"
+            co.CommandText = strsql
+            co.ExecuteNonQuery()
+        Finally
+            co.Dispose()
+            cn.close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -124,8 +130,8 @@ Public Class startup
         Accounts.Label5.Text = lng(Accounts.Label5.Text, 2)
         Accounts.label_account_name.Text = lng(Accounts.label_account_name.Text, 2)
         Accounts.Button_update.Text = lng(Accounts.Button_update.Text, 2)
-        Me.Text = "مدیریت و معرفی حسابهای دفاتر"
-        Me.RightToLeft = RightToLeft.Yes
+        Accounts.Text = "مدیریت و معرفی حسابهای دفاتر"
+        Accounts.RightToLeft = RightToLeft.Yes
         Accounts.TreeView_accounts.RightToLeftLayout = True
         Accounts.TreeView_accounts.Location = New Point(642, 47)
         Accounts.DataGridview3.RightToLeft = RightToLeft.Yes
