@@ -62,19 +62,19 @@ Public Class trial_balance
         l_list_of_account_BALANCE.Text = "ASSETS ACCOUNTS"
 
         For i = 0 To accounts_count
-            ' The same heading label object is added for every expense row, so the heading appears
+            ' The heading label is added only at the first expense row, so the heading appears
             ' once in the panel rather than once per account.
-            If Data_tablesDataSet_accounts.accounts.Item(i).TYPE = "X" Then
+            If Data_tablesDataSet_accounts.accounts.Item(i).TYPE = "X" AndAlso Not FlowLayoutPanel1.Controls.Contains(l_list_of_account) Then
                 'expenes title
                 FlowLayoutPanel1.Controls.Add(l_list_of_account)
             End If
 
-            If Data_tablesDataSet_accounts.accounts.Item(i).TYPE = "A" Then
+            If Data_tablesDataSet_accounts.accounts.Item(i).TYPE = "A" AndAlso Not FlowLayoutPanel1.Controls.Contains(l_list_of_account_BALANCE) Then
                 FlowLayoutPanel1.Controls.Add(l_list_of_account_BALANCE)
             End If
 
             'number data
-            ProgressBar1.Value = Int((i * 100) / accounts_count)
+            ProgressBar1.Value = If(accounts_count > 0, Int((i * 100) / accounts_count), 100)
             GroupBox1.Text = "Please wait, .... " & ProgressBar1.Value().ToString.Trim & " % has been prepared"
             GroupBox1.Refresh()
             'get balance
