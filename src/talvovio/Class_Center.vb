@@ -36,14 +36,13 @@ Public Class Class_center
         ' Close on a connection that was never opened does nothing. It only guarantees the Closed
         ' state the loop tests.
         conn.Close()
-        ' Open is retried with no delay or limit while the connection stays Closed. Errors are
-        ' swallowed, so the call waits here until the server accepts. The same loop appears in
-        ' every method of this class.
+        ' A failed Open is not retried here; its error reaches the caller. The other methods of
+        ' this class retry Open with no delay or limit while the connection stays Closed.
         While (conn.State = ConnectionState.Closed)
             Try
                 conn.Open()
             Catch ex As Exception
-
+                Throw
             End Try
         End While
 
@@ -412,11 +411,11 @@ Public Class Class_center
     ''' BaseQty of _symbol expressed against the base currency, rounded to 2 places.
     ''' </summary>
     Public Shared Function Rate_to_Base(ByVal _symbol As String, ByVal BaseQty As Decimal) As Decimal
-        Dim _rate As Integer
-        Dim _base As Integer
+        Dim _rate As Decimal
+        Dim _base As Decimal
         Rate_to_Base = 0
-        _rate = Convert.ToInt32(Currency_Rate(_symbol))
-        _base = Convert.ToInt32(Currency_Rate(BaseCurrencySymbol()))
+        _rate = Currency_Rate(_symbol)
+        _base = Currency_Rate(BaseCurrencySymbol())
         ' A missing base currency, or a base rate of 0, gives 0.
         If _base > 0 Then
             Rate_to_Base = (_rate / _base) * Convert.ToDouble(BaseQty)
@@ -431,11 +430,11 @@ Public Class Class_center
     ''' Ratio of _symbol's rate to the base rate, rounded to 2 places, or 0 without a base rate.
     ''' </summary>
     Public Shared Function Rate_to_1Base(ByVal _symbol As String) As Decimal
-        Dim _rate As Integer
-        Dim _base As Integer
+        Dim _rate As Decimal
+        Dim _base As Decimal
         Rate_to_1Base = 0
-        _rate = Convert.ToInt32(Currency_Rate(_symbol))
-        _base = Convert.ToInt32(Currency_Rate(BaseCurrencySymbol()))
+        _rate = Currency_Rate(_symbol)
+        _base = Currency_Rate(BaseCurrencySymbol())
         If _base > 0 Then
             Rate_to_1Base = (_rate / _base)
         Else
@@ -449,12 +448,12 @@ Public Class Class_center
     ''' Same ratio as Rate_to_1Base, formatted as text.
     ''' </summary>
     Public Shared Function Rate_to_1Base_text(ByVal _symbol As String) As String
-        Dim _rate As Integer
-        Dim _base As Integer
+        Dim _rate As Decimal
+        Dim _base As Decimal
         Dim RRRes As Decimal
         RRRes = 0
-        _rate = Convert.ToInt32(Currency_Rate(_symbol))
-        _base = Convert.ToInt32(Currency_Rate(BaseCurrencySymbol()))
+        _rate = Currency_Rate(_symbol)
+        _base = Currency_Rate(BaseCurrencySymbol())
         If _base > 0 Then
             RRRes = (_rate / _base)
         Else
@@ -2089,7 +2088,7 @@ Public Class Class_center
             conn.Close()
             Return str
         Else
-
+            conn.Close()
         End If
 
         Return str
@@ -2191,6 +2190,7 @@ Public Class Class_center
             conn.Close()
             Return True
         Else
+            conn.Close()
             Return False
 
         End If
@@ -2477,6 +2477,7 @@ Public Class Class_center
             conn.Close()
             Return True
         Else
+            conn.Close()
             Return False
 
         End If
@@ -2962,7 +2963,6 @@ Public Class Class_center
         cmd.CommandType = CommandType.Text
 
         cmd.CommandText = "DELETE FROM [images] WHERE albumid = " & Album__AlbumID.ToString() & ";"
-        cmd.ExecuteNonQuery()
         DeleteAnAlbum = cmd.ExecuteNonQuery
         conn.Close()
 
@@ -3946,13 +3946,13 @@ Public Class Class_center
         cmd.CommandText = "create database " & dbIdentifier & " ON  PRIMARY ( NAME = N'" & dbLiteral & "', FILENAME = N'" + pathLiteral + dbLiteral + ".mdf'  )" & _
             "LOG ON ( NAME = N'" & dbLiteral & "_log', FILENAME = N'" + pathLiteral + dbLiteral + "_log.ldf' )" & _
             "COLLATE Persian_100_CI_AS"
-        ' A failed CREATE only sets False here. The statements below still run and overwrite the
-        ' result.
+        ' A failed CREATE returns False at once, and the book is not registered.
         Try
             createBook = cmd.ExecuteNonQuery
         Catch ex As Exception
             createBook = False
-
+            conn.Close()
+            Return createBook
         End Try
         conn.Close()
         ' The same connection object is reused for the base catalog after Close.
@@ -4224,6 +4224,7 @@ Public Class Class_center
         addTables = cmd.ExecuteNonQuery
         Form_CreateBook.ProgressBar1.Value = 98
         Form_CreateBook.ProgressBar1.Refresh()
+        conn.Close()
         Return addTables
     End Function
     ''' <summary>
@@ -4252,6 +4253,7 @@ Public Class Class_center
         Catch ex As Exception
             AddOneTable = False
         End Try
+        conn.Close()
         Return AddOneTable
     End Function
     ''' <summary>
