@@ -24,15 +24,14 @@ Public Class Class_clients
 
         conn.Close()
 
-        ' Calls Open repeatedly and discards each exception, so the method does not return until
-        ' the database accepts the connection. The Close just above leaves the state Closed, so
-        ' the loop always makes at least one attempt.
+        ' A failed Open is passed on to the caller. The Close just above leaves the state Closed,
+        ' so the loop always makes one attempt.
         Do While conn.State = ConnectionState.Closed
             Try
                 conn.Open()
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         Loop
@@ -52,9 +51,11 @@ Public Class Class_clients
 
         ' The row count becomes a Boolean: 0 rows gives False, and any other count gives True. No
         ' matching AccountID therefore returns False, not an error.
-        result = cmd.ExecuteNonQuery()
-
-        conn.Close()
+        Try
+            result = cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
         Return result
     End Function
     ''' <summary>
@@ -102,7 +103,7 @@ Public Class Class_clients
                 conn.Open()
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         Loop
@@ -155,9 +156,11 @@ Public Class Class_clients
 
         ' True when the insert added a row. A rejected insert raises an exception instead of
         ' returning False.
-        result = cmd.ExecuteNonQuery()
-
-        conn.Close()
+        Try
+            result = cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
         Return result
     End Function
     ''' <summary>
@@ -206,7 +209,7 @@ Public Class Class_clients
                 conn.Open()
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         Loop
@@ -260,9 +263,11 @@ Public Class Class_clients
 
         ' False when no row has this AccountID. If several rows share it, all are updated and the
         ' result is still True.
-        result = cmd.ExecuteNonQuery()
-
-        conn.Close()
+        Try
+            result = cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
         Return (result)
     End Function
     ''' <summary>
@@ -287,7 +292,7 @@ Public Class Class_clients
                 connection.Open()
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         Loop
@@ -337,7 +342,7 @@ Public Class Class_clients
                 connection.Open()
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         Loop
@@ -384,7 +389,7 @@ Public Class Class_clients
                 connection.Open()
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         Loop
@@ -431,7 +436,7 @@ Public Class Class_clients
                 connection.Open()
 
             Catch ex As Exception
-
+                Throw
             End Try
 
         Loop
