@@ -13,6 +13,8 @@ Public Class Class_images
         Dim FormCopy As Bitmap = New Bitmap(CInt(FormTemp.Width * Scale), CInt(FormTemp.Height * Scale))
         Dim Result As Graphics = Graphics.FromImage(FormCopy)
         Result.DrawImage(FormTemp, 0, 0, FormCopy.Width + 1, FormCopy.Height + 1)
+        Result.Dispose()
+        FormTemp.Dispose()
         Return FormCopy
     End Function
 
@@ -26,6 +28,8 @@ Public Class Class_images
         Dim FormCopy As Bitmap = New Bitmap(_width, h)
         Dim Result As Graphics = Graphics.FromImage(FormCopy)
         Result.DrawImage(FormTemp, 0, 0, FormCopy.Width + 1, FormCopy.Height + 1)
+        Result.Dispose()
+        FormTemp.Dispose()
         Return FormCopy
     End Function
 
@@ -47,22 +51,25 @@ Public Class Class_images
         Dim s As String = Application.StartupPath
         cmd.CommandText = "select * from images  where(id = @id);"
         cmd.Parameters.AddWithValue("@id", ID)
-        Dim reader As SqlDataReader = cmd.ExecuteReader()
         Dim F As Image = Nothing
-        ' Only the first matching row is read. A missing row or a DBNull column both return
-        ' Nothing.
-        If reader.HasRows Then
-            reader.Read()
-            Dim converter As New ImageConverter()
+        Try
+            Dim reader As SqlDataReader = cmd.ExecuteReader()
+            ' Only the first matching row is read. A missing row or a DBNull column both return
+            ' Nothing.
+            If reader.HasRows Then
+                reader.Read()
+                Dim converter As New ImageConverter()
 
-            If IsDBNull(reader("originalImage")) Then
-                F = Nothing
-            Else
-                F = CType(converter.ConvertFrom(reader("originalImage")), Image)
+                If IsDBNull(reader("originalImage")) Then
+                    F = Nothing
+                Else
+                    F = CType(converter.ConvertFrom(reader("originalImage")), Image)
+                End If
+
             End If
-
-        End If
-        DbCon.Close()
+        Finally
+            DbCon.Close()
+        End Try
         Return F
     End Function
 End Class
