@@ -235,10 +235,10 @@ Public Class Class_initial_accounts
                     " [desc_report2] [nvarchar](600) NULL, " +
                     " [desc_report3] [nvarchar](600) NULL, " +
                     " [desc_report4] [nvarchar](600) NULL, " +
-                    " [Balance_db] [numeric](18, 0) NULL, " +
-                    " [Balance_cr] [numeric](18, 0) NULL, " +
-                    " [Volume_db] [numeric](18, 0) NULL, " +
-                    " [Volume_Cr] [numeric](18, 0) NULL, " +
+                    " [Balance_db] [numeric](18, 2) NULL, " +
+                    " [Balance_cr] [numeric](18, 2) NULL, " +
+                    " [Volume_db] [numeric](18, 2) NULL, " +
+                    " [Volume_Cr] [numeric](18, 2) NULL, " +
                     " [isbold] [bit] NULL, " +
                     " [font] [bit] NULL, " +
                     " [Fcolor] [nchar](10) NULL, " +
@@ -1083,7 +1083,7 @@ Public Class Class_initial_accounts
                     " [StoreID] [int] NULL, " +
                     " [ClientID] [int] NULL, " +
                     " [CurrencyID] [int] NULL, " +
-                    " [CurrencyRate] [numeric](18, 0) NULL, " +
+                    " [CurrencyRate] [numeric](18, 10) NULL, " +
                     " [CurrencyName] [nvarchar](50) NULL, " +
                     " [ReverseAccountID] [int] NULL, " +
                     " [ReverseAccountName] [nvarchar](150) NULL, " +
@@ -1130,7 +1130,7 @@ Public Class Class_initial_accounts
                     " [PrintFooter] [nvarchar](850) NULL, " +
                     " [PrintHeader] [nvarchar](850) NULL, " +
                     " [currencyID] [int] NULL, " +
-                    " [CurrencyRate] [numeric](18, 0) NULL, " +
+                    " [CurrencyRate] [numeric](18, 10) NULL, " +
                     " [ReverseAccountID] [int] NULL, " +
                     " [fdateofApproved] [nchar](10) NULL, " +
                     " [DateofApproved] [date] NULL, " +
