@@ -11,6 +11,7 @@ Public Class Class_invoices
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
 
@@ -37,8 +38,12 @@ Public Class Class_invoices
         SQLcmd.Parameters.Add(New SqlParameter("@PrintTextFooter", SqlDbType.NVarChar, 0, ParameterDirection.Input, 0, 0, "PrintTextFooter", DataRowVersion.Current, False, _PrintTextFooter, "", "", ""))
 
 
-        Dim isinserted As Boolean = SQLcmd.ExecuteNonQuery()
-        sqlConn.Close()
+        Dim isinserted As Boolean
+        Try
+            isinserted = SQLcmd.ExecuteNonQuery()
+        Finally
+            sqlConn.Close()
+        End Try
         Return isinserted
     End Function
 
@@ -51,6 +56,7 @@ Public Class Class_invoices
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
 
@@ -76,6 +82,7 @@ Public Class Class_invoices
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
 
@@ -97,8 +104,12 @@ Public Class Class_invoices
         SQLcmd.Parameters.Add(New SqlParameter("@serialno", SqlDbType.NVarChar, 0, ParameterDirection.Input, 0, 0, "serialno", DataRowVersion.Current, False, _serialno, "", "", ""))
 
 
-        Dim isinserted As Boolean = SQLcmd.ExecuteNonQuery()
-        sqlConn.Close()
+        Dim isinserted As Boolean
+        Try
+            isinserted = SQLcmd.ExecuteNonQuery()
+        Finally
+            sqlConn.Close()
+        End Try
         Return isinserted
     End Function
 
