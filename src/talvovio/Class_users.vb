@@ -45,6 +45,7 @@ Public Class Class_users
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
 
@@ -59,8 +60,11 @@ Public Class Class_users
         SQLcmd.Parameters.AddWithValue("@name", If(_userName, ""))
         SQLcmd.Parameters.AddWithValue("@email", If(_email, ""))
 
-        isinserted = SQLcmd.ExecuteNonQuery()
-        sqlConn.Close()
+        Try
+            isinserted = SQLcmd.ExecuteNonQuery()
+        Finally
+            sqlConn.Close()
+        End Try
         Return isinserted
     End Function
     Public Shared Function listofbranches() As IList(Of String)
@@ -139,6 +143,7 @@ Public Class Class_users
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         Dim reader As SqlDataReader
