@@ -38,6 +38,7 @@ Public Class Form_CreateBook
         ProgressBar1.Value = 1
         ProgressBar1.Visible = True
         Label_percent.Visible = True
+        ProgressBar1_CursorChanged(ProgressBar1, EventArgs.Empty)
         ' The database must exist before addTables runs, so the two calls stay in this order.
         If Class_center.createBook(Tx_DbCode.Text, Tx_dbname.Text.ToString, Tx_business.Text.ToString, Tx_phone.Text.ToString, Tx_fax.Text.ToString, Tx_EcoCode.Text.ToString,
                                    Tx_TaxCode.Text.ToString, Tx_Address.Text.ToString, Tx_City.Text.ToString) Then
@@ -45,6 +46,7 @@ Public Class Form_CreateBook
             ' This runs on the UI thread, which is busy until both calls return, so the bar is
             ' repainted by hand.
             ProgressBar1.Refresh()
+            ProgressBar1_CursorChanged(ProgressBar1, EventArgs.Empty)
             If Class_center.addTables Then
                 MessageBox.Show("New company has been created", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, False)
                 ProgressBar1.Value = 0
@@ -74,23 +76,25 @@ Public Class Form_CreateBook
         _connection = New SqlClient.SqlConnection
         _connection.ConnectionString = Class_center.baseServerDBConnection()
         _connection.Open()
+        Try
+            _command.Connection = _connection
+            _command.CommandType = CommandType.Text
+            AppPath = Application.StartupPath
+            _command.CommandText = "select id from books order by id desc;"
 
-        _command.Connection = _connection
-        _command.CommandType = CommandType.Text
-        AppPath = Application.StartupPath
-        _command.CommandText = "create select id from books order by id desc;"
+            _reader = _command.ExecuteReader
+            If _reader.Read() Then
+                Tx_DbCode.Text = _reader(0)
 
-        _reader = _command.ExecuteReader
-        If _reader.HasRows Then
-            Tx_DbCode.Text = _reader(0)
+            Else
+                Tx_DbCode.Text = 1
+                Tx_dbname.Text = "Iti_bk_" + Tx_DbCode.Text.ToString
+            End If
 
-        Else
-            Tx_DbCode.Text = 1
             Tx_dbname.Text = "Iti_bk_" + Tx_DbCode.Text.ToString
-        End If
-
-        Tx_dbname.Text = "Iti_bk_" + Tx_DbCode.Text.ToString
-        _connection.Close()
+        Finally
+            _connection.Close()
+        End Try
     End Sub
 
 
