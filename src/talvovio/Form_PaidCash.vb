@@ -90,6 +90,9 @@ Public Class Form_PaidCash
                 DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountName.Index).Value = IDtoaccName(DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountID.Index).Value)
             End If
         End If
+        If e.ColumnIndex = _Column_Amount.Index Then
+            calculat_total()
+        End If
 
     End Sub
 
@@ -272,13 +275,13 @@ Public Class Form_PaidCash
                 ac_cash_ID = tx_CashID.Text
 
 
-                ' The debit line takes the row's sort number and the credit line takes sort number
-                ' + 1. Each line names the other side's account as its counter account.
-                insertvouchersdetails(ac_sortno, ac_sortno, Ac_ID, ac_name, ac_description, ac_amount, 0, 1, 1, 0, ac_currency, tx_voucher_system_id.Text, DateTimePicker1.Value, tx_CashID.Text, Tx_CashAccountName.Text, VoucherType_Cash_payment, ac_amount, 0)
+                ' The debit line takes twice the row's sort number - 1 and the credit line takes
+                ' twice the sort number. Each line names the other side's account as its counter account.
+                insertvouchersdetails(ac_sortno * 2 - 1, ac_sortno * 2 - 1, Ac_ID, ac_name, ac_description, ac_amount, 0, 1, 1, 0, ac_currency, tx_voucher_system_id.Text, DateTimePicker1.Value, tx_CashID.Text, Tx_CashAccountName.Text, VoucherType_Cash_payment, ac_amount, 0)
 
                 'Inserting Credit on CAsh account
 
-                insertvouchersdetails(ac_sortno + 1, ac_sortno + 1, ac_cash_ID, Tx_CashAccountName.Text, ac_description, 0, ac_amount, 1, 1, 0, ac_currency, tx_voucher_system_id.Text, DateTimePicker1.Value, Ac_ID, ac_name, VoucherType_Cash_payment, 0, ac_amount)
+                insertvouchersdetails(ac_sortno * 2, ac_sortno * 2, ac_cash_ID, Tx_CashAccountName.Text, ac_description, 0, ac_amount, 1, 1, 0, ac_currency, tx_voucher_system_id.Text, DateTimePicker1.Value, Ac_ID, ac_name, VoucherType_Cash_payment, 0, ac_amount)
             Next
 
             MsgBox("Cash Payment Voucher has been saved")
@@ -292,9 +295,8 @@ Public Class Form_PaidCash
 
         If e.ColumnIndex = _Column_edit_Delete.Index Then
             ID_system = DataGridView_list.Rows(e.RowIndex).Cells(_column_Et_Voucherid.Name).Value
-            ' This box has only OK, so Delete_vouchers runs after it in every case.
-            MsgBox("deleted? " + ID_system.ToString)
-            If Delete_vouchers(ID_system) Then
+            ' Delete_vouchers runs only when the user answers Yes.
+            If MsgBox("deleted? " + ID_system.ToString, MsgBoxStyle.YesNo) = MsgBoxResult.Yes AndAlso Delete_vouchers(ID_system) Then
                 MsgBox("deleted")
                 ' The list is reloaded so the deleted voucher disappears.
                 Button_list_Click(e, e)
