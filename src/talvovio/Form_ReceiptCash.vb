@@ -89,6 +89,9 @@ Public Class Form_ReceiptCash
                 DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountName.Index).Value = Class_center.IDtoaccName(DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountID.Index).Value)
             End If
         End If
+        If e.ColumnIndex = _Column_Amount.Index Then
+            calculat_total()
+        End If
 
 
 
@@ -134,13 +137,13 @@ Public Class Form_ReceiptCash
     End Sub
 
     Private Sub tx_CashID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tx_CashID.KeyPress
-        ' An empty box becomes 0 so Integer.Parse below gets a number.
+        ' An empty box becomes 0 so Val below gets a number.
         If IsNothing(tx_CashID.Text) Or tx_CashID.Text = "" Then
             tx_CashID.Text = 0
         End If
 
         ' Enter on account 0 opens the asset account picker.
-        If e.KeyChar = Chr(13) And Integer.Parse(tx_CashID.Text) = 0 Then
+        If e.KeyChar = Chr(13) AndAlso Val(tx_CashID.Text) = 0 Then
             Form_list_accounts_Assets.ShowDialog()
             If Form_list_accounts_Assets.CheckBox_selected.Checked Then
                 tx_CashID.Text = Form_list_accounts_Assets.TextBox_accountID.Text
@@ -265,11 +268,11 @@ Public Class Form_ReceiptCash
 
                     ' First line of the pair debits the cash account by the row amount, with the
                     ' payer as the counter account.
-                    Class_vouchers.insertvouchersdetails(sortno, sortno, cashAccountID, Tx_CashAccountName.Text, description, CDec(debit), 0, 1, 1, 0, currency_name, CInt(tx_voucher_system_id.Text), DateTimePicker1.Value, accountID, accountName, Class_vouchers.VoucherType_Cash_Receive, debit, 0)
+                    Class_vouchers.insertvouchersdetails(sortno * 2 - 1, sortno * 2 - 1, cashAccountID, Tx_CashAccountName.Text, description, CDec(debit), 0, 1, 1, 0, currency_name, CInt(tx_voucher_system_id.Text), DateTimePicker1.Value, accountID, accountName, Class_vouchers.VoucherType_Cash_Receive, debit, 0)
 
                     ' Second line credits the payer by the same amount, with the cash account as
                     ' the counter account, so each row posts a balanced pair.
-                    Class_vouchers.insertvouchersdetails(sortno + 1, sortno + 1, accountID, accountName, description, 0, debit, 1, 1, 0, currency_name, CInt(tx_voucher_system_id.Text), DateTimePicker1.Value, CInt(tx_CashID.Text), Tx_CashAccountName.Text, Class_vouchers.VoucherType_Cash_Receive, 0, debit)
+                    Class_vouchers.insertvouchersdetails(sortno * 2, sortno * 2, accountID, accountName, description, 0, debit, 1, 1, 0, currency_name, CInt(tx_voucher_system_id.Text), DateTimePicker1.Value, CInt(tx_CashID.Text), Tx_CashAccountName.Text, Class_vouchers.VoucherType_Cash_Receive, 0, debit)
 
                 End If
             Next
