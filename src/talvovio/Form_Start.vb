@@ -26,7 +26,7 @@ Public Class Form_Start
 
                 System.IO.File.Copy(scrp, ss)
                 If System.IO.File.Exists(ss) Then
-                    System.Diagnostics.Process.Start(ss)
+                    System.Diagnostics.Process.Start(ss).WaitForExit()
                     System.IO.File.Delete(ss)
                 End If
             End If
@@ -46,7 +46,7 @@ Public Class Form_Start
         If mmsrv.Contains("localdb") Or mmsrv.Contains(".\") Then
             tahesh = ";Integrated Security=True;"
         Else
-            tahesh = ";Persist Security Info=True;User ID=" & Form_xml.rTx_user.Text & ";Password=" & Form_xml.rTx_pass.Text
+            tahesh = ";Persist Security Info=True;User ID=" & CsValue(Form_xml.rTx_user.Text) & ";Password=" & CsValue(Form_xml.rTx_pass.Text)
         End If
 
         Me.Refresh()
@@ -141,6 +141,12 @@ Public Class Form_Start
         End If
 
     End Sub
+
+    ' A connection string value in double quotes (a quote inside doubled), so a ; or ' in a stored
+    ' user name or password stays part of that value.
+    Private Function CsValue(v As String) As String
+        Return """" & v.Replace("""", """""") & """"
+    End Function
 
     Private Sub Form_Start_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label2.Text = Application.ProductVersion
