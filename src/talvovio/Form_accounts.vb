@@ -59,8 +59,8 @@ Public Class Form_accounts
             End If
         Next ci
         TreeView_accounts.CollapseAll()
-        ' Needs at least one root account, because Nodes(0) must exist.
-        TreeView_accounts.SelectedNode = TreeView_accounts.Nodes(0)
+        ' Selects the first root account, if there is one.
+        If TreeView_accounts.Nodes.Count > 0 Then TreeView_accounts.SelectedNode = TreeView_accounts.Nodes(0)
         TreeView_accounts.Visible = True
         ComboBox_AccountType.Visible = True
         GroupBox1.Visible = True
@@ -214,7 +214,7 @@ Public Class Form_accounts
             tx_AccountName.Focus()
         End If
         'delete
-        If e.KeyChar = ChrW(46) Then
+        If e.KeyChar = ChrW(127) Then
             ' Refreshes tx_e_AccountID from the selected node before deleting. The KeyDown path
             ' relies on AfterSelect having already done this.
             UpdateGroupbox_edit()
@@ -261,7 +261,7 @@ Public Class Form_accounts
         End If
 
         If e.KeyCode = Keys.Insert Then
-            tx_e_AccountID.Text = LastIDforAccounts()
+            tx_AccountCode.Text = LastIDforAccounts_modern(tx_ParentCode.Text)
             tx_AccountName.Focus()
         End If
     End Sub
@@ -279,11 +279,12 @@ Public Class Form_accounts
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         TreeView_accounts.CollapseAll()
-        ' Only top-level nodes are reset to white here.
+        ' All nodes, at every level, are reset to white and unchecked here.
         For i = 0 To TreeView_accounts.Nodes.Count - 1
             TreeView_accounts.SelectedNode = TreeView_accounts.Nodes(i)
             TreeView_accounts.SelectedNode.BackColor = Color.White
         Next
+        ResetSearchMarks(TreeView_accounts.Nodes)
         ' search accounts with Find Method in treeview
         For i = 0 To DataSet_accounts.accounts.Count - 1
             Dim snodes() As TreeNode
@@ -315,6 +316,14 @@ Public Class Form_accounts
         Timer1.Enabled = False
     End Sub
 
+    Private Sub ResetSearchMarks(nodes As TreeNodeCollection)
+        For Each n As TreeNode In nodes
+            n.BackColor = Color.White
+            n.Checked = False
+            ResetSearchMarks(n.Nodes)
+        Next
+    End Sub
+
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim path As String = "d:\e_accSQL.txt"
 
@@ -332,7 +341,7 @@ Public Class Form_accounts
                 For i = 0 To c_rec
 
                     ' Each record is written as one line of string concatenation ending in `+ _`.
-                    sw.WriteLine(""" insert into accounts (accname, id ,parent, acclevel, acctype) values('" + DataSet_accounts.accounts.Rows(i).Item("accname") + "', " + DataSet_accounts.accounts.Rows(i).Item("id").ToString + ", " + DataSet_accounts.accounts.Rows(i).Item("parent").ToString + "," + DataSet_accounts.accounts.Rows(i).Item("acclevel").ToString + "," + DataSet_accounts.accounts.Rows(i).Item("acctype").ToString + ")"" + _")
+                    sw.WriteLine(""" insert into accounts (accname, id ,parent, acclevel, acctype) values('" + DataSet_accounts.accounts.Rows(i).Item("accname").ToString().Replace("'", "''") + "', " + DataSet_accounts.accounts.Rows(i).Item("id").ToString + ", " + DataSet_accounts.accounts.Rows(i).Item("parent").ToString + "," + DataSet_accounts.accounts.Rows(i).Item("acclevel").ToString + "," + DataSet_accounts.accounts.Rows(i).Item("acctype").ToString + ")"" + _")
                 Next
             End Using
         End If
