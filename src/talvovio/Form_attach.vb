@@ -10,10 +10,10 @@ Public Class Form_attach
             Exit Sub
         End If
         TextBox1.Text = OpenFileDialog1.FileName
-        ' Replace is case-sensitive and changes every ".mdf" in the path, so "C:\d\acc.mdf" gives
+        ' The log file sits beside the data file with the extension swapped, so "C:\d\acc.mdf" gives
         ' "C:\d\acc_log.ldf".
-        Dim log As String = TextBox1.Text.Replace(".mdf", "_log.ldf")
-        Dim dbname As String = IO.Path.GetFileName(OpenFileDialog1.FileName).Replace(".mdf", "")
+        Dim log As String = IO.Path.Combine(IO.Path.GetDirectoryName(TextBox1.Text), IO.Path.GetFileNameWithoutExtension(TextBox1.Text) & "_log.ldf")
+        Dim dbname As String = IO.Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName)
 
         If Class_center.attachDB("دفتر بازیابی", dbname, TextBox1.Text, log) = True Then
             ' AddBooktoBase made the recovered book the active one: an open main window switches to it.
@@ -30,13 +30,18 @@ Public Class Form_attach
                 Class_center.showpayam(2, "ایجاد لیست دفاتر... لطفا صبر کنید", 1)
                 If Class_center.createBaseDB() = True Then
                     If Class_center.AddTablesToBase() = True Then
-                        ' The progress message closes only after both setup steps return True.
+                        ' The progress message closes here when both setup steps return True; otherwise in Finally.
                         Application.OpenForms.Item("form_Payam").Close()
                     End If
 
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                Dim payamForm As Form = Application.OpenForms.Item("form_Payam")
+                If payamForm IsNot Nothing Then
+                    payamForm.Close()
+                End If
             End Try
 
         End If
