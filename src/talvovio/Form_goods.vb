@@ -21,6 +21,10 @@ Public Class Form_goods
         Me.ImagesTableAdapter.Connection.ConnectionString = ActiveDBConnection()
         Me.ImagesTableAdapter.Connection.Open()
 
+        Me.SerialsTableAdapter.Connection.Close()
+        Me.SerialsTableAdapter.Connection.ConnectionString = ActiveDBConnection()
+        Me.SerialsTableAdapter.Connection.Open()
+
 
         Me.ItemsTableAdapter.Connection.Close()
         Me.ItemsTableAdapter.Connection.ConnectionString = ActiveDBConnection()
@@ -74,8 +78,10 @@ Public Class Form_goods
 
             Try
                 PictureBox_main.BackgroundImageLayout = ImageLayout.Zoom
-                ' Image.FromFile keeps the file open for as long as the image is alive.
-                PictureBox_main.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                ' The file is read into memory, so it is not held open while the image is shown.
+                Dim oldImage As Image = PictureBox_main.BackgroundImage
+                PictureBox_main.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+                If oldImage IsNot Nothing Then oldImage.Dispose()
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -211,9 +217,9 @@ Public Class Form_goods
 
     Private Sub Bt_update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_update.Click
 
-        ' Unlike the new-item check, this one requires the model even when the service box is
-        ' ticked.
-        If TX_itemID.Text = 0 Or TX_Name.Text.Trim.Length = 0 Or TX_Model.Text.Trim.Length = 0 Then
+        ' Like the new-item check, a service needs only a name, while goods need a name and a
+        ' model.
+        If TX_itemID.Text = 0 Or TX_Name.Text.Trim.Length = 0 Or (TX_Model.Text.Trim.Length = 0 And CheckBox_service.Checked = False) Then
             MessageBox.Show("شرح کالا و مدل کالا را وارد کنید", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             TX_Name.Focus()
         Else
