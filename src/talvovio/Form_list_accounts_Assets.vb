@@ -6,6 +6,7 @@ Public Class Form_list_accounts_Assets
         AccountsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         AccountsTableAdapter.Connection.Open()
         AccountsTableAdapter.FillByAssets(Me.DataSet_accounts.accounts)
+        AccountsTableAdapter.Connection.Close()
         Call Bt_TreeDesign_Click(sender, e)
     End Sub
 
