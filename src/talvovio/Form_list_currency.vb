@@ -75,9 +75,11 @@ Public Class Form_list_currency
         insertCurrencyRates(0, New_symbol.Text, New_rate.Text, 0, 0, Now.Date(), "---")
         CurrencyTableAdapter.Fill(Me.DataSet_currency.currency)
         ComboBox1.Items.Clear()
+        ComboBox_list_on_newRate.Items.Clear()
 
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
             ComboBox1.Items.Add(DataGridView1.Rows(i).Cells(_Column_Symbol.Name).Value)
+            ComboBox_list_on_newRate.Items.Add(DataGridView1.Rows(i).Cells(_Column_Symbol.Name).Value)
 
             If DataGridView1.Rows(i).Cells(_Column_Isbase.Name).Value = 1 Then
                 ComboBox1.SelectedIndex = i
