@@ -15,6 +15,7 @@ Public Class Form_list_expenses
         ' holds levels 2 and up and feeds the grid.
         AccountsTableAdapter.FillByExpenses(DataSet_accounts.accounts)
         AccountsTableAdapter.FillByExpenses_Level2andUP(DataSet_accounts1.accounts)
+        AccountsTableAdapter.Connection.Close()
 
         ' The tree is built from DataSet_accounts, so this call must come after the fill.
         Bt_TreeDesign_Click(sender, e)
@@ -77,8 +78,10 @@ Public Class Form_list_expenses
         Next
 
         TreeView_accounts.ExpandAll()
-        ' This requires the first root to have at least one child. An empty table throws here.
-        TreeView_accounts.SelectedNode = TreeView_accounts.Nodes(0).Nodes(0)
+        ' The first child of the first root is selected when there is one.
+        If TreeView_accounts.Nodes.Count > 0 AndAlso TreeView_accounts.Nodes(0).Nodes.Count > 0 Then
+            TreeView_accounts.SelectedNode = TreeView_accounts.Nodes(0).Nodes(0)
+        End If
         TreeView_accounts.Visible = True
         DataGridView1.Focus()
     End Sub
@@ -172,7 +175,7 @@ Public Class Form_list_expenses
         If FoundNode.Length > 0 Then
             TreeView_accounts.SelectedNode = FoundNode(0)
             TreeView_accounts.SelectedNode.BackColor = Color.White
-            TreeView_accounts.SelectedNode.ForeColor = Color.Black
+            TreeView_accounts.SelectedNode.ForeColor = Color.Blue
         End If
         TreeView_accounts.Refresh()
     End Sub
