@@ -26,6 +26,7 @@ Partial Public Class Form_list_goods
         Me.ItemsTableAdapter.Connection.ConnectionString = Class_center.ActiveDBConnection()
         Me.ItemsTableAdapter.Connection.Open()
         Me.ItemsTableAdapter.Fill(Me.DataSet_items.items)
+        Me.ItemsTableAdapter.Connection.Close()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
@@ -77,7 +78,9 @@ Partial Public Class Form_list_goods
 
         Else
             Try
+                Dim oldImage As Image = PictureBox_main.BackgroundImage
                 PictureBox_main.BackgroundImage = converter.ConvertFrom(DataGridView1.Rows(e.RowIndex).Cells(Image_Column.Name).Value)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 PictureBox_main.BackgroundImageLayout = ImageLayout.Zoom
             Catch ex As Exception
                 PictureBox_main.BackgroundImage = Nothing
