@@ -326,7 +326,7 @@ Partial Class Form_paidCharges
         '
         'TextBox_total
         '
-        Me.TextBox_total.Location = New System.Drawing.Point(693, 473)
+        Me.TextBox_total.Location = New System.Drawing.Point(718, 484)
         Me.TextBox_total.Name = "TextBox_total"
         Me.TextBox_total.ReadOnly = True
         Me.TextBox_total.Size = New System.Drawing.Size(109, 20)
@@ -501,7 +501,6 @@ Partial Class Form_paidCharges
         '
         Me.GroupBox_list.BackColor = System.Drawing.Color.OldLace
         Me.GroupBox_list.Controls.Add(Me.Button1)
-        Me.GroupBox_list.Controls.Add(Me.TextBox_total)
         Me.GroupBox_list.Controls.Add(Me.DataGridView_list)
         Me.GroupBox_list.Location = New System.Drawing.Point(25, 11)
         Me.GroupBox_list.Name = "GroupBox_list"
@@ -539,6 +538,7 @@ Partial Class Form_paidCharges
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.Bt_AddRow)
+        Me.Controls.Add(Me.TextBox_total)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.GroupBox2)
