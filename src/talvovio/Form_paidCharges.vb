@@ -95,6 +95,9 @@ Public Class Form_paidCharges
                 DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountName.Index).Value = IDtoaccName(DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountID.Index).Value)
             End If
         End If
+        If e.ColumnIndex = _Column_Amount.Index Then
+            calculat_total()
+        End If
     End Sub
 
     ''' <summary>
@@ -199,14 +202,18 @@ Public Class Form_paidCharges
     End Sub
 
     ''' <summary>
-    ''' Sortno equals the row count after the add, so it is 1-based. CurrencyID and CurrencyRate are
+    ''' Sortno is one more than the highest sortno of the other rows, so it is 1-based. CurrencyID and CurrencyRate are
     ''' always 1; only the currency name follows ComboBox1.
     ''' </summary>
     Private Sub Bt_AddRow_Click(sender As Object, e As EventArgs) Handles Bt_AddRow.Click
         VoucherdtlsBindingSource1.AddNew()
         VoucherdtlsBindingSource1.MoveLast()
         Dim r As Integer = DataGridView1.CurrentRow.Index
-        DataGridView1.Rows(r).Cells(_Column_Sortno.Name).Value = DataGridView1.Rows.Count
+        Dim nextSort As Integer = 1
+        For Each row As DataGridViewRow In DataGridView1.Rows
+            If row.Index <> r AndAlso IsNumeric(row.Cells(_Column_Sortno.Name).Value) AndAlso CInt(row.Cells(_Column_Sortno.Name).Value) >= nextSort Then nextSort = CInt(row.Cells(_Column_Sortno.Name).Value) + 1
+        Next
+        DataGridView1.Rows(r).Cells(_Column_Sortno.Name).Value = nextSort
         DataGridView1.Rows(r).Cells(_Column_AccountID.Name).Value = 0
         DataGridView1.Rows(r).Cells(_Column_AccountName.Name).Value = ""
         DataGridView1.Rows(r).Cells(_Column_Description.Name).Value = ""
@@ -260,12 +267,12 @@ Public Class Form_paidCharges
                 Dim amount As Decimal = DataGridView1.Rows(_i).Cells(_Column_Amount.Name).Value
                 Dim currencyName As String = DataGridView1.Rows(_i).Cells(_column_CurrencyName.Name).Value
                 Dim caccountID As Integer = tx_CashID.Text
-                insertvouchersdetails(sortno, sortno, accountID, accountName, description, amount, 0, 1, 1, 0, currencyName, tx_voucher_system_id.Text,
+                insertvouchersdetails(sortno * 2 - 1, sortno * 2 - 1, accountID, accountName, description, amount, 0, 1, 1, 0, currencyName, tx_voucher_system_id.Text,
                                           DateTimePicker1.Value, tx_CashID.Text, Tx_CashAccountName.Text, VoucherType_expense_payment,
                                           amount, 0)
 
-                ' The credit entry takes sortno + 1, so row 1 writes sortno 1 and 2.
-                insertvouchersdetails(sortno + 1, sortno + 1, caccountID, Tx_CashAccountName.Text, description, 0, amount, 1, 1, 0, currencyName, tx_voucher_system_id.Text,
+                ' The debit entry takes sortno * 2 - 1 and the credit entry sortno * 2, so row 1 writes sortno 1 and 2.
+                insertvouchersdetails(sortno * 2, sortno * 2, caccountID, Tx_CashAccountName.Text, description, 0, amount, 1, 1, 0, currencyName, tx_voucher_system_id.Text,
                          DateTimePicker1.Value, accountID, accountName, VoucherType_expense_payment, 0, amount)
             Next
             MsgBox("Expense Voucher has been saved")
