@@ -13,7 +13,9 @@ Public Class Form_read_online
         Dim ur As String = "http://www.cbi.ir/ExRatesRss.aspx"
         TextBox1.Text = readurl(ur)
         If TextBox1.Text = "No Internet connection" Then
-            MsgBox("No Internet connection")
+            ' readurl has already told the user why the download failed.
+        ElseIf TextBox1.Text.IndexOf("<item>") < 0 OrElse TextBox1.Text.IndexOf("</channel>") < TextBox1.Text.IndexOf("<item>") Then
+            MsgBox("Unexpected reply from server")
         Else
             TextBox1.Text = TextBox1.Text.Substring(TextBox1.Text.IndexOf("<item>"), (TextBox1.Text.IndexOf("</channel>") - TextBox1.Text.IndexOf("<item>")))
             TextBox1.Text = "<currency_Table>" + TextBox1.Text + "</currency_Table>"
@@ -40,6 +42,7 @@ Public Class Form_read_online
 
 
         Dim app_path As String = Application.StartupPath & "\currency.xml"
+        DataSet1.Clear()
         DataSet1.ReadXml(app_path)
 
         TextBox1.Text = DataSet1.GetXml
@@ -65,8 +68,10 @@ Public Class Form_read_online
 
                 Dim newrate As Integer = 0
 
-                If TextBox_extra.Text > 0 Then
-                    newrate = DataGridView1.Rows(x).Cells(1).Value + (DataGridView1.Rows(x).Cells(1).Value * TextBox_extra.Text / 100)
+                Dim extra As Decimal = 0
+                Decimal.TryParse(TextBox_extra.Text, extra)
+                If extra > 0 Then
+                    newrate = DataGridView1.Rows(x).Cells(1).Value + (DataGridView1.Rows(x).Cells(1).Value * extra / 100)
                 Else
                     newrate = DataGridView1.Rows(x).Cells(1).Value
                 End If
@@ -92,6 +97,7 @@ Public Class Form_read_online
             DataGridView2.Rows(x).Cells(_column_Rate.Index).Value = 0
             DataGridView2.Rows(x).Cells(_column_Isbase.Index).Value = 0
         Next
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
 
         For x As Integer = 0 To DataGridView2.Rows.Count - 1
             If DataGridView2.Rows(x).Cells(_column_Symbol.Index).Value = ComboBox1.SelectedItem.ToString.Trim Then
@@ -125,10 +131,13 @@ Public Class Form_read_online
         Dim data As String = "No Internet connection"
         Try
 
-            Dim res As System.Net.HttpWebResponse = request.GetResponse
-            Dim stream As System.IO.StreamReader = New System.IO.StreamReader(res.GetResponseStream)
-            data = stream.ReadToEnd
+            Using res As System.Net.HttpWebResponse = request.GetResponse
+                Using stream As System.IO.StreamReader = New System.IO.StreamReader(res.GetResponseStream)
+                    data = stream.ReadToEnd
+                End Using
+            End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
         Return data
