@@ -36,6 +36,11 @@ Public Class Form_rpt_items
 
     End Sub
 
+    Private Sub Form_rpt_items_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Invoice_detailsTableAdapter.Connection.Close()
+        ItemsTableAdapter.Connection.Close()
+    End Sub
+
 
     Private Sub DataGridView2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
 
@@ -65,16 +70,19 @@ Public Class Form_rpt_items
         Try
             imgarray = Class_center.ItemID_to_image(Integer.Parse(TextBox_id.Text))
 
-            If IsDBNull(imgarray) Then
+            If imgarray Is Nothing OrElse imgarray.Length = 0 Then
                 PictureBox_main.BackgroundImage = Nothing
                 PictureBox_main.BackgroundImageLayout = ImageLayout.Zoom
             Else
+                Dim oldImage As Image = PictureBox_main.BackgroundImage
                 PictureBox_main.BackgroundImage = imgconverter.ConvertFrom(imgarray)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 PictureBox_main.BackgroundImageLayout = ImageLayout.Zoom
             End If
 
         Catch ex As Exception
             imgarray = Nothing 'if exception occurs, make array nothing
+            PictureBox_main.BackgroundImage = Nothing
         End Try
 
         ' ClearBeforeFill is on, so the detail grid holds only this item's lines before the loops
@@ -187,6 +195,11 @@ Public Class Form_rpt_items
             If CDbl(TextBox_profitLoss.Text) < 0 Then
                 Label_ProfitLoss.Text = "Loss:"
                 TextBox_profitLoss.ForeColor = Color.Red
+            End If
+
+            If CDbl(TextBox_profitLoss.Text) = 0 Then
+                Label_ProfitLoss.Text = "Profit:"
+                TextBox_profitLoss.ForeColor = Color.Black
             End If
 
         Catch ex As Exception
