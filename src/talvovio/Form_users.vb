@@ -6,6 +6,7 @@ Public Class Form_users
         ' there. The field is therefore never left empty.
         If TextBox_userID.Text = "" Then
             TextBox_userID.Text = 0
+            TextBox_userID.SelectAll()
         End If
 
     End Sub
