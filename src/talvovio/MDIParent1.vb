@@ -224,39 +224,42 @@ Public Class MDIParent1
         ProgressBar1.Value = 1
 
         ' The adapters open one by one, and the progress bar rises from 1 to 100 in step. If any
-        ' Open throws, the handler stops here with MenuStrip and GroupBox_menu1 still hidden.
-        Form_accounts.AccountsTableAdapter.Connection.Open()
-        ProgressBar1.Value = 10
+        ' Open throws, MenuStrip and GroupBox_menu1 are shown again before the exception leaves.
+        Try
+            Form_accounts.AccountsTableAdapter.Connection.Open()
+            ProgressBar1.Value = 10
 
-        Form_goods.AssembliesTableAdapter.Connection.Open()
-        ProgressBar1.Value = 20
+            Form_goods.AssembliesTableAdapter.Connection.Open()
+            ProgressBar1.Value = 20
 
-        Form_ReceiptCash.Voucher_dtlsTableAdapter.Connection.Open()
-        ProgressBar1.Value = 25
+            Form_ReceiptCash.Voucher_dtlsTableAdapter.Connection.Open()
+            ProgressBar1.Value = 25
 
-        Form_goods.ItemsTableAdapter.Connection.Open()
-        ProgressBar1.Value = 30
+            Form_goods.ItemsTableAdapter.Connection.Open()
+            ProgressBar1.Value = 30
 
-        Form_PaidCash.Voucher_dtlsTableAdapter.Connection.Open()
-        ProgressBar1.Value = 35
+            Form_PaidCash.Voucher_dtlsTableAdapter.Connection.Open()
+            ProgressBar1.Value = 35
 
-        Form_goods.ImagesTableAdapter.Connection.Open()
-        ProgressBar1.Value = 50
+            Form_goods.ImagesTableAdapter.Connection.Open()
+            ProgressBar1.Value = 50
 
-        Form_goods.SerialsTableAdapter.Connection.Open()
-        ProgressBar1.Value = 70
+            Form_goods.SerialsTableAdapter.Connection.Open()
+            ProgressBar1.Value = 70
 
-        Form_sales.Invoice_headerTableAdapter.Connection.Open()
-        ProgressBar1.Value = 80
+            Form_sales.Invoice_headerTableAdapter.Connection.Open()
+            ProgressBar1.Value = 80
 
-        Form_buyer_list.AccountsTableAdapter.Connection.Open()
-        ProgressBar1.Value = 90
+            Form_buyer_list.AccountsTableAdapter.Connection.Open()
+            ProgressBar1.Value = 90
 
-        Form_sales.Invoice_detailsTableAdapter.Connection.Open()
-        ProgressBar1.Value = 100
+            Form_sales.Invoice_detailsTableAdapter.Connection.Open()
+            ProgressBar1.Value = 100
 
-        MenuStrip.Visible = True
-        GroupBox_menu1.Visible = True
+        Finally
+            MenuStrip.Visible = True
+            GroupBox_menu1.Visible = True
+        End Try
 
 
     End Sub
