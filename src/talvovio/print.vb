@@ -18,7 +18,11 @@ Public Class print
         Form_print_pakat.Gold_testsTableAdapter.Connection.ConnectionString = ActiveDBConnection()
         Form_print_pakat.Gold_testsTableAdapter.Connection.Open()
 
-        Form_print_pakat.Gold_testsTableAdapter.FillByTestNo(Form_print_pakat.DataSet_Gold.Gold_tests, testno)
+        Try
+            Form_print_pakat.Gold_testsTableAdapter.FillByTestNo(Form_print_pakat.DataSet_Gold.Gold_tests, testno)
+        Finally
+            Form_print_pakat.Gold_testsTableAdapter.Connection.Close()
+        End Try
 
         Return Form_print_pakat.DataSet_Gold.Tables(0)
     End Function
@@ -59,6 +63,7 @@ Public Class print
 
         ' Draw the report content
         ev.Graphics.DrawImage(m, adjustedRect)
+        m.Dispose()
 
         ' Prepare for the next page. Make sure we haven't hit the end.
         m_currentPageIndex += 1
@@ -69,26 +74,32 @@ Public Class print
         If m_streams Is Nothing OrElse m_streams.Count = 0 Then
             Throw New Exception("Error: no stream to print.")
         End If
-        Dim printDoc As New PrintDocument()
-        If Not printDoc.PrinterSettings.IsValid Then
-            Throw New Exception("Error: cannot find the default printer.")
-        Else
-            AddHandler printDoc.PrintPage, AddressOf PrintPage
-            m_currentPageIndex = 0
+        Using printDoc As New PrintDocument()
+            If Not printDoc.PrinterSettings.IsValid Then
+                Throw New Exception("Error: cannot find the default printer.")
+            Else
+                AddHandler printDoc.PrintPage, AddressOf PrintPage
+                m_currentPageIndex = 0
 
-            printDoc.Print()
-        End If
+                printDoc.Print()
+            End If
+        End Using
 
     End Sub
 
     Public Shared Sub Run(EmbadedReportfile As String, testno As Integer)
         Dim localReport As New LocalReport()
-        localReport.ReportEmbeddedResource = EmbadedReportfile
+        Try
+            localReport.ReportEmbeddedResource = EmbadedReportfile
 
 
-        localReport.DataSources.Add(New ReportDataSource("Sales", LoadSalesData(testno)))
-        Export(localReport)
-        Print()
+            localReport.DataSources.Add(New ReportDataSource("Sales", LoadSalesData(testno)))
+            Export(localReport)
+            Print()
+        Finally
+            Dim releaser As New print()
+            releaser.Dispose()
+        End Try
     End Sub
 
 #Region " IDisposable Support "
