@@ -40,6 +40,9 @@ Namespace Tests
             Assert.Equal(70.25D, Class_center.account_balance(60))
             Assert.Equal(0D, Class_center.account_balance(61)) ' no postings: the sums are NULL
             Assert.Equal("Cash on Hand", Class_center.sql_internal2name(60))
+            ' The balance in words, as the account statement shows it: whole units, thousands kept.
+            Class_center.AddRecordAcctrans(3, "GJ3", "GJ", 0, "", #1/17/2024#, 1, 60, "Cash on Hand", "1010", 1000D, 0D, "in", "", "", False, "", "", True)
+            Assert.Equal("One Thousand And Seventy", Class_center.ConvertNum(Class_center.account_balance(60)))
         End Sub
 
         <Fact>
