@@ -118,6 +118,20 @@ Namespace Tests
         End Sub
 
         <Fact>
+        Public Sub Account_list_search_emptied_leaves_no_account_highlighted()
+            NewCompany()
+            garviTec.myvars.extracttree = False
+            Using l As New garviTec.Accounts_list()
+                l.Show()
+                Dim yellow = Function() l.TreeView_accounts.Nodes.Cast(Of TreeNode)().SelectMany(Function(a) {a}.Concat(a.Nodes.Cast(Of TreeNode)().SelectMany(Function(b) {b}.Concat(b.Nodes.Cast(Of TreeNode)())))).Count(Function(n) n.BackColor = Color.Yellow)
+                l.TextBox1.Text = "cash"
+                Assert.True(yellow() > 0)
+                l.TextBox1.Text = "" ' the last search character removed
+                Assert.Equal(0, yellow())
+            End Using
+        End Sub
+
+        <Fact>
         Public Sub Saving_journal_rows_through_the_adapter_writes_them_to_the_file()
             Dim f = NewCompany()
             Dim a As New garviTec.AccTrans_DataSetTableAdapters.acctransTableAdapter
