@@ -104,6 +104,8 @@ Namespace Tests
         <Fact>
         Public Sub Home_currency_is_switched_to_one_base()
             NewBook()
+            ' 100 EUR at the seeded rate 0.86 against the USD base.
+            Assert.Equal(86D, Class_center.Rate_to_Base("EUR", 100D))
             Assert.True(Class_center.SetBaseCurrency("EUR"))
             Assert.Equal("EUR", Class_center.BaseCurrencySymbol())
             Dim ds As New DataSet_currency()
