@@ -115,6 +115,17 @@ Namespace Tests
                 journal.Show()
                 Assert.Equal(25.63D, journal.DataSet_journal.voucher_dtls(0).debit)
             End Using
+            ' A machine with comma decimals and day-first dates posts the same amount and day.
+            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Try
+                Assert.True(Class_vouchers.insertvouchersdetails(22, 1, 10100, "Cash", "sale", 7.5D, 0D, 0, 1, 1D, "USD", 22, day, 11000, "Customers", Class_vouchers.VoucherType_Cash_Receive, 7.5D, 0D))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+            Assert.Equal(1, dtls.FillByVoucherID(jr.voucher_dtls, 22))
+            Assert.Equal(7.5D, jr.voucher_dtls(0).debit)
+            Assert.Equal(day, jr.voucher_dtls(0).vdate)
         End Sub
 
         <Fact>
