@@ -92,6 +92,22 @@ Namespace Tests
             Assert.True(Class_center.SerialNoExistinRecords("SN-2", 1))
         End Sub
 
+        ' The form opened as Bt_Items opens it (no adapter set by hand): the list's Edit cell loads the
+        ' item's serials from the active book.
+        <Fact>
+        Public Sub Item_form_reads_an_items_serials_from_the_active_book()
+            NewBook()
+            Items()
+            Assert.True(Class_center.Save_SerialNoforItemID("SN-9", 2, True))
+            Using f As New Form_goods()
+                f.Show()
+                f.Button3.PerformClick()
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(0, 1)})
+                Assert.Equal("Laptop", f.TX_Name.Text)
+                Assert.Equal({"SN-9"}, f.DataSet_items.serials.Select(Function(r) r.serialno).ToArray())
+            End Using
+        End Sub
+
         <Fact>
         Public Sub Client_and_vendor_are_saved_with_their_accounts_and_edited()
             NewBook()
