@@ -66,6 +66,41 @@ Namespace Tests
             End Using
         End Sub
 
+        ' Runs act while each message box it opens is answered No (OK where it has no No), as a user
+        ' who changes their mind; after 60 s a box still open is closed and the test fails.
+        Private Shared Sub AnsweringNo(ByVal act As Action)
+            Dim top As Form = Nothing, since As Date, until As Date = Now.AddSeconds(60), late As Boolean
+            Using t As New Timer With {.Interval = 50}
+                AddHandler t.Tick, Sub()
+                                       Dim w As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm")
+                                       If w IsNot top Then top = w : since = Now : Return
+                                       If w Is Nothing OrElse Now < since.AddMilliseconds(300) Then Return
+                                       since = Date.MaxValue.AddDays(-1)
+                                       Dim b As Button = w.Controls.OfType(Of Button)().OrderBy(Function(x) x.Text <> "No").FirstOrDefault(Function(x) x.Text = "No" OrElse x.Text = "OK")
+                                       late = late OrElse Now > until OrElse b Is Nothing
+                                       If late Then w.BeginInvoke(New Action(AddressOf w.Close)) Else w.BeginInvoke(New Action(AddressOf b.PerformClick))
+                                   End Sub
+                t.Start()
+                act()
+            End Using
+            Assert.False(late, "a message box was left unanswered")
+        End Sub
+
+        <Fact>
+        Public Sub Cash_payment_of_two_lines_numbers_each_line_once_and_a_delete_answered_No_keeps_it()
+            TalvovioFormsTests.NewBook()
+            Using f As New Form_PaidCash()
+                f.Show()
+                AddLine(f.Bt_AddRow, f.DataGridView1, f._Column_AccountID.Index, 20000, "rent", 40D)
+                AddLine(f.Bt_AddRow, f.DataGridView1, f._Column_AccountID.Index, 20000, "water", 15D)
+                Answering(Sub() f.BT_post.PerformClick())
+                Assert.Equal({1, 2, 3, 4}, Lines(1).Select(Function(x) x.sortno).ToArray())
+                f.Button_list.PerformClick()
+                AnsweringNo(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView_list, {New DataGridViewCellEventArgs(f._Column_edit_Delete.Index, 0)}))
+                Assert.Equal(4, Lines(1).Count)
+            End Using
+        End Sub
+
         <Fact>
         Public Sub Cash_receipt_is_saved_and_only_an_admin_deletes_it()
             TalvovioFormsTests.NewBook()
