@@ -45,6 +45,8 @@ Namespace Tests
                 Assert.Equal({70000, 10000, 72000, 10000}, l.Select(Function(x) x.accountID).ToArray())
                 Assert.Equal({25D, 0D, 10.5D, 0D}, l.Select(Function(x) x.debit).ToArray())
                 Assert.Equal({0D, 25D, 0D, 10.5D}, l.Select(Function(x) x.credit).ToArray())
+                ' Each line of the voucher has a sort number of its own.
+                Assert.Equal({1, 2, 3, 4}, l.Select(Function(x) x.sortno).ToArray())
                 f.Button_list.PerformClick()
                 Assert.Equal("EX-1", f.DataSet_journal.voucher_hdr.Single().RefID)
             End Using
