@@ -205,6 +205,11 @@ Namespace Tests
                 ' Bought 10 at 100, sold 4 at 150: 600 - (1000 - 6 * 100) = 200.
                 Assert.Equal(200D, CDec(phone.Cells(f.Column_profit.Name).Value))
                 Assert.Equal("3", f.DataGridView2.Rows(1).Cells(f.Column_QtyOfPurchase.Name).Value.ToString())
+                ' The Laptop has no picture: chosen after the Phone, the Phone's picture does not stay.
+                f.DataGridView2.CurrentCell = phone.Cells(f.Name_Column.Name)
+                Assert.NotNull(f.PictureBox_main.BackgroundImage)
+                f.DataGridView2.CurrentCell = f.DataGridView2.Rows(1).Cells(f.Name_Column.Name)
+                Assert.Null(f.PictureBox_main.BackgroundImage)
             Finally
                 f.Close()
             End Try
