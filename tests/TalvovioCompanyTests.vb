@@ -88,6 +88,9 @@ Namespace Tests
             f.Show()
             Assert.Equal("3", f.ComboBox1.Text)
             f.TextBox_userID.Text = "8"
+            ' Emptied and typed again, the ID reads as typed: the digit replaces the 0 put into the empty box.
+            f.TextBox_userID.Text = ""
+            f.TextBox_userID.SelectedText = "8"
             f.TextBox_UserName.Text = "Clerk Eight"
             f.TextBox_pass1.Text = "pw8"
             f.TextBox_pass2.Text = "pw8"
