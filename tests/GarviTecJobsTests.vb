@@ -119,6 +119,16 @@ Namespace Tests
             Dim ex As New garviTec.expenseForm() : PostLine(ex, ex.DataGridView1, AddressOf ex.newrowadd, ex.Button_save, 84, 8D)
             ' Each line is posted against the cash account the form shows first (Cash on Hand, 60).
             Assert.Equal({-70D, 25D, 8D, 37D}, {63, 78, 84, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
+            ' A cash payment of 12 whose blank last row had its amount cleared (the row is dropped), then one of a blank row only.
+            Using f As New garviTec.cash_out()
+                f.Show()
+                f.newrowadd() : f.DataGridView1(1, 0).Value = 79 : f.DataGridView1(2, 0).Value = "Vendor # 1" : f.DataGridView1(4, 0).Value = 12D
+                f.newrowadd() : f.DataGridView1(4, 1).Value = DBNull.Value
+                Answering(Sub() f.Button_save.PerformClick())
+                f.newrowadd()
+                Assert.Equal({"Are you sure to save and post this voucher?", "Please add rows of voucher first !"}, StartTests.Playing(Sub() f.Button_save.PerformClick()))
+            End Using
+            Assert.Equal({12D, 25D}, {79, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
         End Sub
 
         <Fact>
