@@ -198,6 +198,12 @@ Namespace Tests
                 f.Button1.PerformClick() ' Refresh report clears the old rows first
                 Assert.Equal({"140", "-140"}, {f.TextBox_totalDebit.Text, f.TextBox_totalCredit.Text})
                 Assert.Equal({"60", "63", "84"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) "" & r.Cells(2).Value).OrderBy(Function(x) x).ToArray())
+                ' Voucher 9: sales tax of 10 received in cash, on the chart's Sales Tax Payable.
+                Dim tax As Integer = f.Data_tablesDataSet_accounts.accounts.Single(Function(a) a.NAME = "Sales Tax Payable").INTERNAL
+                GarviTecDataSetTests.Voucher(9, "GJ", 60, 10D, 0D, True)
+                GarviTecDataSetTests.Voucher(9, "GJ", tax, 0D, 10D, True)
+                f.Button1.PerformClick()
+                Assert.Equal({"150", "-150"}, {f.TextBox_totalDebit.Text, f.TextBox_totalCredit.Text})
             End Using
         End Sub
 
