@@ -16,7 +16,7 @@ Public Class cash_in
     ''' </summary>
     Public Sub deleteBlankRow()
         For b As Integer = DataGridView1.Rows.Count - 1 To 0 Step -1
-            If (IsDBNull(DataGridView1.Item(2, b).Value) Or DataGridView1.Item(2, b).Value.ToString.Trim = "" Or IsDBNull(DataGridView1.Item(4, b).Value) Or (DataGridView1.Item(4, b).Value = 0)) Then
+            If (IsDBNull(DataGridView1.Item(2, b).Value) OrElse DataGridView1.Item(2, b).Value.ToString.Trim = "" OrElse IsDBNull(DataGridView1.Item(4, b).Value) OrElse (DataGridView1.Item(4, b).Value = 0)) Then
 
                 DataGridView1.Rows.Remove(DataGridView1.Rows.Item(b))
 
@@ -31,8 +31,12 @@ Public Class cash_in
 
         ElseIf MessageBox.Show("Are you sure to save and post this voucher?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             ' Blank rows are stripped only after the user confirms, so answering No leaves the
-            ' grid as it was.
+            ' grid as it was; the count is checked again once they are removed.
             deleteBlankRow()
+            If DataGridView1.Rows.Count = 0 Then
+                MsgBox("Please add rows of voucher first !")
+                Exit Sub
+            End If
             Dim a As New AccTrans_DataSetTableAdapters.acctransTableAdapter
             Dim reco As Integer = 0
 
@@ -47,7 +51,7 @@ Public Class cash_in
                 ' credited and the cash account chosen in ComboBox1 is debited, so every row
                 ' balances on its own.
                 reco = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CI", 0, "", DateTimePicker1.Value.ToShortDateString, i, sort, internal, "", Decimal.Zero, debit, accountName, "Cash Payment: " & accountName, "پرداخت نقدی", False, TextBox_Comments.Text, "شرح فارسی", True)
-                reco = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CI", 0, "", DateTimePicker1.Value.ToShortDateString, i, ComboBox1.SelectedValue, ComboBox1.SelectedText, "", debit, Decimal.Zero, accountName, "Cash Receipt: " & accountName, "دریافت نقدی", False, TextBox_Comments.Text, "شرح فارسی", True)
+                reco = AddRecordAcctrans(TextBox_internalno.Text, TextBox_RefNo.Text, "CI", 0, "", DateTimePicker1.Value.ToShortDateString, i, ComboBox1.SelectedValue, ComboBox1.Text, "", debit, Decimal.Zero, accountName, "Cash Receipt: " & accountName, "دریافت نقدی", False, TextBox_Comments.Text, "شرح فارسی", True)
 
             Next
 
@@ -106,11 +110,18 @@ Public Class cash_in
 
         End If
     End Sub
+    ' The grid's own Enter handling moves the current cell down a row before KeyPress runs, so the
+    ' row Enter was pressed on is kept here.
+    Private enterrow As Integer
+    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1.CurrentCell IsNot Nothing Then enterrow = DataGridView1.CurrentCell.RowIndex
+    End Sub
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         If e.KeyChar = "." Then
             If DataGridView1.CurrentCell.ColumnIndex = 1 Then
-                MsgBox("Delete row?")
-                AcctransBindingSource.RemoveCurrent()
+                If MsgBox("Delete row?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    AcctransBindingSource.RemoveCurrent()
+                End If
             End If
         End If
         If e.KeyChar = Chr(Keys.Enter) Then
@@ -118,15 +129,15 @@ Public Class cash_in
                 SendKeys.Send("{tab}")
             End If
             If DataGridView1.CurrentCell.ColumnIndex = 1 Then ' to show account list
-                If (DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value.ToString.Trim.Length = 0 Or DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value = 0) Then
+                If (DataGridView1.Item(1, enterrow).Value.ToString.Trim.Length = 0 OrElse DataGridView1.Item(1, enterrow).Value = 0) Then
 
                     ' Reset to 0 before the dialog opens, so closing it without a choice leaves 0
                     ' and nothing is written to the row.
                     customers.Label_selectedInternal.Text = 0
                     customers.ShowDialog()
                     If Integer.Parse(customers.Label_selectedInternal.Text) > 0 Then
-                        DataGridView1.Item(1, AcctransBindingSource.Count - 1).Value = Integer.Parse(customers.Label_selectedInternal.Text)
-                        DataGridView1.Item(2, AcctransBindingSource.Count - 1).Value = customers.Label_SelectedCustomerName.Text
+                        DataGridView1.Item(1, enterrow).Value = Integer.Parse(customers.Label_selectedInternal.Text)
+                        DataGridView1.Item(2, enterrow).Value = customers.Label_SelectedCustomerName.Text
                     End If
                 End If
                 ' Two tabs skip the read-only payer name column and land on Details.
@@ -245,14 +256,16 @@ Public Class cash_in
     End Sub
 
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If e.ColumnIndex = 6 Then
+        If e.ColumnIndex = Delete.Index AndAlso e.RowIndex >= 0 Then
             If MessageBox.Show("Delete row " & DataGridView1(0, e.RowIndex).Value.ToString & " ?", "Delete row", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 AcctransBindingSource.RemoveCurrent()
                 DataGridView1.Refresh()
                 calculatebalances()
                 sortrows()
                 DataGridView1.Refresh()
-                DataGridView1.CurrentCell = DataGridView1.Item(1, AcctransBindingSource.Count - 1)
+                If AcctransBindingSource.Count > 0 Then
+                    DataGridView1.CurrentCell = DataGridView1.Item(1, AcctransBindingSource.Count - 1)
+                End If
                 DataGridView1.Focus()
             End If
         End If
