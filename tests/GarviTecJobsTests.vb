@@ -129,6 +129,16 @@ Namespace Tests
                 Assert.Equal({"Are you sure to save and post this voucher?", "Please add rows of voucher first !"}, StartTests.Playing(Sub() f.Button_save.PerformClick()))
             End Using
             Assert.Equal({12D, 25D}, {79, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
+            ' The same on a cash receipt of 5: a last row with no amount is dropped, and a voucher of a blank row only is refused.
+            Using f As New garviTec.cash_in()
+                f.Show()
+                f.newrowadd() : f.DataGridView1(1, 0).Value = 63 : f.DataGridView1(2, 0).Value = "Customer #1" : f.DataGridView1(4, 0).Value = 5D
+                f.newrowadd() : f.DataGridView1(4, 1).Value = DBNull.Value
+                Answering(Sub() f.Button_save.PerformClick())
+                f.newrowadd()
+                Assert.Equal({"Are you sure to save and post this voucher?", "Please add rows of voucher first !"}, StartTests.Playing(Sub() f.Button_save.PerformClick()))
+            End Using
+            Assert.Equal({-75D, 30D}, {63, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
         End Sub
 
         <Fact>
