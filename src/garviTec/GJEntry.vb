@@ -423,9 +423,9 @@ Public Class GJEntry
         calculatebalances()
         If e.KeyChar = Chr(46) Then
             If DataGridView1.CurrentCell.ColumnIndex = 1 Then
-                MsgBox("Delete row?")
-
-                AcctransBindingSource.RemoveCurrent()
+                If MsgBox("Delete row?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    AcctransBindingSource.RemoveCurrent()
+                End If
             End If
         End If
         If e.KeyChar = Chr(13) Then
