@@ -325,7 +325,7 @@ Public Class GJEntry
     Private Sub DataGridView1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         calculatebalances()
 
-        If e.ColumnIndex = 6 Then
+        If e.ColumnIndex = 6 AndAlso e.RowIndex >= 0 Then
             If MessageBox.Show("Delete row " & DataGridView1(0, e.RowIndex).Value.ToString & " ?", "Delete row", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                 AcctransBindingSource.RemoveCurrent()
 
@@ -334,8 +334,10 @@ Public Class GJEntry
 
                 sortrows()
                 DataGridView1.Refresh()
-                ' After a delete, the cursor moves to the account cell of the last row.
-                DataGridView1.CurrentCell = DataGridView1(1, AcctransBindingSource.Count - 1)
+                ' After a delete, the cursor moves to the account cell of the last row, if one is left.
+                If AcctransBindingSource.Count > 0 Then
+                    DataGridView1.CurrentCell = DataGridView1(1, AcctransBindingSource.Count - 1)
+                End If
 
                 DataGridView1.Focus()
             End If
