@@ -119,6 +119,26 @@ Namespace Tests
             Dim ex As New garviTec.expenseForm() : PostLine(ex, ex.DataGridView1, AddressOf ex.newrowadd, ex.Button_save, 84, 8D)
             ' Each line is posted against the cash account the form shows first (Cash on Hand, 60).
             Assert.Equal({-70D, 25D, 8D, 37D}, {63, 78, 84, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
+            ' A cash payment of 12 whose blank last row had its amount cleared (the row is dropped), then one of a blank row only.
+            Using f As New garviTec.cash_out()
+                f.Show()
+                f.newrowadd() : f.DataGridView1(1, 0).Value = 79 : f.DataGridView1(2, 0).Value = "Vendor # 1" : f.DataGridView1(4, 0).Value = 12D
+                f.newrowadd() : f.DataGridView1(4, 1).Value = DBNull.Value
+                Answering(Sub() f.Button_save.PerformClick())
+                f.newrowadd()
+                Assert.Equal({"Are you sure to save and post this voucher?", "Please add rows of voucher first !"}, StartTests.Playing(Sub() f.Button_save.PerformClick()))
+            End Using
+            Assert.Equal({12D, 25D}, {79, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
+            ' The same on a cash receipt of 5: a last row with no amount is dropped, and a voucher of a blank row only is refused.
+            Using f As New garviTec.cash_in()
+                f.Show()
+                f.newrowadd() : f.DataGridView1(1, 0).Value = 63 : f.DataGridView1(2, 0).Value = "Customer #1" : f.DataGridView1(4, 0).Value = 5D
+                f.newrowadd() : f.DataGridView1(4, 1).Value = DBNull.Value
+                Answering(Sub() f.Button_save.PerformClick())
+                f.newrowadd()
+                Assert.Equal({"Are you sure to save and post this voucher?", "Please add rows of voucher first !"}, StartTests.Playing(Sub() f.Button_save.PerformClick()))
+            End Using
+            Assert.Equal({-75D, 30D}, {63, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
         End Sub
 
         <Fact>
@@ -188,6 +208,12 @@ Namespace Tests
                 f.Button1.PerformClick() ' Refresh report clears the old rows first
                 Assert.Equal({"140", "-140"}, {f.TextBox_totalDebit.Text, f.TextBox_totalCredit.Text})
                 Assert.Equal({"60", "63", "84"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) "" & r.Cells(2).Value).OrderBy(Function(x) x).ToArray())
+                ' Voucher 9: sales tax of 10 received in cash, on the chart's Sales Tax Payable.
+                Dim tax As Integer = f.Data_tablesDataSet_accounts.accounts.Single(Function(a) a.NAME = "Sales Tax Payable").INTERNAL
+                GarviTecDataSetTests.Voucher(9, "GJ", 60, 10D, 0D, True)
+                GarviTecDataSetTests.Voucher(9, "GJ", tax, 0D, 10D, True)
+                f.Button1.PerformClick()
+                Assert.Equal({"150", "-150"}, {f.TextBox_totalDebit.Text, f.TextBox_totalCredit.Text})
             End Using
         End Sub
 

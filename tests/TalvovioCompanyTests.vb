@@ -88,6 +88,9 @@ Namespace Tests
             f.Show()
             Assert.Equal("3", f.ComboBox1.Text)
             f.TextBox_userID.Text = "8"
+            ' Emptied and typed again, the ID reads as typed: the digit replaces the 0 put into the empty box.
+            f.TextBox_userID.Text = ""
+            f.TextBox_userID.SelectedText = "8"
             f.TextBox_UserName.Text = "Clerk Eight"
             f.TextBox_pass1.Text = "pw8"
             f.TextBox_pass2.Text = "pw8"
@@ -104,6 +107,8 @@ Namespace Tests
         <Fact>
         Public Sub Home_currency_is_switched_to_one_base()
             NewBook()
+            ' 100 EUR at the seeded rate 0.86 against the USD base.
+            Assert.Equal(86D, Class_center.Rate_to_Base("EUR", 100D))
             Assert.True(Class_center.SetBaseCurrency("EUR"))
             Assert.Equal("EUR", Class_center.BaseCurrencySymbol())
             Dim ds As New DataSet_currency()
