@@ -2,7 +2,7 @@ Imports Xunit
 
 Namespace Tests
 
-    ' garviTec jobs G2 and G5-G13 through the forms' own handlers, on a company made as GarviTecDataSetTests makes it.
+    ' garviTec's new company, vouchers, chart of accounts and reports through the forms' own handlers, on a company made as GarviTecDataSetTests makes it.
     Public Class GarviTecJobsTests
 
         ' The main window Create_company shows last, kept from loading: its Load asks the web for the latest version.

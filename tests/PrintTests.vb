@@ -3,7 +3,7 @@ Imports talvovio
 
 Namespace Tests
 
-    ' Invoice print (T16) through Form_report_invoice with the machine's printer installed (the CUPS
+    ' Invoice print through Form_report_invoice with the machine's printer installed (the CUPS
     ' PDF queue): the preview shows the invoice's lines and total, and Export writes them as a PDF.
     Public Class PrintTests
 

@@ -3,7 +3,7 @@ Imports talvovio
 
 Namespace Tests
 
-    ' talvovio T17-T19, T22, T26 through the forms' own handlers, on a book made as TalvovioFormsTests makes it.
+    ' talvovio's cash and expense vouchers, chart of accounts and gold test through the forms' own handlers, on a book made as TalvovioFormsTests makes it.
     Public Class TalvovioCashTests
 
         ' One voucher line as a user enters it: New Row, the account number typed into its cell, then the

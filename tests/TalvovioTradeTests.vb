@@ -3,7 +3,7 @@ Imports talvovio
 
 Namespace Tests
 
-    ' Items, clients, sales, purchase and stock report (T12-T15, T21) through the forms' own buttons
+    ' Items, clients, sales, purchase and stock report through the forms' own buttons
     ' (their message boxes answered), on a book made by Class_center.
     Public Class TalvovioTradeTests
 
