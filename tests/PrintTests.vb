@@ -11,9 +11,9 @@ Namespace Tests
         ' is shown, which runs the preview.
         Private Shared Function PrintedInvoice() As Form_report_invoice
             TestSupport.NewBook("Print Co")
-            Assert.True(Class_invoices.PostNewInvoice(1, 1, 2, #3/10/2024#, "", "INV-1", "", "", 72001, "", 1, "", ""))
-            Class_invoices.PostNewInvoice_rows(0, 2, 1, 0, 1, 2D, 150D, "Phone X1", "")
-            Class_invoices.PostNewInvoice_rows(0, 2, 1, 1, 2, 1D, 800D, "Laptop L5", "")
+            Assert.True(Class_invoices.PostNewInvoice(1, 1, Class_vouchers.VoucherType_invoice, #3/10/2024#, "", "INV-1", "", "", 72001, "", 1, "", ""))
+            Class_invoices.PostNewInvoice_rows(0, Class_vouchers.VoucherType_invoice, 1, 0, 1, 2D, 150D, "Phone X1", "")
+            Class_invoices.PostNewInvoice_rows(0, Class_vouchers.VoucherType_invoice, 1, 1, 2, 1D, 800D, "Laptop L5", "")
             Dim f As New Form_report_invoice()
             f.Tx_invoiceID.Text = "1"
             f.Show()

@@ -33,8 +33,8 @@ Namespace Tests
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
             Try
                 TalvovioFormsTests.NewBook()
-                Class_vouchers.insertvouchersdetails(1, 1, 10000, "Cash", "fee", 0D, 30D, 1, 1, 1D, "USD", 2, #1/5/2026#, 11001, "Buyer", 50, 0D, 30D)
-                Class_vouchers.insertvouchersdetails(2, 1, 10000, "Cash", "receipt", 100D, 0D, 1, 1, 1D, "USD", 1, #12/28/2025#, 11001, "Buyer", 51, 100D, 0D)
+                Class_vouchers.insertvouchersdetails(1, 1, 10000, "Cash", "fee", 0D, 30D, 1, 1, 1D, "USD", 2, #1/5/2026#, 11001, "Buyer", Class_vouchers.VoucherType_Cash_payment, 0D, 30D)
+                Class_vouchers.insertvouchersdetails(2, 1, 10000, "Cash", "receipt", 100D, 0D, 1, 1, 1D, "USD", 1, #12/28/2025#, 11001, "Buyer", Class_vouchers.VoucherType_Cash_Receive, 100D, 0D)
                 Dim f As New Form_acounts_statement()
                 f.Show()
                 Assert.Equal(70D, f.ShowStatement(10000))

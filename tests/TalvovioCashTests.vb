@@ -162,7 +162,7 @@ Namespace Tests
         <Fact>
         Public Sub Chart_of_accounts_adds_renames_and_deletes_only_an_unused_account()
             TalvovioFormsTests.NewBook()
-            Class_vouchers.insertvouchersdetails(1, 1, 10000, "Petty Cash", "", 5D, 0D, 1, 1, 1D, "USD", 1, #3/10/2024#, 70000, "", 61, 5D, 0D)
+            Class_vouchers.insertvouchersdetails(1, 1, 10000, "Petty Cash", "", 5D, 0D, 1, 1, 1D, "USD", 1, #3/10/2024#, 70000, "", Class_vouchers.VoucherType_expense_payment, 5D, 0D)
             Using f As New Form_accounts()
                 f.Show()
                 Dim tree = f.TreeView_accounts

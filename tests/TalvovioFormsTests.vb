@@ -73,10 +73,10 @@ Namespace Tests
         Public Sub Statement_lists_the_accounts_lines_with_a_running_balance()
             NewBook()
             Dim d As Date = #3/10/2024#
-            Class_vouchers.insertvouchersdetails(1, 1, 10000, "Cash", "sale", 100D, 0D, 1, 1, 1D, "USD", 1, d, 11001, "Buyer", 51, 100D, 0D)
-            Class_vouchers.insertvouchersdetails(2, 2, 11001, "Buyer", "sale", 0D, 100D, 1, 1, 1D, "USD", 1, d, 10000, "Cash", 51, 0D, 100D)
-            Class_vouchers.insertvouchersdetails(3, 1, 10000, "Cash", "rent", 0D, 30D, 1, 1, 1D, "USD", 2, d, 60000, "Rent", 50, 0D, 30D)
-            Class_vouchers.insertvouchersdetails(4, 1, 10000, "Cash", "fee", 50D, 0D, 1, 1, 1D, "USD", 3, d, 11001, "Buyer", 51, 50D, 0D)
+            Class_vouchers.insertvouchersdetails(1, 1, 10000, "Cash", "sale", 100D, 0D, 1, 1, 1D, "USD", 1, d, 11001, "Buyer", Class_vouchers.VoucherType_Cash_Receive, 100D, 0D)
+            Class_vouchers.insertvouchersdetails(2, 2, 11001, "Buyer", "sale", 0D, 100D, 1, 1, 1D, "USD", 1, d, 10000, "Cash", Class_vouchers.VoucherType_Cash_Receive, 0D, 100D)
+            Class_vouchers.insertvouchersdetails(3, 1, 10000, "Cash", "rent", 0D, 30D, 1, 1, 1D, "USD", 2, d, 60000, "Rent", Class_vouchers.VoucherType_Cash_payment, 0D, 30D)
+            Class_vouchers.insertvouchersdetails(4, 1, 10000, "Cash", "fee", 50D, 0D, 1, 1, 1D, "USD", 3, d, 11001, "Buyer", Class_vouchers.VoucherType_Cash_Receive, 50D, 0D)
 
             Dim f As New Form_acounts_statement()
             f.Show()
@@ -100,9 +100,9 @@ Namespace Tests
         Public Sub Cash_receipt_print_shows_the_vouchers_lines()
             NewBook()
             Dim d As Date = #3/10/2024#
-            Class_vouchers.insertvouchersdetails(1, 1, 10000, "Cash", "paid in", 75D, 0D, 1, 1, 1D, "USD", 7, d, 11001, "Buyer", 51, 75D, 0D)
-            Class_vouchers.insertvouchersdetails(2, 2, 11001, "Buyer", "paid in", 0D, 75D, 1, 1, 1D, "USD", 7, d, 10000, "Cash", 51, 0D, 75D)
-            Class_vouchers.insertvouchersdetails(3, 1, 10000, "Cash", "other", 5D, 0D, 1, 1, 1D, "USD", 8, d, 11001, "Buyer", 51, 5D, 0D)
+            Class_vouchers.insertvouchersdetails(1, 1, 10000, "Cash", "paid in", 75D, 0D, 1, 1, 1D, "USD", 7, d, 11001, "Buyer", Class_vouchers.VoucherType_Cash_Receive, 75D, 0D)
+            Class_vouchers.insertvouchersdetails(2, 2, 11001, "Buyer", "paid in", 0D, 75D, 1, 1, 1D, "USD", 7, d, 10000, "Cash", Class_vouchers.VoucherType_Cash_Receive, 0D, 75D)
+            Class_vouchers.insertvouchersdetails(3, 1, 10000, "Cash", "other", 5D, 0D, 1, 1, 1D, "USD", 8, d, 11001, "Buyer", Class_vouchers.VoucherType_Cash_Receive, 5D, 0D)
 
             ' As Form_ReceiptCash's print button does: the visible voucher number as the parameter.
             Dim f As New Form_print_creceipt()
