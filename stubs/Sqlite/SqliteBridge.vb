@@ -95,7 +95,7 @@ Namespace SqlStub
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return DBNull.Value
             If TypeOf value Is Boolean Then Return If(CBool(value), 1L, 0L)
             If TypeOf value Is DateTime Then Return CDate(value).ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture)
-            If TypeOf value Is TimeSpan Then Return CType(value, TimeSpan).ToString()
+            If TypeOf value Is TimeSpan Then Return value.ToString()
             If TypeOf value Is Decimal Then
                 Dim d As Decimal = CDec(value)
                 If d = Decimal.Truncate(d) AndAlso Math.Abs(d) < 9.0E+18D Then Return CLng(d)
