@@ -317,8 +317,7 @@ Namespace Microsoft.Reporting.WinForms
 
         Public Sub New()
             Dim export As New ToolStripDropDownButton("Export") With {.Name = "ExportButton"}
-            For Each extension As RenderingExtension In LocalReport.ListRenderingExtensions()
-                Dim ext As RenderingExtension = extension
+            For Each ext As RenderingExtension In LocalReport.ListRenderingExtensions()
                 export.DropDownItems.Add(New ToolStripMenuItem(ext.Name, Nothing, Sub() ExportDialog(ext)) With {.Name = "Export" & ext.Name})
             Next
             _toolBar.Items.Add(New ToolStripButton("Print", Nothing, Sub() PrintDialog()) With {.Name = "PrintButton"})
