@@ -39,7 +39,7 @@ Public Class Class_clients
 
         cmd.Connection = conn
         ' 1 is CommandType.Text.
-        cmd.CommandType = 1
+        cmd.CommandType = CommandType.Text
         cmd.CommandText = "update clients set [tel]= @tel" & _
              "  ,[address] = @address" & _
              ", DeliveryAddress = @DeliveryAddress" & _
@@ -109,7 +109,7 @@ Public Class Class_clients
         Loop
 
         cmd.Connection = conn
-        cmd.CommandType = 1
+        cmd.CommandType = CommandType.Text
         ' The values are matched to the 23 columns by position. Adding, removing or reordering a
         ' column means changing both lists in the same place. HasBought and HasSell are written as
         ' the literals 1 and 0.
@@ -215,7 +215,7 @@ Public Class Class_clients
         Loop
 
         cmd.Connection = conn
-        cmd.CommandType = 1
+        cmd.CommandType = CommandType.Text
         ' AccountID is set to the same value the WHERE clause matches, so this method can never
         ' move a client to another account number.
         cmd.CommandText = "update clients set [AccountID]=" & _AccountID.ToString & _
@@ -299,7 +299,7 @@ Public Class Class_clients
 
         command.Connection = connection
         Dim nn As String
-        command.CommandType = 1
+        command.CommandType = CommandType.Text
         nn = Application.StartupPath
         command.CommandText = "select * from clients where AccountID =" & _AccountID.ToString
 
@@ -349,7 +349,7 @@ Public Class Class_clients
 
         command.Connection = connection
         Dim nn As String
-        command.CommandType = 1
+        command.CommandType = CommandType.Text
         nn = Application.StartupPath
         command.CommandText = "select * from clients where AccountID =" & _AccountID.ToString
 
@@ -396,7 +396,7 @@ Public Class Class_clients
 
         command.Connection = connection
         Dim nn As String
-        command.CommandType = 1
+        command.CommandType = CommandType.Text
         nn = Application.StartupPath
         command.CommandText = "select * from clients where AccountID =" & _AccountID.ToString
 
@@ -443,7 +443,7 @@ Public Class Class_clients
 
         command.Connection = connection
         Dim nn As String
-        command.CommandType = 1
+        command.CommandType = CommandType.Text
         nn = Application.StartupPath
         command.CommandText = "select * from clients where AccountID =" & _AccountID.ToString
 
