@@ -403,7 +403,7 @@ Public Class Form_sales
             End If
             '-------------
 
-            If (PostNewInvoice(Integer.Parse(tx_voucherNo.Text), CurrencySymbol2id(CType(ComboBox1.SelectedItem, String)), 2, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "")) Then
+            If (PostNewInvoice(Integer.Parse(tx_voucherNo.Text), CurrencySymbol2id(CType(ComboBox1.SelectedItem, String)), VoucherType_invoice, DateTimePicker1.Value, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "")) Then
                 ' The voucher's existing detail rows are deleted first, so saving a reloaded
                 ' invoice replaces its lines instead of adding to them.
                 DeleteInvoice_rows((tx_voucherNo.Text))
@@ -421,12 +421,12 @@ Public Class Form_sales
                     Dim serialno As String
 
                     serialno = DataGridView1.Rows(i).Cells(SerialnoDataGridViewTextBoxColumn.Name).Value.ToString
-                    PostNewInvoice_rows(0, 2, tx_voucherNo.Text, i, itemid, qty, price, dect, serialno)
+                    PostNewInvoice_rows(0, VoucherType_invoice, tx_voucherNo.Text, i, itemid, qty, price, dect, serialno)
                 Next
                 '----------------------------------------------------------
-                If (insertvouchersHeader(tx_voucherNo.Text, tx_voucherNo.Text, tx_invoiceno.Text, False, DateTimePicker1.Value.Date, Now.Date, 1, tx_comments.Text, 2, 1, 1, 125478)) Then
-                    insertvouchersdetails(1, 1, 40, "Sales", tx_comments.Text, 0D, Tx_Total.Text, 1, CurrencySymbol2id(CType(ComboBox1.SelectedItem, String)), 0D, CType(ComboBox1.SelectedItem, String), tx_voucherNo.Text, DateTimePicker1.Value.Date, 1, "", 2, 0D, Tx_Total.Text)
-                    insertvouchersdetails(1, 1, tx_buyerID.Text, Tx_BuyerName.Text, tx_comments.Text, Tx_Total.Text, 0D, 1, CurrencySymbol2id(CType(ComboBox1.SelectedItem, String)), 0D, CType(ComboBox1.SelectedItem, String), tx_voucherNo.Text, DateTimePicker1.Value.Date, 1, "", 2, Tx_Total.Text, 0D)
+                If (insertvouchersHeader(tx_voucherNo.Text, tx_voucherNo.Text, tx_invoiceno.Text, False, DateTimePicker1.Value.Date, Now.Date, 1, tx_comments.Text, VoucherType_invoice, 1, 1, 125478)) Then
+                    insertvouchersdetails(1, 1, 40, "Sales", tx_comments.Text, 0D, Tx_Total.Text, 1, CurrencySymbol2id(CType(ComboBox1.SelectedItem, String)), 0D, CType(ComboBox1.SelectedItem, String), tx_voucherNo.Text, DateTimePicker1.Value.Date, 1, "", VoucherType_invoice, 0D, Tx_Total.Text)
+                    insertvouchersdetails(1, 1, tx_buyerID.Text, Tx_BuyerName.Text, tx_comments.Text, Tx_Total.Text, 0D, 1, CurrencySymbol2id(CType(ComboBox1.SelectedItem, String)), 0D, CType(ComboBox1.SelectedItem, String), tx_voucherNo.Text, DateTimePicker1.Value.Date, 1, "", VoucherType_invoice, Tx_Total.Text, 0D)
                 End If
 
                 '-----------------------------
