@@ -428,7 +428,7 @@ Public Class Form_purchase
             Dim cell_serial As String
 
             'A new invoice is posted to the database ---> we call the Class_invoice to destributed codes
-            If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), 1, DateTimePicker1.Value.Date, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "") = True Then
+            If Class_invoices.PostNewInvoice(Integer.Parse(tx_voucherNo.Text), Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), Class_vouchers.VoucherType_purchase, DateTimePicker1.Value.Date, "", tx_invoiceno.Text.ToString, "", tx_comments.Text.ToString, Integer.Parse(tx_buyerID.Text), Tx_deliveryAddress.Text, Integer.Parse(tx_salesperson_id.Text), "", "") = True Then
 
                 ' Runs before any row of this voucher is written below. Each row is posted with
                 ' its grid index as its position.
@@ -449,19 +449,19 @@ Public Class Form_purchase
                     cell_price = DataGridView1.Rows(i).Cells(Price_Column.Name).Value
                     cell_Desc = Class_center.ItemID_to_name(cell_ItemID) & " " & Class_center.ItemID_to_model(cell_ItemID) & " " & Class_center.ItemID_to_brand(cell_ItemID)
                     cell_serial = DataGridView1.Rows(i).Cells(Me.SerialnoDataGridViewTextBoxColumn.Name).Value.ToString
-                    Class_invoices.PostNewInvoice_rows(0, 1, CInt(tx_voucherNo.Text), i, cell_ItemID, cell_qty, cell_price, cell_Desc, cell_serial)
+                    Class_invoices.PostNewInvoice_rows(0, Class_vouchers.VoucherType_purchase, CInt(tx_voucherNo.Text), i, cell_ItemID, cell_qty, cell_price, cell_Desc, cell_serial)
 
                 Next
 
                 'POST AFTER SAVING ARRANGE THE TOTAL AMOUNT TO BE CREDIT TO THE CUSTOMER
                 'AND DEBIT PAYMENT ACCOUNT
-                If Class_vouchers.insertvouchersHeader(tx_voucherNo.Text, tx_voucherNo.Text, tx_invoiceno.Text, False, DateTimePicker1.Value.Date, Now.Date, 1, tx_comments.Text, 1, 1, 1, 125478) Then
+                If Class_vouchers.insertvouchersHeader(tx_voucherNo.Text, tx_voucherNo.Text, tx_invoiceno.Text, False, DateTimePicker1.Value.Date, Now.Date, 1, tx_comments.Text, Class_vouchers.VoucherType_purchase, 1, 1, 125478) Then
                     ' Both ledger lines carry the same Tx_Total, once in the debit slot and once
                     ' in the credit slot, so the entry balances only while Tx_Total is unchanged
                     ' between the two calls. They are written only when the header insert returns
                     ' True.
-                    Class_vouchers.insertvouchersdetails(1, 1, 52, "Purchase", tx_comments.Text, Tx_Total.Text, 0, 1, 1, 0, "USD", tx_voucherNo.Text, DateTimePicker1.Value.Date, 1, "", 1, Tx_Total.Text, 0)
-                    Class_vouchers.insertvouchersdetails(1, 1, tx_buyerID.Text, Tx_BuyerName.Text, tx_comments.Text, 0, Tx_Total.Text, 1, 1, 0, "USD", tx_voucherNo.Text, DateTimePicker1.Value.Date, 1, "", 1, 0, Tx_Total.Text)
+                    Class_vouchers.insertvouchersdetails(1, 1, 52, "Purchase", tx_comments.Text, Tx_Total.Text, 0, 1, 1, 0, "USD", tx_voucherNo.Text, DateTimePicker1.Value.Date, 1, "", Class_vouchers.VoucherType_purchase, Tx_Total.Text, 0)
+                    Class_vouchers.insertvouchersdetails(1, 1, tx_buyerID.Text, Tx_BuyerName.Text, tx_comments.Text, 0, Tx_Total.Text, 1, 1, 0, "USD", tx_voucherNo.Text, DateTimePicker1.Value.Date, 1, "", Class_vouchers.VoucherType_purchase, 0, Tx_Total.Text)
                 End If
 
 
