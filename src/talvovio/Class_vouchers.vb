@@ -96,11 +96,11 @@ Reopen:
 
     Public Shared Function TypeofVoucher(ByVal _vouchertype As Integer) As String
         Select Case _vouchertype
-            Case 1 : Return "Purchase Voucher"
-            Case 2 : Return "Sales Voucher"
-            Case 61 : Return "Expense Voucher"
-            Case 50 : Return "Cash payment"
-            Case 51 : Return "Cash Receive"
+            Case VoucherType_purchase : Return "Purchase Voucher"
+            Case VoucherType_invoice : Return "Sales Voucher"
+            Case VoucherType_expense_payment : Return "Expense Voucher"
+            Case VoucherType_Cash_payment : Return "Cash payment"
+            Case VoucherType_Cash_Receive : Return "Cash Receive"
 
 
             Case Else : Return ""
