@@ -112,14 +112,14 @@ Public Class Form_rpt_items
 
         ' vtype 1 is a purchase and vtype 2 is a sale. Any other value is left out of every total.
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
-            If DataGridView1.Rows(i).Cells(vtype_column.Name).Value = 1 Then
+            If DataGridView1.Rows(i).Cells(vtype_column.Name).Value = Class_vouchers.VoucherType_purchase Then
                 qtyofpurchase = qtyofpurchase + (DataGridView1.Rows(i).Cells(Qty_Column.Name).Value)
                 totalqty = totalqty + (DataGridView1.Rows(i).Cells(Qty_Column.Name).Value)
                 totalamountofpurchase = (totalamountofpurchase) + (DataGridView1.Rows(i).Cells(Price_Column.Name).Value * DataGridView1.Rows(i).Cells(Qty_Column.Name).Value)
 
             End If
 
-            If DataGridView1.Rows(i).Cells(vtype_column.Name).Value = 2 Then
+            If DataGridView1.Rows(i).Cells(vtype_column.Name).Value = Class_vouchers.VoucherType_invoice Then
                 qtyofsales = qtyofsales + (DataGridView1.Rows(i).Cells(Qty_Column.Name).Value)
                 totalamountofsales = totalamountofsales + (DataGridView1.Rows(i).Cells(Price_Column.Name).Value * DataGridView1.Rows(i).Cells(Qty_Column.Name).Value)
 
@@ -143,27 +143,27 @@ Public Class Form_rpt_items
         For j As Integer = 0 To DataGridView1.Rows.Count - 1
             DataGridView1.Rows(j).Cells(Sortno_Column.Name).Value = j + 1
             If j = 0 Then
-                If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = 1 Then
+                If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = Class_vouchers.VoucherType_purchase Then
                     DataGridView1.Rows(j).Cells(Balance_column.Name).Value = DataGridView1.Rows(j).Cells(Qty_Column.Name).Value
                 End If
-                If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = 2 Then
+                If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = Class_vouchers.VoucherType_invoice Then
                     DataGridView1.Rows(j).Cells(Balance_column.Name).Value = (-1) * DataGridView1.Rows(j).Cells(Qty_Column.Name).Value
                 End If
             Else
-                If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = 1 Then
+                If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = Class_vouchers.VoucherType_purchase Then
                     DataGridView1.Rows(j).Cells(Balance_column.Name).Value = DataGridView1.Rows(j - 1).Cells(Balance_column.Name).Value + DataGridView1.Rows(j).Cells(Qty_Column.Name).Value
                 End If
-                If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = 2 Then
+                If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = Class_vouchers.VoucherType_invoice Then
                     DataGridView1.Rows(j).Cells(Balance_column.Name).Value = DataGridView1.Rows(j - 1).Cells(Balance_column.Name).Value - DataGridView1.Rows(j).Cells(Qty_Column.Name).Value
                 End If
             End If
             ' After the loop this holds the last row's balance, which feeds costinstock. With no
             ' rows it stays 0.
             TextBox_balance.Text = (DataGridView1.Rows(j).Cells(Balance_column.Name).Value)
-            If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = 1 Then
+            If DataGridView1.Rows(j).Cells(vtype_column.Name).Value = Class_vouchers.VoucherType_purchase Then
                 DataGridView1.Rows(j).Cells(Description_Column.Name).Value = "Purchase:"
             End If
-            If (DataGridView1.Rows(j).Cells(vtype_column.Name).Value = 2) Then
+            If (DataGridView1.Rows(j).Cells(vtype_column.Name).Value = Class_vouchers.VoucherType_invoice) Then
                 DataGridView1.Rows(j).Cells(Description_Column.Name).Value = "Invoice:"
             End If
         Next
