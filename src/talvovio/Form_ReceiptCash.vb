@@ -268,7 +268,7 @@ Public Class Form_ReceiptCash
 
                     ' First line of the pair debits the cash account by the row amount, with the
                     ' payer as the counter account.
-                    Class_vouchers.insertvouchersdetails(sortno * 2 - 1, sortno * 2 - 1, cashAccountID, Tx_CashAccountName.Text, description, CDec(debit), 0, 1, 1, 0, currency_name, CInt(tx_voucher_system_id.Text), DateTimePicker1.Value, accountID, accountName, Class_vouchers.VoucherType_Cash_Receive, debit, 0)
+                    Class_vouchers.insertvouchersdetails(sortno * 2 - 1, sortno * 2 - 1, cashAccountID, Tx_CashAccountName.Text, description, debit, 0, 1, 1, 0, currency_name, CInt(tx_voucher_system_id.Text), DateTimePicker1.Value, accountID, accountName, Class_vouchers.VoucherType_Cash_Receive, debit, 0)
 
                     ' Second line credits the payer by the same amount, with the cash account as
                     ' the counter account, so each row posts a balanced pair.
