@@ -243,25 +243,22 @@ Public Class Form_ReceiptCash
 
     Private Sub BT_post_Click(sender As Object, e As EventArgs) Handles BT_post.Click
         calculat_total()
-        Dim voucherID As Integer = 0
         ' Details are written only when the header insert returns True; the system ID is used for
         ' both ID arguments.
         If Class_vouchers.insertvouchersHeader(CInt(tx_voucher_system_id.Text), CInt(tx_voucher_system_id.Text), tx_voucherID.Text, False, DateTimePicker1.Value, Now, 1, tx_comments.Text, Class_vouchers.VoucherType_Cash_Receive, 1, Class_center.CurrencySymbol2id(ComboBox1.SelectedItem), Class_center.Currency_Rate(ComboBox1.SelectedItem)) Then
             Dim index As Integer = 0
             For index = 0 To DataGridView1.Rows.Count - 1
-                voucherID = index
-
                 ' Only rows with a positive amount are posted; zero rows added but never filled
                 ' are skipped.
-                If DataGridView1.Rows(voucherID).Cells(_Column_Amount.Name).Value > 0 Then
+                If DataGridView1.Rows(index).Cells(_Column_Amount.Name).Value > 0 Then
 
-                    Dim sortno As Integer = CInt(DataGridView1.Rows(voucherID).Cells(_Column_Sortno.Name).Value)
-                    Dim accountID As Integer = CInt(DataGridView1.Rows(voucherID).Cells(_Column_AccountID.Name).Value)
-                    Dim accountName As String = CStr(DataGridView1.Rows(voucherID).Cells(_Column_AccountName.Name).Value)
-                    Dim description As String = CStr(DataGridView1.Rows(voucherID).Cells(_Column_Description.Name).Value)
-                    Dim debit As Decimal = CDec(DataGridView1.Rows(voucherID).Cells(_Column_Amount.Name).Value)
+                    Dim sortno As Integer = CInt(DataGridView1.Rows(index).Cells(_Column_Sortno.Name).Value)
+                    Dim accountID As Integer = CInt(DataGridView1.Rows(index).Cells(_Column_AccountID.Name).Value)
+                    Dim accountName As String = CStr(DataGridView1.Rows(index).Cells(_Column_AccountName.Name).Value)
+                    Dim description As String = CStr(DataGridView1.Rows(index).Cells(_Column_Description.Name).Value)
+                    Dim debit As Decimal = CDec(DataGridView1.Rows(index).Cells(_Column_Amount.Name).Value)
 
-                    Dim currency_name As String = CStr(DataGridView1.Rows(voucherID).Cells(_column_CurrencyName.Name).Value)
+                    Dim currency_name As String = CStr(DataGridView1.Rows(index).Cells(_column_CurrencyName.Name).Value)
 
                     Dim cashAccountID As Integer = CInt(tx_CashID.Text)
 
