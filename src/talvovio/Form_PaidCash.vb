@@ -254,21 +254,18 @@ Public Class Form_PaidCash
             'insert cash ID
             Dim ac_cash_ID As Integer
 
-            Dim j As Integer = 0
-
             ' Every grid row becomes two detail lines, a debit to the payee and a credit to the
             ' cash account. There is no check on account or amount, so a row with amount 0 still
             ' writes both lines.
             For i = 0 To DataGridView1.Rows.Count - 1
-                j = i
                 ' Bt_AddRow_Click fills every cell of a new row, so these implicit conversions do
                 ' not meet DBNull for rows added there.
-                ac_sortno = DataGridView1.Rows(j).Cells(_Column_Sortno.Name).Value
-                Ac_ID = DataGridView1.Rows(j).Cells(_Column_AccountID.Name).Value
-                ac_name = DataGridView1.Rows(j).Cells(_Column_AccountName.Name).Value
-                ac_description = DataGridView1.Rows(j).Cells(_Column_Description.Name).Value
-                ac_amount = DataGridView1.Rows(j).Cells(_Column_Amount.Name).Value
-                ac_currency = DataGridView1.Rows(j).Cells(_column_CurrencyName.Name).Value
+                ac_sortno = DataGridView1.Rows(i).Cells(_Column_Sortno.Name).Value
+                Ac_ID = DataGridView1.Rows(i).Cells(_Column_AccountID.Name).Value
+                ac_name = DataGridView1.Rows(i).Cells(_Column_AccountName.Name).Value
+                ac_description = DataGridView1.Rows(i).Cells(_Column_Description.Name).Value
+                ac_amount = DataGridView1.Rows(i).Cells(_Column_Amount.Name).Value
+                ac_currency = DataGridView1.Rows(i).Cells(_column_CurrencyName.Name).Value
 
 
                 'cash ID
