@@ -239,8 +239,7 @@ Public Class Form_PaidCash
     Private Sub BT_post_Click(sender As Object, e As EventArgs) Handles BT_post.Click
         ' Detail lines are written only when the header insert returns True, so a failed header
         ' leaves no orphan details.
-        ' The header takes the cash-payment type (50) its lines and the payment list use (it had the
-        ' expense type 61, so a saved payment never showed in the list).
+        ' The header takes the cash-payment type (50) its lines and the payment list use.
         If insertvouchersHeader(tx_voucher_system_id.Text, tx_voucher_system_id.Text, tx_voucherID.Text, False, DateTimePicker1.Value, Now, 1, tx_comments.Text, VoucherType_Cash_payment, 1, 1, 125478) Then
 
             'insert segregated amounts
