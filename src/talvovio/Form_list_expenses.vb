@@ -30,7 +30,7 @@ Public Class Form_list_expenses
         Dim FoundNodeName As String
 
 
-        Dim July As TreeNode
+        Dim childNode As TreeNode
 
         For i As Integer = 0 To RowCount
 
@@ -57,22 +57,22 @@ Public Class Form_list_expenses
                     End If
                 Loop
 
-                July = New TreeNode()
-                July.Text = DataSet_accounts.accounts.Rows(i)("accname")
-                July.Name = DataSet_accounts.accounts.Rows(i)("id").ToString
+                childNode = New TreeNode()
+                childNode.Text = DataSet_accounts.accounts.Rows(i)("accname")
+                childNode.Name = DataSet_accounts.accounts.Rows(i)("id").ToString
 
                 ' Level 1 nodes are gray folders and deeper levels are blue accounts. The Enter
                 ' handler uses the gray colour to skip folders.
                 If DataSet_accounts.accounts.Rows(i)("acclevel") = 1 Then
-                    July.ForeColor = Color.Gray
-                    July.Tag = "folder"
+                    childNode.ForeColor = Color.Gray
+                    childNode.Tag = "folder"
                 End If
                 If DataSet_accounts.accounts.Rows(i)("acclevel") > 1 Then
-                    July.ForeColor = Color.Blue
-                    July.Tag = "accounts"
+                    childNode.ForeColor = Color.Blue
+                    childNode.Tag = "accounts"
                 End If
 
-                TreeView_accounts.SelectedNode.Nodes.Add(July)
+                TreeView_accounts.SelectedNode.Nodes.Add(childNode)
             End If
 
         Next
