@@ -63,7 +63,6 @@ Public Class Form_users
     Private Sub Form_users_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim liste_inventory As List(Of String)
         liste_inventory = listofbranches()
-        Dim iesetet As Integer = 0
         For i = 0 To liste_inventory.Count - 1
             ComboBox1.Items.Add(liste_inventory(i))
         Next
