@@ -1,8 +1,8 @@
 Namespace talvovio
 Public Class Class_xml
 
-    Public Shared Function Write_xml(ByVal cerver As String, ByVal pa3wrd As String _
-                               , ByVal u3er As String, ByVal dbbase As String) As Boolean
+    Public Shared Function Write_xml(ByVal server As String, ByVal password As String _
+                               , ByVal user As String, ByVal dbbase As String) As Boolean
 
         Dim myFile As String = Application.LocalUserAppDataPath & "\settings.xml"
         If System.IO.File.Exists(myFile) Then System.IO.File.Delete(myFile)
@@ -12,9 +12,9 @@ Public Class Class_xml
         writer.Indentation = 2
 
         writer.WriteStartElement("Table")
-        createNode(1, "Product 1", cerver, writer)
-        createNode(2, "Product 2", pa3wrd, writer)
-        createNode(3, "Product 3", u3er, writer)
+        createNode(1, "Product 1", server, writer)
+        createNode(2, "Product 2", password, writer)
+        createNode(3, "Product 3", user, writer)
         createNode(4, "Product 4", dbbase, writer)
         writer.WriteEndElement()
 
