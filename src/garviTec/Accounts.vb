@@ -239,7 +239,7 @@ Public Class Accounts
 
                     ElseIf i = 2 Then
 
-                        Dim intup As Decimal = CDec(Me.Data_tablesDataSet_accounts.accounts(n).INTERNAL)
+                        Dim intup As Decimal = Me.Data_tablesDataSet_accounts.accounts(n).INTERNAL
                         ' For an account, the type node key comes from
                         ' Class_levels.upidfinder(INTERNAL, 2), and the group node key comes from
                         ' upid. Both must match keys added in the earlier passes.
@@ -276,7 +276,7 @@ Public Class Accounts
 
                     ElseIf i = 2 Then
 
-                        Dim intup As Decimal = CDec(Me.Data_tablesDataSet_accounts.accounts(e).INTERNAL)
+                        Dim intup As Decimal = Me.Data_tablesDataSet_accounts.accounts(e).INTERNAL
                         Dim up1 As Decimal = Class_levels.upidfinder(intup, 2)
 
                         Dim up As Decimal = Me.Data_tablesDataSet_accounts.accounts(e).upid
