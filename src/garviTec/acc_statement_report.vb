@@ -42,8 +42,7 @@ Public Class acc_statement_report
         Dim cmd_report As New System.Data.SqlServerCe.SqlCeCommand
         Dim adp_report As New System.Data.SqlServerCe.SqlCeDataAdapter
         Dim con_report As New System.Data.SqlServerCe.SqlCeConnection
-        Dim cs_report As String = cs
-        con_report.ConnectionString = cs_report
+        con_report.ConnectionString = cs
         ProgressBar_wait.Value = 25
         cmd_report.Connection = con_report
         cmd_report.CommandType = CommandType.Text
