@@ -357,7 +357,7 @@ Public Class shamsi
             MsgBox((DayOfYear & " - " & CYear))
         End Try
     End Sub
-#Region "x"
+#Region "DayOfYear"
     Public Function DayOfYear() As Integer
         If Me.ShamsiIsLeap(Me.Year) Then
             ' Month must be 1..12, or the table index fails. Example: Mehr 1 gives 186 + 1 = 187.
@@ -367,7 +367,7 @@ Public Class shamsi
         End If
     End Function
 #End Region
-#Region "x"
+#Region "DayOfWeek"
     Public Function DayOfWeek() As Integer
         Dim NewDayNumber As Integer
         'Find the Day Number:
