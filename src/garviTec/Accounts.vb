@@ -183,9 +183,9 @@ Public Class Accounts
         End If
         If e.ColumnIndex = DataGridview3.Columns("Column_delete").Index Then
             Dim delcode As Decimal
-            delcode = DataGridview3.Item(1, e.RowIndex).Value
+            delcode = DataGridview3.Item("Column_TYPE", e.RowIndex).Value
 
-            Dim msg As String = "Are you sure to delete Account No:" & delcode.ToString & " " & DataGridview3.Item(2, e.RowIndex).Value.ToString
+            Dim msg As String = "Are you sure to delete Account No:" & delcode.ToString & " " & DataGridview3.Item("Column_accode", e.RowIndex).Value.ToString
 
             If MessageBox.Show(msg, "..: Delete Account :..", MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.Yes Then
                 ' The dataset is refilled only when sql_cmd_datafile reports success.
