@@ -280,10 +280,6 @@ Public Class Form_accounts
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         TreeView_accounts.CollapseAll()
         ' All nodes, at every level, are reset to white and unchecked here.
-        For i = 0 To TreeView_accounts.Nodes.Count - 1
-            TreeView_accounts.SelectedNode = TreeView_accounts.Nodes(i)
-            TreeView_accounts.SelectedNode.BackColor = Color.White
-        Next
         ResetSearchMarks(TreeView_accounts.Nodes)
         ' search accounts with Find Method in treeview
         For i = 0 To DataSet_accounts.accounts.Count - 1
