@@ -111,6 +111,20 @@ Namespace Tests
             End Using
         End Sub
 
+        ' A line whose blank last row has its amount cleared (that row is dropped), then a voucher of a blank row only, which
+        ' is refused.
+        Private Shared Sub PostLineThenBlankOnly(ByVal f As Form, ByVal grid As DataGridView, ByVal addRow As Action, ByVal post As Button, ByVal account As Integer, ByVal amount As Decimal)
+            Using f
+                f.Show()
+                addRow()
+                grid(1, 0).Value = account : grid(2, 0).Value = garviTec.Class_center.sql_internal2name(account) : grid(4, 0).Value = amount
+                addRow() : grid(4, 1).Value = DBNull.Value
+                Answering(Sub() post.PerformClick())
+                addRow()
+                Assert.Equal({"Are you sure to save and post this voucher?", "Please add rows of voucher first !"}, StartTests.Playing(Sub() post.PerformClick()))
+            End Using
+        End Sub
+
         <Fact>
         Public Sub Cash_receipt_payment_and_expense_post_both_sides_to_acctrans()
             GarviTecDataSetTests.NewCompany()
@@ -120,24 +134,10 @@ Namespace Tests
             ' Each line is posted against the cash account the form shows first (Cash on Hand, 60).
             Assert.Equal({-70D, 25D, 8D, 37D}, {63, 78, 84, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
             ' A cash payment of 12 whose blank last row had its amount cleared (the row is dropped), then one of a blank row only.
-            Using f As New garviTec.cash_out()
-                f.Show()
-                f.newrowadd() : f.DataGridView1(1, 0).Value = 79 : f.DataGridView1(2, 0).Value = "Vendor # 1" : f.DataGridView1(4, 0).Value = 12D
-                f.newrowadd() : f.DataGridView1(4, 1).Value = DBNull.Value
-                Answering(Sub() f.Button_save.PerformClick())
-                f.newrowadd()
-                Assert.Equal({"Are you sure to save and post this voucher?", "Please add rows of voucher first !"}, StartTests.Playing(Sub() f.Button_save.PerformClick()))
-            End Using
+            Dim cp As New garviTec.cash_out() : PostLineThenBlankOnly(cp, cp.DataGridView1, AddressOf cp.newrowadd, cp.Button_save, 79, 12D)
             Assert.Equal({12D, 25D}, {79, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
-            ' The same on a cash receipt of 5: a last row with no amount is dropped, and a voucher of a blank row only is refused.
-            Using f As New garviTec.cash_in()
-                f.Show()
-                f.newrowadd() : f.DataGridView1(1, 0).Value = 63 : f.DataGridView1(2, 0).Value = "Customer #1" : f.DataGridView1(4, 0).Value = 5D
-                f.newrowadd() : f.DataGridView1(4, 1).Value = DBNull.Value
-                Answering(Sub() f.Button_save.PerformClick())
-                f.newrowadd()
-                Assert.Equal({"Are you sure to save and post this voucher?", "Please add rows of voucher first !"}, StartTests.Playing(Sub() f.Button_save.PerformClick()))
-            End Using
+            ' The same on a cash receipt of 5.
+            Dim cr As New garviTec.cash_in() : PostLineThenBlankOnly(cr, cr.DataGridView1, AddressOf cr.newrowadd, cr.Button_save, 63, 5D)
             Assert.Equal({-75D, 30D}, {63, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
         End Sub
 
