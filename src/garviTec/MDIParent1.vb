@@ -389,15 +389,21 @@ Public Class MDIParent1
     Private Sub InstallUpdateSyncWithInfo()
         Dim info As System.Deployment.Application.UpdateCheckInfo = Nothing
 
-        Dim ad As System.Deployment.Application.ApplicationDeployment = System.Deployment.Application.ApplicationDeployment.CurrentDeployment
+        Dim ad As System.Deployment.Application.ApplicationDeployment = Nothing
 
         Try
-            ' This check is synchronous. Both catch blocks return, so info is set whenever the
-            ' code below runs.
+            ' CurrentDeployment throws InvalidDeploymentException when the program is not a ClickOnce
+            ' deployment. This check is synchronous. Every catch block returns, so ad and info are
+            ' set whenever the code below runs.
+            ad = System.Deployment.Application.ApplicationDeployment.CurrentDeployment
             info = ad.CheckForDetailedUpdate()
 
         Catch dde As System.Deployment.Application.DeploymentDownloadException
             MessageBox.Show("The new version of the application cannot be downloaded at this time. " & ControlChars.Lf & ControlChars.Lf & "Please check your network connection, or try again later. Error: " & dde.Message)
+            Return
+
+        Catch ide As System.Deployment.Application.InvalidDeploymentException
+            MessageBox.Show("This application cannot be updated. It is likely not a ClickOnce application. Error: " & ide.Message)
             Return
 
         Catch ioe As InvalidOperationException
