@@ -127,10 +127,12 @@ Public Class company
                                        "@internet," & _
                                        "@email)"
 
+            ' A failed insert is shown and the form stays open with what was typed, to be saved again.
             Try
                 sqlcmd.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             MsgBox("The Changes has been saved")
