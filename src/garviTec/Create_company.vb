@@ -44,8 +44,14 @@ Public Class Create_company
             Dim myengine As New SqlServerCe.SqlCeEngine(myconstring)
 
             ' SqlCeEngine.CreateDatabase raises an error if the file already exists, so the path
-            ' must name a new file.
-            myengine.CreateDatabase()
+            ' must name a new file; the error is shown and Create comes back for another path.
+            Try
+                myengine.CreateDatabase()
+            Catch myex As Exception
+                MsgBox(myex.Message)
+                Btn_create.Visible = True : GroupBox2.Visible = False
+                Exit Sub
+            End Try
 
             Dim i As Integer
 
