@@ -79,10 +79,17 @@ Namespace Tests
                 f.Bt_New.PerformClick()
                 f.CheckBox_service.Checked = True
                 f.TX_Name.Text = "Repair"
+                ' Its serial keeps its IMEI through the save and an update (the grid is written back in full).
+                f.TabControl1.SelectedTab = f.TabPage_Serials
+                f.Tx_serialNo.Text = "SN-7"
+                f.TX_imei.Text = "351234567890123"
+                f.Button1.PerformClick()
                 TestSupport.Answering(Sub() f.BT_Save.PerformClick())
                 f.Button3.PerformClick()
                 Assert.Equal("Repair", f.DataGridView1.Rows(1).Cells(f.Name_Column.Index).FormattedValue)
                 Assert.Null(f.DataGridView1.Rows(1).Cells(f.Image_Column.Index).FormattedValue)
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(0, 1)})
+                TestSupport.Answering(Sub() f.Bt_update.PerformClick())
             Finally
                 f.Close()
             End Try
@@ -90,6 +97,8 @@ Namespace Tests
             f.SerialsTableAdapter.FillByItemSerialID(serials, 1)
             Assert.Equal({"SN-1", "SN-2", "SN-3"}, serials.Select(Function(r) r.serialno).ToArray())
             Assert.True(Class_center.SerialNoExistinRecords("SN-2", 1))
+            f.SerialsTableAdapter.FillByItemSerialID(serials, 2)
+            Assert.Equal("351234567890123", serials.Single().imei)
         End Sub
 
         ' The form opened as Bt_Items opens it (no adapter set by hand): the list's Edit cell loads the

@@ -123,11 +123,12 @@ Public Class Form_goods
 
                 ' Grid rows are read by index using the binding source count. This relies on the
                 ' grid showing the serials rows one to one with no add-row. Cells(1) is the serial
-                ' and Cells(2) is exist, by the designer's column order.
+                ' and Cells(2) is exist, by the designer's column order. The table adapter's insert
+                ' writes the IMEI too, which Save_SerialNoforItemID leaves out.
                 For i As Integer = 0 To SerialsBindingSource.Count - 1
                     Dim serialno As String = DataGridView_serials.Rows(i).Cells(1).Value
                     Dim exist As Boolean = DataGridView_serials.Rows(i).Cells(2).Value
-                    Save_SerialNoforItemID(serialno, TX_itemID.Text, exist)
+                    SerialsTableAdapter.Insert(TX_itemID.Text, Nothing, serialno.Trim(), exist, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, DataGridView_serials.Rows(i).Cells(imei_column.Name).Value.ToString(), Nothing)
                 Next i
 
                 MessageBox.Show("New item / service has been added", TX_Name.Text, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
@@ -237,7 +238,7 @@ Public Class Form_goods
                 For i As Integer = 0 To SerialsBindingSource.Count - 1
                     Dim serialno As String = DataGridView_serials.Rows(i).Cells(1).Value
                     Dim exist As Boolean = DataGridView_serials.Rows(i).Cells(2).Value
-                    Save_SerialNoforItemID(serialno, TX_itemID.Text, exist)
+                    SerialsTableAdapter.Insert(TX_itemID.Text, Nothing, serialno.Trim(), exist, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, DataGridView_serials.Rows(i).Cells(imei_column.Name).Value.ToString(), Nothing)
                 Next i
 
                 MessageBox.Show("تغییرات ثبت شد", TX_Name.Text, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
