@@ -214,6 +214,12 @@ Namespace Tests
                 f.Tx_MainWeight.Text = "3"
                 f.Tx_SampleWeight.Text = "0.1"
                 Answering(Sub() f.Bt_post.PerformClick())
+                ' A cleared weight box and a lone point read as no weight: Post asks for it and saves nothing.
+                f.Tx_Customer.Text = "Bob Buyer"
+                f.Tx_MainWeight.Text = ""
+                f.Tx_SampleWeight.Text = "."
+                Answering(Sub() f.Bt_post.PerformClick())
+                Assert.Equal(2, f.DataSet_Gold.Gold_tests.Count)
 
                 ' The list tab's print button loads the packet into Form_print_pakat, which print.vb reads, and prints it.
                 f.TabControl1.SelectedTab = f.TabPage2

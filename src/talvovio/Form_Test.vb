@@ -168,11 +168,12 @@ Public Class Form_Test
         End If
     End Sub
     ''' <summary>
-    ''' With loose typing, the Text &gt; 0 tests compare the text as numbers. NewTest sets both
-    ''' weights to 0, so nothing is saved until both weights are entered.
+    ''' Val reads each box as a number up to its first stray character, so an empty box or a lone
+    ''' decimal point reads as 0. NewTest sets both weights to 0, so nothing is saved until both
+    ''' weights are entered.
     ''' </summary>
     Private Sub Bt_post_Click(sender As Object, e As EventArgs) Handles Bt_post.Click
-        If Tx_MainWeight.Text > 0 And Tx_SampleWeight.Text > 0 And Tx_Customer.Text.Length > 0 And Tx_pakatno.Text > 0 And Tx_Date_day.Text > 0 And Tx_Date_month.Text > 0 And Tx_Date_year.Text > 0 Then
+        If Val(Tx_MainWeight.Text) > 0 And Val(Tx_SampleWeight.Text) > 0 And Tx_Customer.Text.Length > 0 And Val(Tx_pakatno.Text) > 0 And Val(Tx_Date_day.Text) > 0 And Val(Tx_Date_month.Text) > 0 And Val(Tx_Date_year.Text) > 0 Then
             ' The date parts are joined as yymmdd, two digits each, e.g. year 98, month 7, day 5 gives
             ' 980705: the list tab and the receipt split this back into two-character pieces. The year
             ' box holds the year less 1300 (105 for 1405), so its last two digits are kept.
@@ -193,19 +194,19 @@ Public Class Form_Test
             End If
 
             ' The form is reset only when AddTestGold reports success.
-            If AddTestGold(Tx_ID.Text, Tx_pakatno.Text, 0, tx_customer_id.Text, Tx_MainWeight.Text, Tx_SampleWeight.Text, Now, dat, metaltype, Tx_Time.Text) Then
+            If AddTestGold(Tx_ID.Text, Tx_pakatno.Text, 0, tx_customer_id.Text, Val(Tx_MainWeight.Text), Val(Tx_SampleWeight.Text), Now, dat, metaltype, Tx_Time.Text) Then
                 MessageBox.Show("ثبت شد")
                 NewTest()
             End If
             ' The list is refilled whether or not the save succeeded.
             Gold_testsTableAdapter.Fill(Me.DataSet_Gold.Gold_tests)
         Else
-            If Tx_MainWeight.Text = 0 Then
+            If Val(Tx_MainWeight.Text) = 0 Then
                 MessageBox.Show("وزن نمونه اصلی را وارد کنید")
                 Tx_MainWeight.Focus()
                 Exit Sub
             End If
-            If Tx_SampleWeight.Text = 0 Then
+            If Val(Tx_SampleWeight.Text) = 0 Then
                 MessageBox.Show("وزن نمونه را وارد کنید")
                 Tx_SampleWeight.Focus()
                 Exit Sub
