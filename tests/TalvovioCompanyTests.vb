@@ -24,6 +24,8 @@ Namespace Tests
             Assert.Equal("iti_bk_2", Class_center.ActiveDataBase())
             Assert.Equal("Second Co", Class_center.ActiveDataBaseName())
             Assert.Equal("USD", Class_center.BaseCurrencySymbol())
+            ' An Other Expenses group has an id of its own, not one of the Expenses groups' ids.
+            Assert.Equal(7, Class_center.IDtoparent(Class_center.NameToIDAccounts("Payroll Tax EXP")))
         End Sub
 
         <Fact>

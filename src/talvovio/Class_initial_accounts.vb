@@ -19,7 +19,8 @@ Public Class Class_initial_accounts
         ' under Income 4. Five-digit accounts have acclevel 2 and sit under the group named by
         ' their first two digits. For example, Petty Cash 10000 has parent 10 (Cash), Cash has
         ' parent 1 (Assets), and parent 0 ends the chain. In most rows acctype repeats the root
-        ' id. Statements are separated only by spaces, which SQL Server accepts within one batch.
+        ' id. Expenses groups run from 60 to 78, so the Other Expenses groups take 90 to 94.
+        ' Statements are separated only by spaces, which SQL Server accepts within one batch.
         ' The accounts table has no key of any kind, so the database checks neither that an id is
         ' unique nor that a parent exists. That is why 17100 to 17600 can be inserted before their
         ' parent 17. Only id, accname and parent are NOT NULL, and every column not listed starts
@@ -123,14 +124,14 @@ Public Class Class_initial_accounts
                             "insert into accounts (accname, id ,parent, acclevel, acctype) values('Legal and Professional Expense', 76, 6,1,6)  " +
                             "insert into accounts (accname, id ,parent, acclevel, acctype) values('Licenses Expense', 77, 6,1,6)  " +
                             "insert into accounts (accname, id ,parent, acclevel, acctype) values('Loss on NSF Checks', 78, 6,1,6)  " +
-                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Maintenance Expense', 70, 7,1,7)  " +
-                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Meals and Entertainment Exp', 71, 7,1,7)  " +
-                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Office Expense', 72, 7,1,7)  " +
+                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Maintenance Expense', 90, 7,1,7)  " +
+                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Meals and Entertainment Exp', 91, 7,1,7)  " +
+                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Office Expense', 92, 7,1,7)  " +
                             "insert into accounts (accname, id ,parent, acclevel, acctype) values('Cleaning Expense', 72000, 72,2,6)  " +
                             "insert into accounts (accname, id ,parent, acclevel, acctype) values('Mid-day Meals of Stuffs', 71000, 71,2,6)  " +
                             "insert into accounts (accname, id ,parent, acclevel, acctype) values('Elevator monthly expense', 70000, 70,2,6)  " +
-                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Other Taxes', 73, 7,1,7)  " +
-                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Payroll Tax EXP', 74, 7,1,7)  " +
+                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Other Taxes', 93, 7,1,7)  " +
+                            "insert into accounts (accname, id ,parent, acclevel, acctype) values('Payroll Tax EXP', 94, 7,1,7)  " +
                             "insert into accounts (accname, id ,parent, acclevel, acctype) values('Fixed Assets', 15, 1,1,1)  " +
                             "insert into accounts (accname, id ,parent, acclevel, acctype) values('Furniture and Fixtures', 15000, 15,2,1)  " +
                             "insert into accounts (accname, id ,parent, acclevel, acctype) values('Equipment', 15100, 15,2,1)  " +
