@@ -156,6 +156,7 @@ Namespace Tests
         <Fact>
         Public Sub Chart_of_accounts_adds_and_renames_an_account_and_adds_a_group_under_its_proposed_code()
             GarviTecDataSetTests.NewCompany()
+            garviTec.Class_center.sql_cmd_datafile("delete from accounts where upid = 25 and level = 1") ' Equity, with no groups yet (the tree rebuilds pass through its node)
             Using f As New garviTec.Accounts()
                 f.Show()
                 f.newacc("Assets", "Accounts Receivable") ' the Customer button
@@ -174,6 +175,12 @@ Namespace Tests
                 Dim group As Integer = garviTec.Class_center.sql_lastdigit_datafile("accounts", "internal")
                 Assert.Equal({"Deposits", "A", "1510"}, {garviTec.Class_center.sql_internal2name(group), garviTec.Class_center.sql_internal2TypeField(group), garviTec.Class_center.sql_internal2code(group)})
                 Assert.NotNull(f.TreeView_accounts.Nodes.Find(group.ToString(), True).SingleOrDefault())
+                f.Button5.PerformClick() ' Edit Groups again; Equity, with no groups yet, picked in its type box
+                f.ComboBox_AccountType.SelectedIndex = f.ComboBox_AccountType.FindStringExact("Equity")
+                Assert.Equal("3010", f.TextBox_GroupCode.Text) ' Equity's first group code
+                f.Text_nG_Groupname.Text = "Capital"
+                f.ButtonAdd.PerformClick()
+                Assert.Equal({"Capital", "3010"}, {garviTec.Class_center.sql_internal2name(group + 1), garviTec.Class_center.sql_internal2code(group + 1)})
             End Using
         End Sub
 

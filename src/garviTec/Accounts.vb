@@ -322,8 +322,8 @@ Public Class Accounts
             TypeTXT = TreeView_accounts.SelectedNode.Text.Trim
         Else
             ' The type name is the first FullPath segment before the default "\" separator. For
-            ' example, "Assets\Cash" gives "Assets".
-            TypeTXT = TreeView_accounts.SelectedNode.FullPath.Substring(0, TreeView_accounts.SelectedNode.FullPath.IndexOf("\"))
+            ' example, "Assets\Cash" gives "Assets", and a type with no groups, "Equity", itself.
+            TypeTXT = TreeView_accounts.SelectedNode.FullPath.Split("\"c)(0)
             DataGridView_main.Columns(0).Visible = True
             DataGridView_main.Columns(10).Visible = True
             DataGridView_main.Columns("Column_accCode").Width = 75
@@ -489,7 +489,7 @@ Public Class Accounts
             Exit Sub
         Else
             BindingSource_group.Filter = "level = 1 and upid=" & ComboBox_types.SelectedValue.ToString.Trim
-            ComboBox_groups.SelectedIndex = 0
+            If ComboBox_groups.Items.Count > 0 Then ComboBox_groups.SelectedIndex = 0
             ComboBox_groups.Refresh()
         End If
 
@@ -592,7 +592,7 @@ Public Class Accounts
             End If
 
             If lastcode = 0 Then
-                Select Case ComboBox_AccountType.SelectedItem
+                Select Case ComboBox_AccountType.Text
                     Case "Assets"
                         lastcode = "1010"
                     Case "Liability"
@@ -617,7 +617,7 @@ Public Class Accounts
     ''' </summary>
     Function lastInternalCodeforGroup() As Integer
         Dim lastcode As Integer = 0
-        If ComboBox_groups.SelectedIndex > -1 And ComboBox_types.SelectedIndex > -1 Then
+        If ComboBox_types.SelectedIndex > -1 Then
             Dim groupcode As Integer
             Dim DV_Account As New DataView
 
