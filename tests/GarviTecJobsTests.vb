@@ -63,8 +63,8 @@ Namespace Tests
             End Try
         End Sub
 
-        ' General Journal > New: a voucher of debit 100 and credit 60 saved temporarily; the form closed and
-        ' opened again; Post refused; + Add Row, a credit of 40; Post.
+        ' General Journal > New: a voucher of debit 100 and credit 60 saved temporarily; New Voucher; the form
+        ' closed and opened again; Post refused; + Add Row, a credit of 40; Post.
         <Fact>
         Public Sub Journal_voucher_is_posted_balanced_and_one_saved_temporarily_comes_back()
             GarviTecDataSetTests.NewCompany()
@@ -88,6 +88,7 @@ Namespace Tests
                                                          typed(f.DataGridView1, 60, 4, 100D)
                                                          typed(f.DataGridView1, 84, 5, 60D)
                                                          f.Button_SaveUnposted.PerformClick()
+                                                         f.Button_new.PerformClick() ' New Voucher on the cleared form keeps voucher 1
                                                          f.Close()
                                                      End Sub),
                 StartTests.Sees(Of garviTec.GJEntry)(Sub(f)

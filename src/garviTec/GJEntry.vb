@@ -1,3 +1,4 @@
+Imports System.Data.SqlServerCe
 Namespace garviTec
 Public Class GJEntry
     'declare glbal
@@ -93,8 +94,8 @@ Public Class GJEntry
             Do Until I > n
 
                 ' Column 10 is the bound "posted" column. Every row is flagged as posted before
-                ' Update, because the New Voucher step that follows deletes every row with posted
-                ' = 0 from the data file.
+                ' Update, because the New Voucher step that follows deletes this voucher's rows with
+                ' posted = 0 from the data file.
                 DataGridView1(10, I).Value = 1
                 I += 1
             Loop
@@ -362,9 +363,14 @@ Public Class GJEntry
     End Sub
     Private Sub Button_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_new.Click
 
-        ' This removes every unposted row in the data file, not only the rows shown here; after
-        ' Save temporarly it only clears and renumbers the form, keeping the rows just saved.
-        If sender IsNot Button_SaveUnposted Then sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
+        ' This removes the unposted rows stored under the voucher number shown, not those of another
+        ' voucher saved temporarily; after Save temporarly it only clears and renumbers the form,
+        ' keeping the rows just saved.
+        If sender IsNot Button_SaveUnposted Then
+            Dim cmd As New SqlCeCommand("delete from acctrans where (posted = 0) and (number = @number) ;", Me.AcctransTableAdapter.Connection)
+            cmd.Parameters.AddWithValue("@number", CInt(TextBox_internalno.Text))
+            cmd.ExecuteNonQuery()
+        End If
         Me.DataSet_acctrans.acctrans.Clear()
 
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
