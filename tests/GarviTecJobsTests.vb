@@ -63,8 +63,8 @@ Namespace Tests
             End Try
         End Sub
 
-        ' General Journal > New: a voucher of debit 100 and credit 60 saved temporarily; New Voucher; the form
-        ' closed and opened again; Post refused; + Add Row, a credit of 40; Post.
+        ' General Journal > New: a voucher of debit 100 and credit 60 (Journals list refused, none stored yet) saved
+        ' temporarily; New Voucher; the form closed and opened again; Post refused; + Add Row, a credit of 40; Post.
         <Fact>
         Public Sub Journal_voucher_is_posted_balanced_and_one_saved_temporarily_comes_back()
             GarviTecDataSetTests.NewCompany()
@@ -87,6 +87,7 @@ Namespace Tests
                                                          f.Button1.PerformClick()
                                                          typed(f.DataGridView1, 60, 4, 100D)
                                                          typed(f.DataGridView1, 84, 5, 60D)
+                                                         f.Button_journalList.PerformClick() ' none stored yet: refused, the voucher stays
                                                          f.Button_SaveUnposted.PerformClick()
                                                          f.Button_new.PerformClick() ' New Voucher on the cleared form keeps voucher 1
                                                          f.Close()
@@ -100,7 +101,7 @@ Namespace Tests
                                                          f.Close()
                                                      End Sub))
             Assert.Equal({"1", #3/10/2024#.ToShortDateString(), "R-7", "March rent, part paid", "100", "60", "40"}, shown) ' voucher 1 is back as it was saved
-            Assert.Equal({"Journal number:1 Unposted Has been saved",
+            Assert.Equal({"There is no posted voucher", "Journal number:1 Unposted Has been saved",
                           "Out of balance journal could not be saved" & vbCr & "Journal is out of balance in Credit column as: 40" & vbCr & "Please add new row in Debit with amount:40",
                           "Are you sure to save and post this voucher?", "Journal number:1 Has been saved"}, msgs)
             ' All three lines posted under number 1 (unposted rows are deleted after posting), none under 2.

@@ -279,7 +279,8 @@ Public Class GJEntry
             MessageBox.Show("There is no posted voucher", _
                     "Vouchers in Journal Entries", MessageBoxButtons.OK, _
                     MessageBoxIcon.Information)
-            Button_new_Click(e, e)
+            ' The form is reset only while it holds no row, so a voucher being entered stays.
+            If AcctransBindingSource.Count = 0 Then Button_new_Click(e, e)
         End If
     End Sub
 
