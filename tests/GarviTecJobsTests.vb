@@ -113,10 +113,12 @@ Namespace Tests
             End Using
         End Sub
 
-        ' One line on a cash voucher form (cash_in, cash_out, expenseForm), then a blank last row, which posting drops.
+        ' One line on a cash voucher form (cash_in, cash_out, expenseForm), then a blank last row, which posting drops;
+        ' the form opens empty (a journal saved temporarily stays out).
         Private Shared Sub PostLine(ByVal f As Form, ByVal grid As DataGridView, ByVal addRow As Action, ByVal post As Button, ByVal account As Integer, ByVal amount As Decimal)
             Using f
                 f.Show()
+                Assert.Equal(0, grid.Rows.Count)
                 addRow()
                 grid(1, 0).Value = account : grid(2, 0).Value = garviTec.Class_center.sql_internal2name(account) : grid(4, 0).Value = amount
                 addRow()
@@ -142,6 +144,10 @@ Namespace Tests
         <Fact>
         Public Sub Cash_receipt_payment_and_expense_post_both_sides_to_acctrans()
             GarviTecDataSetTests.NewCompany()
+            Using g As New garviTec.GJEntry() ' a journal line of 9 on Insurance Expense (57) saved temporarily
+                g.Show() : g.Button1.PerformClick() : g.DataGridView1(1, 0).Value = 57 : g.DataGridView1(4, 0).Value = 9D : g.Button1.PerformClick()
+                Answering(Sub() g.Button_SaveUnposted.PerformClick())
+            End Using
             Dim ci As New garviTec.cash_in() : PostLine(ci, ci.DataGridView1, AddressOf ci.newrowadd, ci.Button_save, 63, 70D)
             Dim co As New garviTec.cash_out() : PostLine(co, co.DataGridView1, AddressOf co.newrowadd, co.Button_save, 78, 25D)
             Dim ex As New garviTec.expenseForm() : PostLine(ex, ex.DataGridView1, AddressOf ex.newrowadd, ex.Button_save, 84, 8D)
@@ -153,6 +159,7 @@ Namespace Tests
             ' The same on a cash receipt of 5.
             Dim cr As New garviTec.cash_in() : PostLineThenBlankOnly(cr, cr.DataGridView1, AddressOf cr.newrowadd, cr.Button_save, 63, 5D)
             Assert.Equal({-75D, 30D}, {63, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
+            Assert.Equal(9D, garviTec.Class_center.account_balance(57)) ' the journal saved temporarily is kept, once
         End Sub
 
         <Fact>

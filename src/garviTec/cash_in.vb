@@ -1,3 +1,4 @@
+Imports System.Data.SqlServerCe
 Namespace garviTec
 Public Class cash_in
     Public leaveedit As Boolean
@@ -297,9 +298,11 @@ Public Class cash_in
     End Sub
 
     Private Sub Button_new_Click(sender As Object, e As EventArgs) Handles Button_new.Click
-        ' Starting a new voucher deletes every unposted row in the file, including rows kept by
-        ' Save temporarily.
-        sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
+        ' Starting a new voucher deletes the unposted rows stored under the voucher number shown,
+        ' not those of another voucher saved temporarily (a journal's).
+        Dim cmd As New SqlCeCommand("delete from acctrans where (posted = 0) and (number = @number) ;", AcctransTableAdapter.Connection)
+        cmd.Parameters.AddWithValue("@number", CInt(TextBox_internalno.Text))
+        cmd.ExecuteNonQuery()
         Me.DataSet_acctrans.acctrans.Clear()
 
         TextBox_internalno.Text = (sql_lastdigit_datafile("acctrans", "number") + 1)
@@ -311,8 +314,9 @@ Public Class cash_in
     End Sub
 
     Private Sub Button_SaveUnposted_Click(sender As Object, e As EventArgs) Handles Button_SaveUnposted.Click
-        ' Writes the grid rows through the table adapter without posting them; FillByUnPosted
-        ' reloads them on the next load.
+        ' Writes the grid rows through the table adapter without posting them. The designer keeps
+        ' this button hidden, and the rows go in with posted and NUMBER empty (the grid has no such
+        ' columns), so FillByUnPosted (posted = 0) does not load them again.
         AcctransTableAdapter.Update(Me.DataSet_acctrans.acctrans)
         Me.DataSet_acctrans.acctrans.Clear()
 
@@ -349,6 +353,8 @@ Public Class cash_in
         ComboBox1.SelectedIndex = BindingSource_onlycashAccounts.Position
 
         Me.AcctransTableAdapter.FillByUnPosted(Me.DataSet_acctrans.acctrans)
+        ' A journal saved temporarily (its rows TYPE GJ) is unposted too; it stays out of this voucher.
+        AcctransBindingSource.Filter = "TYPE IS NULL OR TYPE <> 'GJ'"
         TextBox_internalno.Text = (sql_lastdigit_datafile("acctrans", "number") + 1)
         Dim dateconv As New shamsi
         TextBox1.Text = dateconv(shamsi.DateFormat.LongDate, DateTimePicker1.Value)

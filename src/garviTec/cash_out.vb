@@ -61,8 +61,7 @@ Public Class cash_out
             Next
 
             MsgBox("Cash Payment No:" & TextBox_internalno.Text & " Has been saved")
-            ' Starting the next voucher also deletes every unposted acctrans row in the data file,
-            ' not only this voucher's rows.
+            ' Starting the next voucher also deletes this voucher number's unposted acctrans rows.
             Button_new_Click(e, e)
 
         End If
@@ -294,8 +293,11 @@ Public Class cash_out
         Next
     End Sub
     Private Sub Button_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_new.Click
-        ' Removes every unposted row in the file, including rows saved with "Save temporarly".
-        sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
+        ' Removes the unposted rows stored under the voucher number shown, not those of another
+        ' voucher saved with "Save temporarly" (a journal's).
+        Dim cmd As New SqlCeCommand("delete from acctrans where (posted = 0) and (number = @number) ;", AcctransTableAdapter.Connection)
+        cmd.Parameters.AddWithValue("@number", CInt(TextBox_internalno.Text))
+        cmd.ExecuteNonQuery()
         Me.DataSet_acctrans.acctrans.Clear()
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
         DataGridView1.Refresh()
@@ -305,8 +307,8 @@ Public Class cash_out
     End Sub
 
     Private Sub Button_SaveUnposted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SaveUnposted.Click
-        ' Writes the in-memory rows to the data file as unposted; load reads them back with
-        ' FillByUnPosted.
+        ' Writes the in-memory rows to the data file. The designer keeps this button hidden, and the
+        ' rows go in with posted and NUMBER empty, so FillByUnPosted (posted = 0) does not read them back.
         AcctransTableAdapter.Update(Me.DataSet_acctrans.acctrans)
         Me.DataSet_acctrans.acctrans.Clear()
         MessageBox.Show("Journal number:" & TextBox_internalno.Text & " Unposted Has been saved", "Temporarly saving", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -339,8 +341,10 @@ Public Class cash_out
         ' As in cash_in: Mono's combo box leaves the first cash account unselected when its list is
         ' filled after binding (.NET's follows the list position).
         ComboBox1.SelectedIndex = BindingSource_onlycashAccounts.Position
-        ' Reloads any unposted rows so a temporarily saved voucher reappears.
+        ' Reloads the unposted rows (posted = 0).
         AcctransTableAdapter.FillByUnPosted(DataSet_acctrans.acctrans)
+        ' A journal saved temporarily (its rows TYPE GJ) is unposted too; it stays out of this voucher.
+        AcctransBindingSource.Filter = "TYPE IS NULL OR TYPE <> 'GJ'"
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
         Dim shamsiDate As New garviTec.shamsi()
         TextBox1.Text = shamsiDate(garviTec.shamsi.DateFormat.LongDate, DateTimePicker1.Value)

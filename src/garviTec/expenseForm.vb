@@ -59,8 +59,8 @@ Public Class expenseForm
                                         False, TextBox_Comments.Text, "شرح فارسی", True)
             Next i
             MsgBox("Expense voucher No:" & TextBox_internalno.Text & " Has been saved")
-            ' Resets the form and takes the next voucher number. This also deletes every acctrans
-            ' row with posted = 0 from the data file.
+            ' Resets the form and takes the next voucher number. This also deletes the acctrans
+            ' rows with posted = 0 stored under this voucher's number.
             Button_new_Click(e, e)
         End If
     End Sub
@@ -271,8 +271,10 @@ Public Class expenseForm
         AcctransTableAdapter.Connection.Close()
         AcctransTableAdapter.Connection.ConnectionString = cst
         AcctransTableAdapter.Connection.Open()
-        ' Unposted acctrans rows are loaded, so a temporarily saved voucher reappears in the grid.
+        ' Unposted acctrans rows (posted = 0) are loaded.
         AcctransTableAdapter.FillByUnPosted(Me.DataSet_acctrans.acctrans)
+        ' A journal saved temporarily (its rows TYPE GJ) is unposted too; it stays out of this voucher.
+        AcctransBindingSource.Filter = "TYPE IS NULL OR TYPE <> 'GJ'"
 
         AccountsTableAdapter.Connection.Close()
         AccountsTableAdapter.Connection.ConnectionString = cst
@@ -322,8 +324,11 @@ Public Class expenseForm
     End Sub
  
     Private Sub Button_new_Click(sender As System.Object, e As System.EventArgs) Handles Button_new.Click
-        ' Discards every unposted acctrans row in the data file, not only this voucher's rows.
-        sql_cmd_datafile("delete from acctrans where (posted = 0) ;")
+        ' Discards the unposted acctrans rows stored under this voucher's number, not those of
+        ' another voucher saved temporarily (a journal's).
+        Dim cmd As New SqlCeCommand("delete from acctrans where (posted = 0) and (number = @number) ;", AcctransTableAdapter.Connection)
+        cmd.Parameters.AddWithValue("@number", CInt(TextBox_internalno.Text))
+        cmd.ExecuteNonQuery()
         Me.DataSet_acctrans.acctrans.Clear()
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
 
