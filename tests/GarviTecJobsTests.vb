@@ -114,7 +114,7 @@ Namespace Tests
         End Sub
 
         ' One line on a cash voucher form (cash_in, cash_out, expenseForm), then a blank last row, which posting drops;
-        ' the form opens empty (a journal saved temporarily stays out).
+        ' the form opens empty (a journal saved temporarily stays out) and leaving the blank row's account cell keeps the total.
         Private Shared Sub PostLine(ByVal f As Form, ByVal grid As DataGridView, ByVal addRow As Action, ByVal post As Button, ByVal account As Integer, ByVal amount As Decimal)
             Using f
                 f.Show()
@@ -122,6 +122,7 @@ Namespace Tests
                 addRow()
                 grid(1, 0).Value = account : grid(2, 0).Value = garviTec.Class_center.sql_internal2name(account) : grid(4, 0).Value = amount
                 addRow()
+                grid.CurrentCell = grid(3, 1) : Assert.Equal(amount.ToString(), f.Controls.Find("TextBox_total", True)(0).Text)
                 Answering(Sub() post.PerformClick())
                 Assert.Equal(0, grid.Rows.Count)
             End Using

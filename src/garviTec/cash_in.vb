@@ -87,7 +87,7 @@ Public Class cash_in
     End Sub
     Private Sub DataGridView1_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
 
-        TextBox_total.Text = 0
+        totalamount()
         ' As in GJEntry: clearing the voucher makes Mono's grid leave its current cell before it
         ' drops its rows; with no row left there is no last row to read.
         If AcctransBindingSource.Count = 0 Then Exit Sub

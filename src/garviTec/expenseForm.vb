@@ -91,8 +91,8 @@ Public Class expenseForm
     End Sub
 
     Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
-        ' Zeroed first so the total starts from nothing when neither sum below runs.
-        TextBox_total.Text = 0
+        ' Summed first so the total stays right when neither sum below runs.
+        totalamount()
         ' As in GJEntry: clearing the voucher makes Mono's grid leave its current cell before it
         ' drops its rows; with no row left there is no last row to read.
         If AcctransBindingSource.Count = 0 Then Exit Sub
