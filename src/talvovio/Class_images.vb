@@ -38,12 +38,13 @@ Public Class Class_images
         Dim DbCon As New SqlConnection
         DbCon.ConnectionString = Class_center.ActiveDBConnection()
         DbCon.Close()
-        ' Retries until the connection opens and discards each error, so the call waits while the
-        ' database is unreachable.
+        ' A failed Open is passed on to the caller. The Close just above leaves the state Closed,
+        ' so the loop always makes one attempt.
         While DbCon.State = ConnectionState.Closed
             Try
                 DbCon.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         cmd.Connection = DbCon
