@@ -138,6 +138,9 @@ Namespace Tests
             Assert.Equal("USD", Class_center.BaseCurrencySymbol())
             Assert.Equal(4, f.DataSet_currency.currency.Count)
             Assert.Equal("---", f.DataSet_currency.currency.First(Function(r) r.symbol = "EUR").SymbolName)
+            ' A fractional rate written by id (AED is row 2 of the saved list) is kept as it is.
+            Assert.True(Class_center.UpdateCurrencyRates(2, "AED", 3.75D, 0, Today))
+            Assert.Equal(3.75D, Class_center.Currency_Rate("AED"))
         End Sub
 
         <Fact>

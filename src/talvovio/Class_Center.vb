@@ -698,7 +698,7 @@ Public Class Class_center
     ''' Rewrites the symbol, rate and isbase of the row with this id. A missing id changes nothing
     ''' and returns False.
     ''' </summary>
-    Public Shared Function UpdateCurrencyRates(ByVal _id As Integer, ByVal _symbol As String, ByVal _rate As Integer, ByVal _isBase As Integer, ByVal _date As Date) As Boolean
+    Public Shared Function UpdateCurrencyRates(ByVal _id As Integer, ByVal _symbol As String, ByVal _rate As Decimal, ByVal _isBase As Integer, ByVal _date As Date) As Boolean
         Dim cmd As New SqlClient.SqlCommand
         Dim conn As New SqlClient.SqlConnection
         conn.ConnectionString = ActiveDBConnection()
@@ -715,8 +715,9 @@ Public Class Class_center
         cmd.Connection = conn
         cmd.CommandType = CommandType.Text
 
-        cmd.CommandText = "Update(currency) SET symbol = @symbol, rate = " & _rate & ", isbase =" & _isBase & " WHERE        (id = " & _id.ToString() & ")"
+        cmd.CommandText = "Update(currency) SET symbol = @symbol, rate = @rate, isbase =" & _isBase & " WHERE        (id = " & _id.ToString() & ")"
         cmd.Parameters.AddWithValue("@symbol", If(_symbol, ""))
+        cmd.Parameters.AddWithValue("@rate", _rate)
         UpdateCurrencyRates = cmd.ExecuteNonQuery
         conn.Close()
 
