@@ -236,6 +236,27 @@ Namespace Tests
                 Assert.Equal("05/02/03", silver.Cells(f.FDate_Column.Index).Value)
                 Assert.Equal(12.5D, CDec(packet("MainWeight")))
                 Assert.Equal(0.25D, CDec(packet("SampleWeight")))
+
+                ' Shown, the packet asks for the printer once: each print dialog on top is cancelled and counted.
+                Dim asked As New HashSet(Of Form), top As Form = Nothing, since As Date
+                Using watch As New Timer With {.Interval = 50}
+                    AddHandler watch.Tick, Sub()
+                                               Dim w As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Text = "Print")
+                                               If w IsNot top Then top = w : since = Now : Return
+                                               If w Is Nothing OrElse Now < since.AddMilliseconds(300) OrElse Not asked.Add(w) Then Return
+                                               Dim cancel As Button = w.Controls.OfType(Of Button)().First(Function(x) x.Text = "Cancel")
+                                               w.BeginInvoke(New Action(AddressOf cancel.PerformClick))
+                                           End Sub
+                    watch.Start()
+                    pakat.Show()
+                    Dim until As Date = Now.AddSeconds(3)
+                    Do While Now < until
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(10)
+                    Loop
+                End Using
+                pakat.Close()
+                Assert.Equal(1, asked.Count)
             End Using
         End Sub
 

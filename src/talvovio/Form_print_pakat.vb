@@ -41,7 +41,7 @@ Public Class Form_print_pakat
     End Sub
 
     Private Sub Form_print_pakat_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
-        Button1_Click(sender, e)
+
     End Sub
 
     Private Sub ReportViewer1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportViewer1.Load
