@@ -35,6 +35,10 @@ Namespace Tests
                 AddLine(f.Bt_AddRow, f.DataGridView1, f._Column_AccountID.Index, 70000, "lift", 25D)
                 Assert.Equal("Elevator monthly expense", f.DataGridView1(f._Column_AccountName.Index, 0).Value)
                 AddLine(f.Bt_AddRow, f.DataGridView1, f._Column_AccountID.Index, 72000, "soap", 10.5D)
+                ' A third line taken out again with its x cell: the grid leaves the removed row's cell.
+                AddLine(f.Bt_AddRow, f.DataGridView1, f._Column_AccountID.Index, 72000, "extra", 3D)
+                f.DataGridView1.CurrentCell = f.DataGridView1(f._Column_delete.Index, 2)
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(f._Column_delete.Index, 2)})
                 Assert.Equal(2, f.DataGridView1.Rows.Count)
                 f.calculat_total()
                 Assert.Equal("35.5", f.TextBox_total.Text)

@@ -127,7 +127,7 @@ Public Class Form_paidCharges
         ' Clearing the voucher makes Mono's grid leave its current cell after the rows behind it are
         ' gone (their cells read Nothing): there is no row to look at then.
         If VoucherdtlsBindingSource1.Count = 0 Then Exit Sub
-        If e.ColumnIndex = _Column_AccountID.Index And (DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountID.Index).Value = 0 _
+        If e.ColumnIndex = _Column_AccountID.Index AndAlso (DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountID.Index).Value = 0 _
                     Or DataGridView1.Rows(e.RowIndex).Cells(_Column_AccountName.Index).Value.ToString.Trim.Length = 0) Then
             Form_list_expenses.CheckBox_selected.Checked = False
             Form_list_expenses.ShowDialog()
