@@ -163,7 +163,8 @@ Namespace Tests
         Public Sub Sales_invoice_lines_add_up_and_post_header_rows_and_voucher()
             NewBook()
             Items()
-            Invoice(New Form_sales(), "Ali", {1D, 2D, 150D}, {2D, 1D, 800D})
+            Dim f As New Form_sales()
+            Invoice(f, "Ali", {1D, 2D, 150D}, {2D, 1D, 800D})
             Dim ali As Integer = Class_center.NameToIDAccounts("Ali")
             Assert.Equal(11000, Class_center.IDtoparent(ali))
             Dim hdr As New DataSet_invoice.Invoice_headerDataTable()
@@ -177,6 +178,14 @@ Namespace Tests
             d.FillByInvoiceID(rows, 1)
             Assert.Equal({300D, 800D}, rows.Select(Function(r) r.qty * r.price).ToArray())
             Assert.Equal({"40:0:1100", ali & ":1100:0"}, Voucher(1))
+
+            ' The next invoice: leaving an item cell that holds a null opens the goods list, whose first item fills the line.
+            f.AddRow()
+            Dim g As DataGridView = f.DataGridView1
+            g.CurrentCell = g(f.ItemID_Column.Index, 0)
+            g(f.ItemID_Column.Index, 0).Value = DBNull.Value
+            StartTests.Playing(Sub() g.CurrentCell = g(f.Qty_Column.Index, 0), StartTests.Sees(Of Form_list_goods)(Sub(l) l.Close()))
+            Assert.Equal("Phone X1 Acme Korea", g(f.ItemDescrption_Column.Index, 0).Value)
         End Sub
 
         <Fact>

@@ -257,7 +257,7 @@ Public Class Form_sales
 
         If (e.ColumnIndex = ItemID_Column.Index) Then
             ' Leaving the item cell while it is null or 0 opens the goods list.
-            If (IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value) Or DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value = 0) Then
+            If (IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value) OrElse DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value = 0) Then
                 Form_list_goods.ShowDialog()
                 DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Name).Value = Form_list_goods.Tx_code.Text
             End If
