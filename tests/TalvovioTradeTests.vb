@@ -186,6 +186,18 @@ Namespace Tests
             g(f.ItemID_Column.Index, 0).Value = DBNull.Value
             StartTests.Playing(Sub() g.CurrentCell = g(f.Qty_Column.Index, 0), StartTests.Sees(Of Form_list_goods)(Sub(l) l.Close()))
             Assert.Equal("Phone X1 Acme Korea", g(f.ItemDescrption_Column.Index, 0).Value)
+            ' A buyer ID typed with letters, then Enter: it is no number, so the buyer is cleared.
+            f.Tx_BuyerName.Text = "Ali"
+            f.tx_buyerID.Text = "12ab"
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.tx_buyerID, {New KeyPressEventArgs(ChrW(13))})
+            Assert.Equal("", f.Tx_BuyerName.Text)
+            Assert.Equal("0", f.tx_buyerID.Text)
+            ' Posted with letters left in the buyer ID box, the invoice asks for its buyer.
+            g(f.Qty_Column.Index, 0).Value = 1D
+            g(f.Price_Column.Index, 0).Value = 10D
+            f.calculate_total()
+            f.tx_buyerID.Text = "abc"
+            Assert.Equal({"Who is the buyer of this invoice?"}, StartTests.Playing(Sub() f.BT_post.PerformClick()))
         End Sub
 
         <Fact>

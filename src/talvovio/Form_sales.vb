@@ -88,7 +88,9 @@ Public Class Form_sales
         End If
 
 
-        If (e.KeyChar = Chr(13) And tx_buyerID.Text = 0) Then
+        ' Val reads leading digits only: "abc" gives 0 and opens the list, while "12ab" gives 12 and
+        ' reaches the TryParse guard below.
+        If (e.KeyChar = Chr(13) And Val(tx_buyerID.Text) = 0) Then
 
             ' The selection flag is cleared before the dialog opens, so a choice left over from an
             ' earlier opening is not taken as a new one.
@@ -110,7 +112,7 @@ Public Class Form_sales
 
         ' This runs after the list dialog too, so a buyer just picked is then looked up again by
         ' ID.
-        If (e.KeyChar = Chr(13) And tx_buyerID.Text > 0) Then
+        If (e.KeyChar = Chr(13) And Val(tx_buyerID.Text) > 0) Then
             Dim str As String
             str = tx_buyerID.Text
             Dim Value As Integer = 7
@@ -373,8 +375,8 @@ Public Class Form_sales
         End If
         ' The save work sits only in the Else branch, so a buyer ID of 0 or a zero total always
         ' stops saving, even when no message is shown.
-        If (tx_buyerID.Text = 0 Or Tx_Total.Text = 0) Then
-            If (tx_buyerID.Text = 0) Then
+        If (Val(tx_buyerID.Text) = 0 Or Tx_Total.Text = 0) Then
+            If (Val(tx_buyerID.Text) = 0) Then
                 MsgBox("Who is the buyer of this invoice?")
 
                 tx_buyerID.SelectAll()
