@@ -65,6 +65,18 @@ Namespace Tests
             Assert.Equal({"Selected Database:iti_bk_3 is not available"}, msgs)
             Assert.Equal({"Database:  Company Co", "Database:  Second Co", "Database:  Renamed Co"}, books)
             Assert.Equal("iti_bk_2", Class_center.ActiveDataBase())
+            ' The missing book made active anyway: a read of it fails at once instead of retrying for ever.
+            Class_center.ActiveBook(3)
+            Dim failed As Exception = Nothing
+            Dim reader As New Threading.Thread(Sub()
+                                                   Try
+                                                       Class_center.Currency_Rate("USD")
+                                                   Catch ex As Exception
+                                                       failed = ex
+                                                   End Try
+                                               End Sub) With {.IsBackground = True}
+            reader.Start()
+            Assert.True(reader.Join(10000) AndAlso failed IsNot Nothing)
         End Sub
 
         <Fact>

@@ -36,8 +36,8 @@ Public Class Class_center
         ' Close on a connection that was never opened does nothing. It only guarantees the Closed
         ' state the loop tests.
         conn.Close()
-        ' A failed Open is not retried here; its error reaches the caller. The other methods of
-        ' this class retry Open with no delay or limit while the connection stays Closed.
+        ' A failed Open is not retried; its error reaches the caller, as in every method of this
+        ' class but TESTCONNECTION, which waits for the server at start.
         While (conn.State = ConnectionState.Closed)
             Try
                 conn.Open()
@@ -83,6 +83,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -121,6 +122,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -159,6 +161,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -197,6 +200,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -235,6 +239,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -277,6 +282,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -319,6 +325,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -360,6 +367,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -568,6 +576,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -610,6 +619,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -650,6 +660,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -678,6 +689,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -708,6 +720,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -739,6 +752,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -777,6 +791,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -813,6 +828,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -849,6 +865,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -885,6 +902,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -924,6 +942,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -959,6 +978,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -997,6 +1017,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1038,6 +1059,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1079,6 +1101,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1125,6 +1148,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1161,6 +1185,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1197,6 +1222,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1233,6 +1259,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1269,6 +1296,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1305,6 +1333,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1341,6 +1370,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1381,6 +1411,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1430,6 +1461,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1596,6 +1628,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1648,6 +1681,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1710,6 +1744,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1749,6 +1784,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1784,6 +1820,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1819,6 +1856,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1854,6 +1892,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1889,6 +1928,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1924,6 +1964,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1959,6 +2000,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -1994,6 +2036,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2029,6 +2072,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2070,6 +2114,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2113,6 +2158,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2147,6 +2193,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2175,6 +2222,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2214,6 +2262,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2249,6 +2298,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2285,6 +2335,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2320,6 +2371,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2356,6 +2408,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2391,6 +2444,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2426,6 +2480,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2463,6 +2518,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2498,6 +2554,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2524,6 +2581,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2598,6 +2656,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2647,6 +2706,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2684,6 +2744,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2723,6 +2784,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2751,6 +2813,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2789,6 +2852,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2828,6 +2892,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2863,6 +2928,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2917,6 +2983,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2956,6 +3023,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -2981,6 +3049,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3020,6 +3089,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3059,6 +3129,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3097,6 +3168,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3133,6 +3205,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3162,6 +3235,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3199,6 +3273,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3222,6 +3297,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3250,6 +3326,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3282,6 +3359,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3321,6 +3399,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3359,6 +3438,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3397,6 +3477,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3432,6 +3513,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3470,6 +3552,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3509,6 +3592,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3548,6 +3632,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3587,6 +3672,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3625,6 +3711,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3663,6 +3750,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3701,6 +3789,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3739,6 +3828,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3778,6 +3868,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3820,6 +3911,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3885,6 +3977,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3923,6 +4016,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3964,6 +4058,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -3995,6 +4090,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -4022,6 +4118,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -4062,6 +4159,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -4108,6 +4206,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -4152,6 +4251,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -4194,6 +4294,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -4241,6 +4342,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -4273,6 +4375,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -4419,6 +4522,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While
@@ -4461,6 +4565,7 @@ Public Class Class_center
             Try
                 conn.Open()
             Catch ex As Exception
+                Throw
 
             End Try
         End While

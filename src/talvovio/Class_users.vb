@@ -14,6 +14,7 @@ Public Class Class_users
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
 
@@ -78,6 +79,7 @@ Public Class Class_users
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
 
@@ -108,6 +110,7 @@ Public Class Class_users
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         Dim reader As SqlDataReader
@@ -179,6 +182,7 @@ Public Class Class_users
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         Dim reader As SqlDataReader
@@ -213,6 +217,7 @@ Public Class Class_users
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         Dim reader As SqlDataReader
@@ -248,6 +253,7 @@ Public Class Class_users
             Try
                 sqlConn.Open()
             Catch ex As Exception
+                Throw
             End Try
         End While
         Dim reader As SqlDataReader
