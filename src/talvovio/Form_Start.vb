@@ -74,8 +74,8 @@ Public Class Form_Start
                         MsgBox("Selected Database:" & ActiveDataBase() & " is not available")
                         Form_selectBook.BringToFront()
                         Form_selectBook.ShowDialog()
-                        ' Closed without picking a book that opens: every call below would retry the
-                        ' missing catalog forever, so the program ends as on the other failed checks.
+                        ' Closed without picking a book that opens: every call below would fail on the
+                        ' missing catalog, so the program ends as on the other failed checks.
                         If CheckDB_Exists(ActiveDataBase()) = False Then
                             Me.Close()
                             Exit Sub
