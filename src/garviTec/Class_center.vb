@@ -517,7 +517,8 @@ Public Class Class_center
         Return True
     End Function
     '
-    Public Shared Function sql_cmd_datafile(cmd As String) As Boolean
+    ' number, when given, is the statement's @number parameter.
+    Public Shared Function sql_cmd_datafile(cmd As String, Optional ByVal number As Object = Nothing) As Boolean
         Dim strconnect As String
         strconnect = "Data Source = " & companydatafile
         'by default the active database is selected.
@@ -528,6 +529,7 @@ Public Class Class_center
         cmd1.CommandType = CommandType.Text
         sqlcnt.Open()
         cmd1.CommandText = cmd
+        If number IsNot Nothing Then cmd1.Parameters.AddWithValue("@number", number)
         cmd1.ExecuteNonQuery()
         sqlcnt.Close()
         cmd1.Dispose()

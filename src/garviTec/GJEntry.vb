@@ -1,4 +1,3 @@
-Imports System.Data.SqlServerCe
 Namespace garviTec
 Public Class GJEntry
     'declare glbal
@@ -367,11 +366,7 @@ Public Class GJEntry
         ' This removes the unposted rows stored under the voucher number shown, not those of another
         ' voucher saved temporarily; after Save temporarly it only clears and renumbers the form,
         ' keeping the rows just saved.
-        If sender IsNot Button_SaveUnposted Then
-            Dim cmd As New SqlCeCommand("delete from acctrans where (posted = 0) and (number = @number) ;", Me.AcctransTableAdapter.Connection)
-            cmd.Parameters.AddWithValue("@number", CInt(TextBox_internalno.Text))
-            cmd.ExecuteNonQuery()
-        End If
+        If sender IsNot Button_SaveUnposted Then sql_cmd_datafile("delete from acctrans where (posted = 0) and (number = @number) ;", CInt(TextBox_internalno.Text))
         Me.DataSet_acctrans.acctrans.Clear()
 
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1

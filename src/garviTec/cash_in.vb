@@ -1,4 +1,3 @@
-Imports System.Data.SqlServerCe
 Namespace garviTec
 Public Class cash_in
     Public leaveedit As Boolean
@@ -300,9 +299,7 @@ Public Class cash_in
     Private Sub Button_new_Click(sender As Object, e As EventArgs) Handles Button_new.Click
         ' Starting a new voucher deletes the unposted rows stored under the voucher number shown,
         ' not those of another voucher saved temporarily (a journal's).
-        Dim cmd As New SqlCeCommand("delete from acctrans where (posted = 0) and (number = @number) ;", AcctransTableAdapter.Connection)
-        cmd.Parameters.AddWithValue("@number", CInt(TextBox_internalno.Text))
-        cmd.ExecuteNonQuery()
+        sql_cmd_datafile("delete from acctrans where (posted = 0) and (number = @number) ;", CInt(TextBox_internalno.Text))
         Me.DataSet_acctrans.acctrans.Clear()
 
         TextBox_internalno.Text = (sql_lastdigit_datafile("acctrans", "number") + 1)

@@ -1,4 +1,3 @@
-Imports System.Data.SqlServerCe
 Namespace garviTec
 Public Class expenseForm
     Public leaveedit As Boolean
@@ -326,9 +325,7 @@ Public Class expenseForm
     Private Sub Button_new_Click(sender As System.Object, e As System.EventArgs) Handles Button_new.Click
         ' Discards the unposted acctrans rows stored under this voucher's number, not those of
         ' another voucher saved temporarily (a journal's).
-        Dim cmd As New SqlCeCommand("delete from acctrans where (posted = 0) and (number = @number) ;", AcctransTableAdapter.Connection)
-        cmd.Parameters.AddWithValue("@number", CInt(TextBox_internalno.Text))
-        cmd.ExecuteNonQuery()
+        sql_cmd_datafile("delete from acctrans where (posted = 0) and (number = @number) ;", CInt(TextBox_internalno.Text))
         Me.DataSet_acctrans.acctrans.Clear()
         TextBox_internalno.Text = sql_lastdigit_datafile("acctrans", "number") + 1
 
