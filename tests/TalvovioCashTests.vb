@@ -235,6 +235,9 @@ Namespace Tests
                 ' The packet and a later visit of the list read the date as the list shows it.
                 Dim pakat As Form_print_pakat = GetType(Form_Test).Assembly.GetType("My.MyProject").GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing).Form_print_pakat
                 Assert.Equal(f.DataGridView1.Rows(0).Cells(f.FDate_Column.Index).Value, pakat.ReportViewer1.LocalReport.GetParameters()("FDate_Parameter").Values(0))
+                ' Its page is portrait A5: narrower than it is high.
+                Dim page = pakat.ReportViewer1.GetType().GetField("_pageSettings", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pakat.ReportViewer1)
+                Assert.True(page.PaperSize.Width < page.PaperSize.Height, page.PaperSize.ToString())
                 f.TabControl1.SelectedTab = f.TabPage1
                 f.TabControl1.SelectedTab = f.TabPage2
                 Assert.Equal("05/02/03", silver.Cells(f.FDate_Column.Index).Value)

@@ -22,9 +22,9 @@ Public Class Form_print_pakat
 
         Dim rH As Integer = 21
         Dim rW As Integer = 15
-        ' PaperSize takes hundredths of an inch, so 21 cm gives 2100 / 2.53 = 830 and 15 cm gives
-        ' 593.
-        myPageSetup.PaperSize = New System.Drawing.Printing.PaperSize("A5", CInt(rH * 100 / 2.53), CInt(rW * 100 / 2.53))
+        ' PaperSize takes the width, then the height, in hundredths of an inch, so the 15 cm width
+        ' gives 1500 / 2.53 = 593 and the 21 cm height 830.
+        myPageSetup.PaperSize = New System.Drawing.Printing.PaperSize("A5", CInt(rW * 100 / 2.53), CInt(rH * 100 / 2.53))
         myPageSetup.Margins.Left = 0
         myPageSetup.Margins.Right = 0
         myPageSetup.Margins.Top = 0
