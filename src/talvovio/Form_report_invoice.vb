@@ -202,9 +202,9 @@ Public Class Form_report_invoice
             show_name = False
             companyname = ""
             image_exist = True
-            ' The logo is written next to the executable and overwritten on every print, so the
-            ' report can load it as an external file.
-            imagefilepath = System.Windows.Forms.Application.ExecutablePath & "_logo" & ".jpg"
+            ' The logo is written to the user's temp folder (the program's own folder may not be
+            ' writable) and overwritten on every print, so the report can load it as an external file.
+            imagefilepath = Path.Combine(Path.GetTempPath(), Path.GetFileName(System.Windows.Forms.Application.ExecutablePath) & "_logo" & ".jpg")
             img.Save(imagefilepath)
         End If
 
