@@ -62,7 +62,9 @@ Namespace Tests
                 b.Save(logo)
             End Using
             Dim main As New garviTec.MDIParent1()
-            Dim loaded As String() = Nothing
+            Dim loaded As String() = Nothing, path As String = Nothing
+            Dim notImage As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
+            IO.File.WriteAllText(notImage, "not an image")
             Dim msgs = StartTests.Playing(Sub() main.EditCompanyToolStripMenuItem.PerformClick(),
                 StartTests.Sees(Of garviTec.company)(Sub(c)
                                                          loaded = {c.Tx_name.Text, c.Tx_Address.Text}
@@ -70,9 +72,16 @@ Namespace Tests
                                                          c.Button_selectphoto.PerformClick()
                                                      End Sub),
                 StartTests.Chooses(logo),
-                StartTests.Sees(Of garviTec.company)(Sub(c) c.Save.PerformClick()))
+                StartTests.Sees(Of garviTec.company)(Sub(c) c.Button_selectphoto.PerformClick()),
+                StartTests.Chooses(notImage), ' a text file: its error is shown, the logo and its path stay
+                StartTests.Sees(Of garviTec.company)(Sub(c)
+                                                         path = c.Tx_logopath.Text
+                                                         c.Save.PerformClick()
+                                                     End Sub))
             Assert.Equal({"First Co", "Road 1"}, loaded)
-            Assert.Equal({"The Changes has been saved"}, msgs)
+            Assert.Equal(logo, path)
+            Assert.Equal(2, msgs.Count)
+            Assert.Equal("The Changes has been saved", msgs(1))
             main.loadlogo() ' as the main window's Paint does
             Dim mainLogo As PictureBox = main.Controls.Find("PictureBox_logo", True).Single()
             Assert.Equal("* Open Company: Garvi Trading", main.Label_company.Text)

@@ -63,23 +63,29 @@ Public Class company
         Dim my_des As Single
 
         If File.Exists(OpenFileDialog1.FileName) Then
-            my_x = 1
-            ' The ratio is rounded to a whole Integer. A 600 px image gives 2.4 -> 2, so 300 px
-            ' wide; 400 px gives 1.6 -> 2, so 200 px. Images up to 250 px keep my_x = 1 and are
-            ' not scaled.
-            If Image.FromFile(OpenFileDialog1.FileName).Width() > 250 Then
-                my_x = Image.FromFile(OpenFileDialog1.FileName).Width() / 250
-            End If
-            my_des = Single.Parse(my_x.ToString)
-            bmp_source = New Bitmap(Image.FromFile(OpenFileDialog1.FileName))
-            bmp = New Bitmap(CInt(bmp_source.Width / my_des), CInt(bmp_source.Height / my_des))
-            g = Graphics.FromImage(bmp)
-            ' The target is one pixel larger than bmp in each direction, so the drawing runs past
-            ' the right and bottom edges and is clipped there.
-            g.DrawImage(bmp_source, 0, 0, bmp.Width + 1, bmp.Height + 1)
-            PictureBox_logo.BackgroundImage = bmp
-            PictureBox_logo.Refresh()
-            Tx_logopath.Text = OpenFileDialog1.FileName
+            ' A file that is not an image (picked or typed) makes Image.FromFile throw; the error is
+            ' shown and the logo and its path stay as they were.
+            Try
+                my_x = 1
+                ' The ratio is rounded to a whole Integer. A 600 px image gives 2.4 -> 2, so 300 px
+                ' wide; 400 px gives 1.6 -> 2, so 200 px. Images up to 250 px keep my_x = 1 and are
+                ' not scaled.
+                If Image.FromFile(OpenFileDialog1.FileName).Width() > 250 Then
+                    my_x = Image.FromFile(OpenFileDialog1.FileName).Width() / 250
+                End If
+                my_des = Single.Parse(my_x.ToString)
+                bmp_source = New Bitmap(Image.FromFile(OpenFileDialog1.FileName))
+                bmp = New Bitmap(CInt(bmp_source.Width / my_des), CInt(bmp_source.Height / my_des))
+                g = Graphics.FromImage(bmp)
+                ' The target is one pixel larger than bmp in each direction, so the drawing runs past
+                ' the right and bottom edges and is clipped there.
+                g.DrawImage(bmp_source, 0, 0, bmp.Width + 1, bmp.Height + 1)
+                PictureBox_logo.BackgroundImage = bmp
+                PictureBox_logo.Refresh()
+                Tx_logopath.Text = OpenFileDialog1.FileName
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
 
