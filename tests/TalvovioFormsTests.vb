@@ -30,6 +30,11 @@ Namespace Tests
             Dim logo As New Bitmap(8, 6)
             logo.SetPixel(1, 1, Color.Red)
             f.PictureBox_logo.Image = logo
+            ' A text file picked as the logo: its error is shown and the logo stays.
+            Dim notImage As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
+            IO.File.WriteAllText(notImage, "not an image")
+            Assert.Equal(1, StartTests.Playing(Sub() StartTests.Click(f.Button_logo), StartTests.Chooses(notImage)).Count)
+            Assert.Same(logo, f.PictureBox_logo.Image)
             Assert.True(f.SaveProfile())
             ' A second save updates the same row.
             f.TextBox_city.Text = "Herat"

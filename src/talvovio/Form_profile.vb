@@ -40,7 +40,13 @@ Public Class Form_profile
 
     Private Sub Button_logo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_logo.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            PictureBox_logo.Image = Image.FromFile(OpenFileDialog1.FileName)
+            ' A file that is not an image (All files, or a typed name) makes Image.FromFile throw;
+            ' the error is shown and the logo stays.
+            Try
+                PictureBox_logo.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
 
