@@ -40,10 +40,14 @@ Namespace Tests
                 Dim w As New garviTec.Welcome
                 w.listcompanies()
                 Assert.Equal({"Alpha first comment False", "Beta  True"}, w.BaseDataSet1.companies.Where(Function(r) r.title = "Alpha" OrElse r.title = "Beta").Select(Function(r) r.title & " " & r.description & " " & r.ACTIVE).ToArray())
-                ' Browse picks Alpha's file and the overwrite is accepted: Create says the file is there and comes back.
+                ' A text file picked as the logo shows its error. Browse picks Alpha's file and the overwrite is accepted:
+                ' Create says the file is there and comes back.
                 Dim createShown As Boolean = False
+                Dim notImage As String = IO.Path.Combine(Environment.CurrentDirectory, "logo.txt")
+                IO.File.WriteAllText(notImage, "not an image")
                 Using f As New garviTec.Create_company()
-                    StartTests.Playing(Sub() f.ShowDialog(), StartTests.Sees(Of garviTec.Create_company)(Sub(c) c.Btn_browse.PerformClick()),
+                    StartTests.Playing(Sub() f.ShowDialog(), StartTests.Sees(Of garviTec.Create_company)(Sub(c) c.Button_logo.PerformClick()), StartTests.Chooses(notImage),
+                        StartTests.Sees(Of garviTec.Create_company)(Sub(c) c.Btn_browse.PerformClick()),
                         StartTests.Chooses(w.BaseDataSet1.companies.Single(Function(r) r.title = "Alpha").datafile),
                         StartTests.Sees(Of garviTec.Create_company)(Sub(c)
                                                                         c.Txt_company.Text = "Gamma" : c.Btn_create.PerformClick()

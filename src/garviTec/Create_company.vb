@@ -247,8 +247,12 @@ Public Class Create_company
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             ' This path loads the image at full size, without the 250 pixel width limit applied by
-            ' Button_logo.
-            PictureBox_logo.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+            ' Button_logo. A file that is not an image makes Image.FromFile throw; the error is shown.
+            Try
+                PictureBox_logo.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
 
     End Sub
@@ -263,26 +267,30 @@ Public Class Create_company
 
         If dialogresult1 = DialogResult.OK AndAlso Not IsNothing(OpenFileDialog1.FileName) Then
 
+            ' A file that is not an image makes Image.FromFile throw; the error is shown and the logo stays.
+            Try
+                Dim rp As Integer = 1
+                If Image.FromFile(OpenFileDialog1.FileName).Width > 250 Then
+                    ' Integer assignment rounds the ratio: width 1000 gives 4, so 1000x800 becomes
+                    ' 250x200. Widths up to 374 give 1 and are kept at full size.
+                    rp = Image.FromFile(OpenFileDialog1.FileName).Width / 250
 
-            Dim rp As Integer = 1
-            If Image.FromFile(OpenFileDialog1.FileName).Width > 250 Then
-                ' Integer assignment rounds the ratio: width 1000 gives 4, so 1000x800 becomes
-                ' 250x200. Widths up to 374 give 1 and are kept at full size.
-                rp = Image.FromFile(OpenFileDialog1.FileName).Width / 250
+                End If
+                Dim x As New Single
+                x = Single.Parse(rp.ToString)
 
-            End If
-            Dim x As New Single
-            x = Single.Parse(rp.ToString)
+                Dim sourceimg As New Bitmap(Image.FromFile(OpenFileDialog1.FileName))
 
-            Dim sourceimg As New Bitmap(Image.FromFile(OpenFileDialog1.FileName))
-
-            Dim resized As New Bitmap(CInt(sourceimg.Width / x), CInt(sourceimg.Height / x))
-            Dim graph As Graphics = Graphics.FromImage(resized)
-            ' Drawing one pixel larger than the target covers the blank edge that scaling can
-            ' leave on the right and bottom.
-            graph.DrawImage(sourceimg, 0, 0, resized.Width + 1, resized.Height + 1)
-            PictureBox_logo.BackgroundImage = resized
-            PictureBox_logo.Refresh()
+                Dim resized As New Bitmap(CInt(sourceimg.Width / x), CInt(sourceimg.Height / x))
+                Dim graph As Graphics = Graphics.FromImage(resized)
+                ' Drawing one pixel larger than the target covers the blank edge that scaling can
+                ' leave on the right and bottom.
+                graph.DrawImage(sourceimg, 0, 0, resized.Width + 1, resized.Height + 1)
+                PictureBox_logo.BackgroundImage = resized
+                PictureBox_logo.Refresh()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
 
         End If
     End Sub
