@@ -146,6 +146,22 @@ Namespace Tests
             End Using
         End Sub
 
+        ' Lines of 70 and 25, the first deleted by its Delete button: the total is the line left; then every row is deleted,
+        ' the only one last.
+        Private Shared Sub DeleteLines(ByVal f As Form, ByVal grid As DataGridView, ByVal addRow As Action, ByVal account As Integer)
+            Dim click As Action = Sub() Answering(Sub() GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(5, 0)}))
+            Using f
+                f.Show()
+                addRow() : grid(1, 0).Value = account : grid(4, 0).Value = 70D
+                addRow() : grid(1, 1).Value = account : grid(4, 1).Value = 25D
+                grid.CurrentCell = grid(5, 0) : click()
+                Assert.Equal({"25", "25"}, {grid(4, 0).Value.ToString(), f.Controls.Find("TextBox_total", True)(0).Text})
+                While grid.Rows.Count > 0
+                    grid.CurrentCell = grid(5, 0) : click()
+                End While
+            End Using
+        End Sub
+
         <Fact>
         Public Sub Cash_receipt_payment_and_expense_post_both_sides_to_acctrans()
             GarviTecDataSetTests.NewCompany()
@@ -165,6 +181,9 @@ Namespace Tests
             Dim cr As New garviTec.cash_in() : PostLineThenBlankOnly(cr, cr.DataGridView1, AddressOf cr.newrowadd, cr.Button_save, 63, 5D)
             Assert.Equal({-75D, 30D}, {63, 60}.Select(Function(a) garviTec.Class_center.account_balance(a)).ToArray())
             Assert.Equal(9D, garviTec.Class_center.account_balance(57)) ' the journal saved temporarily is kept, once
+            Dim di As New garviTec.cash_in() : DeleteLines(di, di.DataGridView1, AddressOf di.newrowadd, 63)
+            Dim dp As New garviTec.cash_out() : DeleteLines(dp, dp.DataGridView1, AddressOf dp.newrowadd, 78)
+            Dim de As New garviTec.expenseForm() : DeleteLines(de, de.DataGridView1, AddressOf de.newrowadd, 84)
         End Sub
 
         <Fact>
