@@ -186,6 +186,12 @@ Namespace Tests
             g(f.ItemID_Column.Index, 0).Value = DBNull.Value
             StartTests.Playing(Sub() g.CurrentCell = g(f.Qty_Column.Index, 0), StartTests.Sees(Of Form_list_goods)(Sub(l) l.Close()))
             Assert.Equal("Phone X1 Acme Korea", g(f.ItemDescrption_Column.Index, 0).Value)
+            ' The item cell edited and left for Price: once the grid has moved, the cursor goes on to Qty of that line.
+            g.CurrentCell = g(f.ItemID_Column.Index, 0)
+            g.BeginEdit(True)
+            g.CurrentCell = g(f.Price_Column.Index, 0)
+            Application.DoEvents()
+            Assert.Equal(f.Qty_Column.Index, g.CurrentCell.ColumnIndex)
             ' A buyer ID typed with letters, then Enter: it is no number, so the buyer is cleared.
             f.Tx_BuyerName.Text = "Ali"
             f.tx_buyerID.Text = "12ab"

@@ -168,8 +168,11 @@ Public Class Form_purchase
             End If
 
             ' Uses the binding source position rather than e.RowIndex to choose the row whose Qty
-            ' cell takes focus.
-            DataGridView1.CurrentCell = DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Qty_Column.Index)
+            ' cell takes focus. The move waits until the grid has finished ending the edit: set
+            ' here, while a Tab or click to another cell is ending it, it is a reentrant call (.NET
+            ' throws; Mono's own move wins).
+            Dim qtyCell As DataGridViewCell = DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Qty_Column.Index)
+            Me.BeginInvoke(New MethodInvoker(Sub() DataGridView1.CurrentCell = qtyCell))
 
         End If
 

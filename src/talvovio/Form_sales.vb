@@ -164,8 +164,11 @@ Public Class Form_sales
                 get_itemID = DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value
             End If
 
-            ' After the item is set, focus moves to Qty on the binding source's current row.
-            DataGridView1.CurrentCell = DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Qty_Column.Index)
+            ' After the item is set, focus moves to Qty on the binding source's current row. The move
+            ' waits until the grid has finished ending the edit: set here, while a Tab or click to
+            ' another cell is ending it, it is a reentrant call (.NET throws; Mono's own move wins).
+            Dim qtyCell As DataGridViewCell = DataGridView1.Rows(InvoicedetailsBindingSource.Position).Cells(Qty_Column.Index)
+            Me.BeginInvoke(New MethodInvoker(Sub() DataGridView1.CurrentCell = qtyCell))
 
         End If
 
