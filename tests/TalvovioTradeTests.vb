@@ -178,6 +178,11 @@ Namespace Tests
             d.FillByInvoiceID(rows, 1)
             Assert.Equal({300D, 800D}, rows.Select(Function(r) r.qty * r.price).ToArray())
             Assert.Equal({"40:0:1100", ali & ":1100:0"}, Voucher(1))
+            ' A click on the header of the list's delete, print or load column (.NET raises CellClick with row -1; Mono's
+            ' OnCellClick can't take a header, so the form's handler is called) does nothing.
+            For Each c In {f.Column_delete_list, f.Column_print, f.SalesLoad_Column}
+                GetType(Form_sales).GetMethod("DataGridView2_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DataGridView2, New DataGridViewCellEventArgs(c.Index, -1)})
+            Next
 
             ' The next invoice: leaving an item cell that holds a null opens the goods list, whose first item fills the line.
             f.AddRow()

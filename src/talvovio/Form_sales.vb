@@ -194,7 +194,8 @@ Public Class Form_sales
 
     End Sub
     Private Sub DataGridView2_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellClick
-
+        ' A click on a column header has row index -1: there is no list row to act on.
+        If (e.RowIndex < 0) Then Exit Sub
         If (e.ColumnIndex = Column_delete_list.Index) Then
             If MessageBox.Show("Are you sure to delete invoice no: " & DataGridView2.Rows(e.RowIndex).Cells(Id_Column_invoice_lists.Name).Value.ToString(), "Deleting invoice", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = System.Windows.Forms.DialogResult.Yes Then
 
