@@ -207,6 +207,10 @@ Namespace Tests
             g(f.Qty_Column.Index, 0).Value = 1D
             g(f.Price_Column.Index, 0).Value = 10D
             f.calculate_total()
+            ' The extra box cleared and left counts as 0.
+            f.Tx_extra.Text = ""
+            GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Tx_extra, {EventArgs.Empty})
+            Assert.Equal(FormatCurrency(10), f.Tx_Total.Text)
             f.tx_buyerID.Text = "abc"
             Assert.Equal({"Who is the buyer of this invoice?"}, StartTests.Playing(Sub() f.BT_post.PerformClick()))
         End Sub

@@ -3,8 +3,8 @@ Public Class Form_sales
 
     Private Sub Form_sales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' The boxes start at "0" because calculate_total parses them with Decimal.Parse, which
-        ' throws on empty text.
+        ' The boxes start at "0". calculate_total counts an extra, tax or discount box that is
+        ' empty or holds no number as 0.
         Tx_subTotal.Text = 0
         Tx_extra.Text = 0
         tx_discount.Text = 0
@@ -311,7 +311,13 @@ Public Class Form_sales
 
         Next
         Tx_Total.Text = 0
-        Tx_Total.Text = Decimal.Parse(Tx_subTotal.Text) + Decimal.Parse(Tx_extra.Text) + Decimal.Parse(tx_taxAmount.Text) - Decimal.Parse(tx_discount.Text)
+        ' A box cleared or mistyped counts as 0 (TryParse reads numbers as Decimal.Parse does, in
+        ' the current culture).
+        Dim extraAmount, taxAmount, discountAmount As Decimal
+        Decimal.TryParse(Tx_extra.Text, extraAmount)
+        Decimal.TryParse(tx_taxAmount.Text, taxAmount)
+        Decimal.TryParse(tx_discount.Text, discountAmount)
+        Tx_Total.Text = Decimal.Parse(Tx_subTotal.Text) + extraAmount + taxAmount - discountAmount
         ' FormatCurrency takes its symbol from the thread culture that ComboBox1 sets. Both total
         ' boxes now hold formatted text, which is why the next call resets Tx_subTotal to 0 before
         ' parsing it again.
