@@ -234,7 +234,15 @@ Namespace Tests
         Public Sub Purchase_is_posted_and_the_stock_report_counts_it()
             NewBook()
             Items()
-            Invoice(New Form_purchase(), "Bazaar", {1D, 10D, 100D}, {2D, 3D, 500D})
+            Dim p As New Form_purchase()
+            Invoice(p, "Bazaar", {1D, 10D, 100D}, {2D, 3D, 500D})
+            ' The next purchase: leaving an item cell that holds a null opens the goods list, whose first item fills the line.
+            p.AddRow()
+            Dim g As DataGridView = p.DataGridView1
+            g.CurrentCell = g(p.ItemID_Column.Index, 0)
+            g(p.ItemID_Column.Index, 0).Value = DBNull.Value
+            StartTests.Playing(Sub() g.CurrentCell = g(p.Qty_Column.Index, 0), StartTests.Sees(Of Form_list_goods)(Sub(l) l.Close()))
+            Assert.Equal(1, g(p.ItemID_Column.Index, 0).Value)
             Invoice(New Form_sales(), "Ali", {1D, 4D, 150D})
             Dim bazaar As Integer = Class_center.NameToIDAccounts("Bazaar")
             Assert.Equal(20000, Class_center.IDtoparent(bazaar))

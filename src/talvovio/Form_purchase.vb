@@ -253,7 +253,7 @@ Public Class Form_purchase
         '--if it is empty open LIST OF GOODS and close when a product has been selected
         If e.ColumnIndex = ItemID_Column.Index Then
 
-            If IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value) Or DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value = 0 Then
+            If IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value) OrElse DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Index).Value = 0 Then
 
                 Form_list_goods.ShowDialog()
                 DataGridView1.Rows(e.RowIndex).Cells(ItemID_Column.Name).Value = Form_list_goods.Tx_code.Text
