@@ -16,6 +16,16 @@ Namespace Tests
             TestSupport.Answering(Typed(f, buyer, lines))
         End Sub
 
+        ' Adds a line, empties its item cell and leaves it for Qty; the goods list that opens is closed. Returns the grid.
+        Private Shared Function NullItemLeft(f As Form) As DataGridView
+            CObj(f).AddRow()
+            Dim g As DataGridView = f.Controls.Find("DataGridView1", True)(0)
+            g.CurrentCell = g("ItemID_Column", 0)
+            g("ItemID_Column", 0).Value = DBNull.Value
+            StartTests.Playing(Sub() g.CurrentCell = g("Qty_Column", 0), StartTests.Sees(Of Form_list_goods)(Sub(l) l.Close()))
+            Return g
+        End Function
+
         ' Types a buyer and lines into the form (the grid keeps its blank line after the last price); returns
         ' the click on its post button.
         Private Shared Function Typed(f As Form, buyer As String, ParamArray lines As Decimal()()) As Action
@@ -185,11 +195,7 @@ Namespace Tests
             Next
 
             ' The next invoice: leaving an item cell that holds a null opens the goods list, whose first item fills the line.
-            f.AddRow()
-            Dim g As DataGridView = f.DataGridView1
-            g.CurrentCell = g(f.ItemID_Column.Index, 0)
-            g(f.ItemID_Column.Index, 0).Value = DBNull.Value
-            StartTests.Playing(Sub() g.CurrentCell = g(f.Qty_Column.Index, 0), StartTests.Sees(Of Form_list_goods)(Sub(l) l.Close()))
+            Dim g As DataGridView = NullItemLeft(f)
             Assert.Equal("Phone X1 Acme Korea", g(f.ItemDescrption_Column.Index, 0).Value)
             ' The item cell edited and left for Price: once the grid has moved, the cursor goes on to Qty of that line.
             g.CurrentCell = g(f.ItemID_Column.Index, 0)
@@ -237,12 +243,7 @@ Namespace Tests
             Dim p As New Form_purchase()
             Invoice(p, "Bazaar", {1D, 10D, 100D}, {2D, 3D, 500D})
             ' The next purchase: leaving an item cell that holds a null opens the goods list, whose first item fills the line.
-            p.AddRow()
-            Dim g As DataGridView = p.DataGridView1
-            g.CurrentCell = g(p.ItemID_Column.Index, 0)
-            g(p.ItemID_Column.Index, 0).Value = DBNull.Value
-            StartTests.Playing(Sub() g.CurrentCell = g(p.Qty_Column.Index, 0), StartTests.Sees(Of Form_list_goods)(Sub(l) l.Close()))
-            Assert.Equal(1, g(p.ItemID_Column.Index, 0).Value)
+            Assert.Equal(1, NullItemLeft(p)(p.ItemID_Column.Index, 0).Value)
             Invoice(New Form_sales(), "Ali", {1D, 4D, 150D})
             Dim bazaar As Integer = Class_center.NameToIDAccounts("Bazaar")
             Assert.Equal(20000, Class_center.IDtoparent(bazaar))
